@@ -1,0 +1,53 @@
+Partial Class f111_宝物一覧
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnlOuter As System.Windows.Forms.Panel
+    Friend WithEvents pnlHeader As System.Windows.Forms.Panel
+    Friend WithEvents GcShortcut1 As GrapeCity.Win.Editors.GcShortcut
+    Friend WithEvents pnl簡単検索 As System.Windows.Forms.Panel
+    Friend WithEvents lnk詳細検索 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnk簡単検索 As System.Windows.Forms.LinkLabel
+    Friend WithEvents pnlFooter As System.Windows.Forms.Panel
+    Friend WithEvents pnlItems As System.Windows.Forms.Panel
+    Friend WithEvents pnl詳細検索 As System.Windows.Forms.Panel
+    Friend WithEvents 簡単キーワード As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents btn詳細検索実行 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents btn簡単検索実行 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents pnlTitle As System.Windows.Forms.Panel
+    Friend WithEvents lblTitle As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabel1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabel7 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabel10 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabel9 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabel8 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabel6 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabel5 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabel4 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabel3 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabel2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents 詳細整理番号 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents 詳細全文検索 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents 詳細作者名 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents 詳細作品名 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents pnlItemsFooter As System.Windows.Forms.Panel
+    Friend WithEvents pnlItemsHeader As System.Windows.Forms.Panel
+    Friend WithEvents flpPageNaviH As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents lblPagenaviPH As System.Windows.Forms.Label
+    Friend WithEvents lblPageNaviPCH As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi0H As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi1H As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi2H As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi3H As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi4H As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi5H As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi6H As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi7H As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi8H As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi9H As System.Windows.Forms.Label
+    Friend WithEvents lblPageNaviNCH As System.Windows.Forms.Label
+    Friend WithEvents lblPageNaviNH As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,49 @@
+Partial Class f111_宝物一覧
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblPagenaviFH As System.Windows.Forms.Label
+    Friend WithEvents lblPageNaviLH As System.Windows.Forms.Label
+    Friend WithEvents lbl検索結果件数H As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents btn宝物追加H As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents btn宝物印刷H As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents lbl検索結果件数F As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents btn宝物追加F As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents btn宝物印刷F As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents flpPageNaviF As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents lblPagenaviPF As System.Windows.Forms.Label
+    Friend WithEvents lblPagenaviFF As System.Windows.Forms.Label
+    Friend WithEvents lblPageNaviPCF As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi0F As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi1F As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi2F As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi3F As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi4F As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi5F As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi6F As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi7F As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi8F As System.Windows.Forms.Label
+    Friend WithEvents lblPageNavi9F As System.Windows.Forms.Label
+    Friend WithEvents lblPageNaviNCF As System.Windows.Forms.Label
+    Friend WithEvents lblPageNaviLF As System.Windows.Forms.Label
+    Friend WithEvents lblPageNaviNF As System.Windows.Forms.Label
+    Friend WithEvents pnlItem As System.Windows.Forms.Panel
+    Friend WithEvents 委託先名 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents 文化財指定 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents 国時代 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents 所蔵者名 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents 作者 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents 作品分類 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents 整理番号 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents 作品名 As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents 作品画像 As System.Windows.Forms.PictureBox
+    Friend WithEvents 詳細作品分類1ID As GrapeCity.Win.Editors.GcComboBox
+    Friend WithEvents DropDownButton1 As GrapeCity.Win.Editors.DropDownButton
+    Friend WithEvents 詳細作品分類2ID As GrapeCity.Win.Editors.GcComboBox
+End Class
