@@ -11,7 +11,7 @@ Module mMain
     Public AppSetting As cAppSetting '設定
     Public ServerAddress As String
     Public ServerPort As Integer = 22
-    Public StatusAddress As String = "https://www.backup-service.example/shihouobk/server/iplist.htm"
+    Public StatusAddress As String = My.Settings.StatusAddress
     Public Timeout As Integer = 30 * 1000
     Public Function SaveAppSetting() As Boolean
         Try

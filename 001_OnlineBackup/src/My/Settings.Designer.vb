@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.backup-service.example/shihouobk/server/iplist.htm")>  _
+        Public ReadOnly Property StatusAddress() As String
+            Get
+                Return CType(Me("StatusAddress"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -1,0 +1,4 @@
+Public Class cAppSetting
+    Public Property AutoBackup As Boolean
+    Public Property LicenseKey As String = ""
+End Class

@@ -1,0 +1,27 @@
+' Test helper: runs an action that may open modal message boxes, closes each one
+' as it appears and returns their texts, so that no test leaves a box open.
+Public Module Modal
+    Public Function CloseMessages(ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If f.GetType.Name = "MessageBoxForm" Then
+                        texts.Add(String.Join(vbLf, f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                            Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(f)))))
+                        f.Close()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+            Application.DoEvents()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return texts
+    End Function
+End Module

@@ -1,0 +1,18 @@
+# Sourced by test.sh and start.sh: paths, the native stand-in and the build.
+root=$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)
+bin=$root/bin
+export MONO_IOMAP=all
+
+build_all() {
+    dotnet build "$root/Programs.slnx" -nologo -v q || return 1
+    gcc -shared -fPIC -O2 -o "$bin/lib_blowfish.so" "$root/stubs/blowfish/blowfish.c" -lcrypto || return 1
+}
+
+start_xvfb() {
+    if [ -z "${DISPLAY:-}" ]; then
+        export DISPLAY=:97
+        Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+        xvfb_pid=$!
+        sleep 1
+    fi
+}

@@ -1,0 +1,8 @@
+#!/usr/bin/env bash
+# Installs with apt-get what the build, the tests and the programs need.
+set -eu
+export DEBIAN_FRONTEND=noninteractive
+apt-get update
+apt-get install -y --no-install-recommends \
+    mono-devel libmono-sqlite4.0-cil xvfb xauth libgdiplus fonts-noto-cjk \
+    openssh-server gcc libc6-dev libssl-dev xdg-utils cups printer-driver-cups-pdf

@@ -1,0 +1,17 @@
+#!/usr/bin/env bash
+# Usage: tools/start.sh OnlineBackup|Midenia
+# Builds if needed, starts the stand-ins the program needs and starts it on $DISPLAY.
+set -u
+. "$(dirname "$0")/common.sh"
+prog=${1:-}
+[ -f "$bin/$prog.exe" ] && [ -f "$bin/lib_blowfish.so" ] || build_all || exit 1
+case "$prog" in
+OnlineBackup)
+    "$root/stubs/sftp/sftp.sh" start || exit 1
+    # Point the status-page setting at the stand-in page.
+    sed -i "s#<value>[^<]*iplist.htm</value>#<value>file://$root/stubs/status/iplist.htm</value>#" "$bin/OnlineBackup.exe.config"
+    ;;
+*)
+    echo "usage: tools/start.sh OnlineBackup|Midenia" >&2; exit 2 ;;
+esac
+cd "$bin" && exec mono "$bin/$prog.exe"
