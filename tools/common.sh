@@ -5,7 +5,9 @@ export MONO_IOMAP=all
 
 build_all() {
     dotnet build "$root/Programs.slnx" -nologo -v q || return 1
-    gcc -shared -fPIC -O2 -o "$bin/lib_blowfish.so" "$root/stubs/blowfish/blowfish.c" -lcrypto || return 1
+    gcc -shared -fPIC -O2 -Wno-deprecated-declarations -o "$bin/lib_blowfish.so" "$root/stubs/blowfish/blowfish.c" -lcrypto || return 1
+    for d in "$root"/tests/*/bin/Debug/net48; do [ -d "$d" ] && cp "$bin/lib_blowfish.so" "$d/"; done
+    return 0
 }
 
 start_xvfb() {

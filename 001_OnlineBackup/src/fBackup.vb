@@ -34,7 +34,7 @@ Public Class fBackup
             Environment.Exit(0)
         End If
 
-        UserName = BFDecode("LICENSE_KEY_SECRET", LicenseKey.Replace("-", ""))
+        UserName = BFDecode("<LICENSE-DECODE-KEY>", LicenseKey.Replace("-", ""))
         ' Requires "s1b" followed by exactly five digits, for example "s1b01234"; anything else
         ' ends the process.
         If Not UserName Like "s1b#####" Then
@@ -43,7 +43,7 @@ Public Class fBackup
             Environment.Exit(0)
         End If
 
-        UserPassword = EncryptString(UserName, "USER_PASSWORD_SECRET")
+        UserPassword = EncryptString(UserName, "<USER-PASSWORD-KEY>")
 
         ' Only the first call changes the path, because the placeholder is gone afterwards and
         ' later calls leave it as is.
@@ -182,14 +182,14 @@ Public Class fBackup
                 Environment.Exit(0)
             End If
 
-            UserName = BFDecode("LICENSE_KEY_SECRET", LicenseKey.Replace("-", ""))
+            UserName = BFDecode("<LICENSE-DECODE-KEY>", LicenseKey.Replace("-", ""))
             If Not UserName Like "s1b#####" Then
                 strMsg = "ライセンスキーに問題があります。処理を中止します。"
                 MessageBox.Show(strMsg, "禅の至宝オンラインバックアップ：エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Environment.Exit(0)
             End If
 
-            UserPassword = EncryptString(UserName, "USER_PASSWORD_SECRET")
+            UserPassword = EncryptString(UserName, "<USER-PASSWORD-KEY>")
 
             BkRemoteDirectory = BkRemoteDirectory.Replace("%UserName%", UserName)
 

@@ -272,12 +272,12 @@ Public Class fDownloading
         Label4.Text = ""
 
         LicenseKey = AppSetting.LicenseKey
-        UserName = BFDecode("<LICENSE_DECODE_KEY>", LicenseKey.Replace("-", ""))
-        UserPassword = EncryptString(UserName, "<USER_PASSWORD_KEY>")
+        UserName = BFDecode("<LICENSE-DECODE-KEY>", LicenseKey.Replace("-", ""))
+        UserPassword = EncryptString(UserName, "<USER-PASSWORD-KEY>")
         ' The placeholder is filled here, before Shown builds remote paths from it.
         BkRemoteDirectory = BkRemoteDirectory.Replace("%UserName%", UserName)
 
-        EncPassword = EncryptString(UserName, "<ENCRYPTION_PASSWORD_KEY>")
+        EncPassword = EncryptString(UserName, "YOUR-ENCRYPTION-KEY")
 
 
         BkLocalDirectory = ""

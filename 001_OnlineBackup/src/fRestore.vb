@@ -50,7 +50,7 @@ Public Class fRestore
         End If
 
         'ユーザー名(mBlowfish）/パスワード(mStringEnc)
-        UserName = BFDecode("YOUR_LICENSE_DECODE_KEY", LicenseKey.Replace("-", ""))
+        UserName = BFDecode("<LICENSE-DECODE-KEY>", LicenseKey.Replace("-", ""))
         ' The decoded user name must be "s1b" followed by five digits. Anything else means the key
         ' did not decode to a valid account.
         If UserName Like "s1b#####" = False Then
@@ -61,7 +61,7 @@ Public Class fRestore
         End If
         ' The password is derived from the user name, so the name must be decoded and checked
         ' first.
-        UserPassword = EncryptString(UserName, "YOUR_PASSWORD_KEY")
+        UserPassword = EncryptString(UserName, "<USER-PASSWORD-KEY>")
 
         'リモートディレクトリ名(ユーザー名デフォルトを置換)
         BkRemoteDirectory = BkRemoteDirectory.Replace("%UserName%", UserName)

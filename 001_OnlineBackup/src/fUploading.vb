@@ -248,7 +248,7 @@ Public Class fUploading
                 Dim fz As New ICSharpCode.SharpZipLib.Zip.FastZip()
                 ' パスワードを設定する
                 fz.Password = EncPassword
-                fz.CreateZip(BkTempFile, bkfile.LocalDir, False, "\\" & bkfile.LocalName.Replace("$", "\$").Replace("(", "\(").Replace(")", "\)").Replace("+", "\+").Replace("[", "\[").Replace("^", "\^") & "$", Nothing)
+                fz.CreateZip(BkTempFile, bkfile.LocalDir, False, System.Text.RegularExpressions.Regex.Escape(Path.DirectorySeparatorChar) & bkfile.LocalName.Replace("$", "\$").Replace("(", "\(").Replace(")", "\)").Replace("+", "\+").Replace("[", "\[").Replace("^", "\^") & "$", Nothing)
                 mFileEnc.EncryptFile(BkTempFile, BkTempDirectory & "\" & bkfile.LocalName, EncPassword)
                 Try
                     If SftpCon.FileExists(bkfile.RemoteDir & "/" & bkfile.RemoteName & ".filepart") Then
@@ -373,8 +373,8 @@ Public Class fUploading
 
         LicenseKey = AppSetting.LicenseKey
 
-        UserName = BFDecode("YOUR-LICENSE-DECODE-KEY", LicenseKey.Replace("-", ""))
-        UserPassword = mStringEnc.EncryptString(UserName, "YOUR-USER-PASSWORD-KEY")
+        UserName = BFDecode("<LICENSE-DECODE-KEY>", LicenseKey.Replace("-", ""))
+        UserPassword = mStringEnc.EncryptString(UserName, "<USER-PASSWORD-KEY>")
 
         BkRemoteDirectory = BkRemoteDirectory.Replace("%UserName%", UserName)
 

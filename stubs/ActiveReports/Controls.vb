@@ -99,7 +99,7 @@ Namespace DataDynamics.ActiveReports
         Public Property Font As Font
             Get
                 If FontOverride IsNot Nothing Then Return FontOverride
-                Return ResolvedStyle.Create(Nothing, Style, Nothing).CreateFont(72)
+                Return ResolvedStyle.Create(Nothing, Style, Nothing).PointFont()
             End Get
             Set(value As Font)
                 FontOverride = value

@@ -5,7 +5,8 @@
  * the ciphertext is written in base 32 with the alphabet 0-9A-V (5 bits a character, high bits first).
  * Each call takes the key, the input and an output buffer (the callers pass 1024 characters) and
  * writes a NUL-terminated string; it returns the length written, or -1 (with an empty output)
- * when the input is too long, holds a character outside the alphabet or does not decrypt.
+ * when the input is too long, holds a character outside the alphabet or does not decrypt to UTF-8 text
+ * (Mono hands the output back as a UTF-8 string and throws on an ill-formed one).
  * Build: gcc -shared -fPIC -O2 -Wno-deprecated-declarations -o lib_blowfish.so blowfish.c -lcrypto
  */
 #include <string.h>
@@ -48,6 +49,26 @@ long BlowFishEncode(const char *key, const char *input, char *output)
     return (long)o;
 }
 
+/* well-formed UTF-8 (the table of RFC 3629) */
+static int is_utf8(const unsigned char *p, size_t len)
+{
+    size_t i = 0, k, n;
+    while (i < len) {
+        unsigned char c = p[i], lo = 0x80, hi = 0xBF;
+        if (c < 0x80) { i++; continue; }
+        else if (c >= 0xC2 && c <= 0xDF) n = 1;
+        else if (c >= 0xE0 && c <= 0xEF) { n = 2; if (c == 0xE0) lo = 0xA0; if (c == 0xED) hi = 0x9F; }
+        else if (c >= 0xF0 && c <= 0xF4) { n = 3; if (c == 0xF0) lo = 0x90; if (c == 0xF4) hi = 0x8F; }
+        else return 0;
+        if (i + n >= len) return 0;
+        if (p[i + 1] < lo || p[i + 1] > hi) return 0;
+        for (k = 2; k <= n; k++)
+            if (p[i + k] < 0x80 || p[i + k] > 0xBF) return 0;
+        i += n + 1;
+    }
+    return 1;
+}
+
 long BlowFishDecode(const char *key, const char *input, char *output)
 {
     unsigned char buf[OUT_MAX];
@@ -74,6 +95,7 @@ long BlowFishDecode(const char *key, const char *input, char *output)
     for (i = len - pad; i < len; i++)
         if (buf[i] != pad) return -1;
     len -= pad;
+    if (!is_utf8(buf, len)) return -1;
     memcpy(output, buf, len);
     output[len] = '\0';
     return (long)len;
