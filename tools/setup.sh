@@ -5,4 +5,4 @@ export DEBIAN_FRONTEND=noninteractive
 apt-get update
 apt-get install -y --no-install-recommends \
     mono-devel libmono-sqlite4.0-cil xvfb xauth libgdiplus fonts-noto-cjk \
-    openssh-server gcc libc6-dev libssl-dev xdg-utils cups printer-driver-cups-pdf
+    openssh-server gcc libc6-dev libssl-dev xdg-utils sqlite3 cups printer-driver-cups-pdf

@@ -11,7 +11,17 @@ OnlineBackup)
     # Point the status-page setting at the stand-in page.
     sed -i "s#<value>[^<]*iplist.htm</value>#<value>file://$root/stubs/status/iplist.htm</value>#" "$bin/OnlineBackup.exe.config"
     ;;
+Midenia)
+    # The data folder that Midenia uses (MideniaSetting.xml, else DATA beside bin/), with the database
+    # created from the schema where none exists.
+    data=$(sed -n 's#.*<DataFileDir>\(.*\)</DataFileDir>.*#\1#p' "$bin/MideniaSetting.xml" 2>/dev/null)
+    data=${data:-$root/DATA}
+    mkdir -p "$data"
+    [ -f "$data/Midenia.mdb" ] || sqlite3 "$data/Midenia.mdb" < "$root/002_Midenia/src/Midenia.sql" || exit 1
+    ;;
 *)
     echo "usage: tools/start.sh OnlineBackup|Midenia" >&2; exit 2 ;;
 esac
+xvfb_pid=
+start_xvfb
 cd "$bin" && exec mono "$bin/$prog.exe"

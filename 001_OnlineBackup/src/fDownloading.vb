@@ -71,10 +71,10 @@ Public Class fDownloading
         Try
             ' Trailing separators are trimmed so "C:\A\" and "C:\A" compare equal, and the prefix
             ' test adds "\" so "C:\A2" is not treated as inside "C:\A".
-            Dim fullPath As String = System.IO.Path.GetFullPath(path).TrimEnd("\"c)
-            Dim basePath As String = System.IO.Path.GetFullPath(baseFolder).TrimEnd("\"c)
+            Dim fullPath As String = System.IO.Path.GetFullPath(path).TrimEnd(System.IO.Path.DirectorySeparatorChar)
+            Dim basePath As String = System.IO.Path.GetFullPath(baseFolder).TrimEnd(System.IO.Path.DirectorySeparatorChar)
             Return fullPath.Equals(basePath, StringComparison.OrdinalIgnoreCase) _
-                OrElse fullPath.StartsWith(basePath & "\", StringComparison.OrdinalIgnoreCase)
+                OrElse fullPath.StartsWith(basePath & System.IO.Path.DirectorySeparatorChar, StringComparison.OrdinalIgnoreCase)
         Catch ex As Exception
             ' Paths that GetFullPath cannot resolve count as outside the folder.
             Return False
@@ -118,7 +118,7 @@ Public Class fDownloading
                 ' Entries are skipped without notice if the name resolves to the temp folder
                 ' itself or leaves it, or if the folder or file leaves the DATA tree.
                 If Not IsInsideFolder(BkTempDirectory & "\" & bkLineItem.LocalName, BkTempDirectory) _
-                    OrElse System.IO.Path.GetFullPath(BkTempDirectory).TrimEnd("\"c).Equals(System.IO.Path.GetFullPath(BkTempDirectory & "\" & bkLineItem.LocalName).TrimEnd("\"c), StringComparison.OrdinalIgnoreCase) _
+                    OrElse System.IO.Path.GetFullPath(BkTempDirectory).TrimEnd(System.IO.Path.DirectorySeparatorChar).Equals(System.IO.Path.GetFullPath(BkTempDirectory & "\" & bkLineItem.LocalName).TrimEnd(System.IO.Path.DirectorySeparatorChar), StringComparison.OrdinalIgnoreCase) _
                     OrElse Not IsInsideFolder(bkLineItem.LocalDir, localDirectory) _
                     OrElse Not IsInsideFolder(bkLineItem.LocalDir & "\" & bkLineItem.LocalName, localDirectory) Then
                     Continue While
@@ -188,6 +188,8 @@ Public Class fDownloading
     End Sub
 
     Private Sub fDownLoading_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Load が中止した（Close 済み）場合は何もしない（Mono は Load 中に閉じたフォームにも Shown を発生させる）
+        If Me.DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
         'データファイルリストを取得
         GetBKRemoteFileList(BkRemoteDirectory, BkTempDirectory & "\DATA")
 
@@ -296,7 +298,7 @@ Public Class fDownloading
         If BkLocalDirectory.Length = 0 Then
             ' The fallback is DATA beside the application folder: a startup path of "C:\App\Bin"
             ' gives "C:\App\DATA".
-            BkLocalDirectory = Application.StartupPath.Substring(0, Application.StartupPath.LastIndexOf("\")) + "\DATA"
+            BkLocalDirectory = Application.StartupPath.Substring(0, Application.StartupPath.LastIndexOf(System.IO.Path.DirectorySeparatorChar)) + "\DATA"
         End If
 
         ' This check runs before any connection is made.
@@ -305,6 +307,7 @@ Public Class fDownloading
             MessageBox.Show(strMsg, "禅の至宝オンラインバックアップ：リストア処理の中止", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.DialogResult = DialogResult.Cancel
             Me.Close()
+            Exit Sub
         End If
 
         Label2.Text = "バックアップサーバーに接続しています..."

@@ -212,6 +212,8 @@ Public Class fUploading
     End Sub
 
     Private Sub fUpLoading_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Load が中止した（Close 済み）場合は何もしない（Mono は Load 中に閉じたフォームにも Shown を発生させる）
+        If Me.DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
         GetBKLocalFileList(BkLocalDirectory, BkRemoteDirectory & "/file")
 
         ' バックアップファイル数とサイズをカウント
@@ -397,7 +399,7 @@ Public Class fUploading
         rd.Close()
 
         If BkLocalDirectory.Length = 0 Then
-            BkLocalDirectory = Application.StartupPath.Substring(0, Application.StartupPath.LastIndexOf("\")) & "\DATA"
+            BkLocalDirectory = Application.StartupPath.Substring(0, Application.StartupPath.LastIndexOf(Path.DirectorySeparatorChar)) & "\DATA"
         End If
 
         If CheckBKLocalFileUsing(BkLocalDirectory) = True Then

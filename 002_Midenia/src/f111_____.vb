@@ -59,4 +59,12 @@ Partial Public Class f111_宝物一覧
     ''' </summary>
     Private SakusyaCtl As GrapeCity.Win.Editors.GcTextBox
 
+    Public Sub UpdateRecord()
+        SetRecord()
+    End Sub
+
+    Private Sub pnlFooter_Layout(sender As Object, e As LayoutEventArgs) Handles pnlFooter.Layout
+        pnlOuter.Height = pnlFooter.Top + pnlFooter.Height
+    End Sub
+
 End Class

@@ -82,4 +82,19 @@ ByVal shopObjectType As UInteger, _
 <MarshalAs(UnmanagedType.LPWStr)> ByVal pszPropertyPage As String) As Boolean
     End Function
 
+    Private Sub 作者名_MouseClick(sender As Object, e As MouseEventArgs) Handles 作者名0.MouseClick
+    End Sub
+
+    Private Sub ファイル画像_Click(sender As Object, e As EventArgs) Handles ファイル画像0.Click
+    End Sub
+
+    Private Sub 貸出件名_MouseClick(sender As Object, e As MouseEventArgs) Handles 貸出件名.MouseClick
+    End Sub
+
+    Private Sub 貸出件名_MouseEnter(sender As Object, e As EventArgs) Handles 貸出件名.MouseEnter
+    End Sub
+
+    Private Sub 貸出件名_MouseLeave(sender As Object, e As EventArgs) Handles 貸出件名.MouseLeave
+    End Sub
+
 End Class

@@ -51,4 +51,10 @@ Partial Public Class f122_宝物編集
     ''' </summary>
     Dim SakusyaCtl As GrapeCity.Win.Editors.GcTextBox
 
+    Private Sub UpdateRecord()
+    End Sub
+
+    Private Sub SaveRecord()
+    End Sub
+
 End Class

@@ -20,6 +20,7 @@ Module mExport
     Public Function ExportCsv(ByVal dt As DataTable, ByVal fileName As String) As Boolean
         Try
             Using sw As New StreamWriter(fileName, False, Encoding.GetEncoding("shift_jis"))
+                sw.NewLine = vbCrLf
                 sw.WriteLine(String.Join(",", dt.Columns.Cast(Of DataColumn).Select(Function(c) CsvField(c.ColumnName))))
                 For Each dr As DataRow In dt.Rows
                     sw.WriteLine(String.Join(",", dr.ItemArray.Select(Function(v) CsvField(v))))

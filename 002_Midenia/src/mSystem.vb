@@ -6,7 +6,6 @@ Imports System.Text
 ''' domain functions (DLookup/DCount/DMax, Nz), search patterns and display formats.
 ''' </summary>
 Module mSystem
-    Private CRLF2 As String = Environment.NewLine & Environment.NewLine
 
     Public Sub ShowErrorMessage(ByVal ex As Exception)
         Dim msg As String = "エラー：" + ex.Message
@@ -123,11 +122,15 @@ Module mSystem
 
     ''' <summary>
     ''' 同一視する文字の並び（全角・半角、ひらがな・カタカナ）。c は NFKC 済みの1文字。
-    ''' 例：「か」→「かカｶ」、「A」→「AＡ」。ほかの文字はそのまま。
+    ''' 例：「か」→「かカｶ」、「a」→「aAａＡ」。ほかの文字はそのまま。
     ''' </summary>
     Private Function 同一視文字(ByVal c As Char) As String
         Dim code As Integer = AscW(c)
-        If code < &H80 AndAlso Char.IsLetterOrDigit(c) Then Return c & ChrW(code + &HFEE0)
+        If code < &H80 AndAlso Char.IsDigit(c) Then Return c & ChrW(code + &HFEE0)
+        If code < &H80 AndAlso Char.IsLetter(c) Then
+            Dim l As Char = Char.ToLower(c), u As Char = Char.ToUpper(c)
+            Return l & u & ChrW(AscW(l) + &HFEE0) & ChrW(AscW(u) + &HFEE0)
+        End If
         If c = " "c Then Return " 　"
         If code >= &H3041 AndAlso code <= &H3096 Then code += &H60
         If code >= &H30A1 AndAlso code <= &H30F6 Then

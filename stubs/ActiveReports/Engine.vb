@@ -183,8 +183,11 @@ Namespace DataDynamics.ActiveReports
             Dim w = (tb.Width - (pad.Left + pad.Right) / 72.0F) * MeasureDpi
             If w <= 1 Then Return tb.Height
             Using f = st.PixelFont(MeasureDpi), sf = st.Format()
-                Dim size = Measurer.MeasureString(tb.Text, f, New SizeF(w, 100000.0F), sf)
-                Return (size.Height + 2) / MeasureDpi + (pad.Top + pad.Bottom) / 72.0F
+                Dim chars, lines As Integer
+                Dim size = Measurer.MeasureString(tb.Text, f, New SizeF(w, 100000.0F), sf, chars, lines)
+                ' A text on one line keeps the designed height even where the font's line is a little taller.
+                If lines <= 1 Then Return tb.Height
+                Return size.Height / MeasureDpi + (pad.Top + pad.Bottom) / 72.0F
             End Using
         End Function
 
@@ -477,7 +480,7 @@ Namespace DataDynamics.ActiveReports
             If d.TryGetValue("background-color", v) Then st.Back = ParseColor(v, Color.Empty)
             If d.TryGetValue("color", v) Then st.Fore = ParseColor(v, Color.Black)
             If fontOverride IsNot Nothing Then
-                st.Family = fontOverride.Name
+                st.Family = If(fontOverride.OriginalFontName, fontOverride.Name)
                 st.SizePt = fontOverride.SizeInPoints
                 st.Bold = fontOverride.Bold
                 st.Italic = fontOverride.Italic

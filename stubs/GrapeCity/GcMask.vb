@@ -107,6 +107,9 @@ Namespace GrapeCity.Win.Editors
                 End If
             Next
 
+            ' 入りきらずに落とした文字の後ろにカーソルがあったときは末尾へ。
+            If beforeCaret >= pos Then newCaret = sb.Length
+
             Dim s As String = sb.ToString
             If s = Text Then Return False
             _adjusting = True

@@ -318,6 +318,8 @@ Namespace GrapeCity.Win.Editors
             Dim items As ListItemCollection = _items
             Dim cols As ListColumnCollection = _host.列
             Dim table As DataTable = _view.Table
+            Dim lc As ListControl = TryCast(_owner, ListControl)
+            Dim selected As Integer = If(lc IsNot Nothing, lc.SelectedIndex, -1)
             items.Clear()
             For Each row As DataRowView In _view
                 Dim li As New ListItem
@@ -337,6 +339,8 @@ Namespace GrapeCity.Win.Editors
                 End If
                 items.Add(li)
             Next
+            ' 行が増減しても選択位置は保つ。
+            If lc IsNot Nothing AndAlso selected >= 0 AndAlso selected < items.Count Then lc.SelectedIndex = selected
             幅クリア()
         End Sub
 

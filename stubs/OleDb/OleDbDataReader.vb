@@ -65,7 +65,7 @@ Namespace Global.System.Data.OleDb
             Dim c As DataColumn = t.Columns(Common.SchemaTableColumn.DataType)
             c.ReadOnly = False
             For Each r As DataRow In t.Rows
-                If Not IsDBNull(r(c)) Then r(c) = 型(CType(r(c), Type))
+                If TypeOf r(c) Is Type Then r(c) = 型(CType(r(c), Type))
             Next
             Return t
         End Function
