@@ -4,5 +4,5 @@ set -eu
 export DEBIAN_FRONTEND=noninteractive
 apt-get update
 apt-get install -y --no-install-recommends \
-    mono-devel libmono-sqlite4.0-cil xvfb xauth libgdiplus fonts-noto-cjk \
+    mono-devel libmono-sqlite4.0-cil libmono-i18n4.0-all xvfb xauth libgdiplus fonts-noto-cjk \
     openssh-server gcc libc6-dev libssl-dev xdg-utils sqlite3 cups printer-driver-cups-pdf

@@ -231,7 +231,12 @@ Public Class fMenu
     End Sub
 
     Private Sub lnkRequest_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkRequest.LinkClicked
-        Process.Start(lnkRequest.Tag.ToString())
+        Try
+            Process.Start(lnkRequest.Tag.ToString())
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono は（ファイルでない）URL を既定のアプリで開けないので、デスクトップのオープナーに渡す
+            Process.Start("xdg-open", lnkRequest.Tag.ToString())
+        End Try
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

@@ -1,0 +1,34 @@
+Imports Midenia
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Test helper: a fresh data folder with a database made from the shipped schema, and the main
+' window started on it as the program starts it.
+Public Module MideniaApp
+    Public Function NewDataFolder() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "midenia-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(dir, mMain.DataFileName))
+            cn.Open()
+            Using cmd As Mono.Data.Sqlite.SqliteCommand = cn.CreateCommand()
+                cmd.CommandText = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Midenia.sql"))
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        mMain.xmlFile = Path.Combine(dir, "MideniaSetting.xml")
+        mMain.AppSetting = New cAppSetting With {.DataFileDir = dir}
+        mMain.SaveAppSetting()
+        Return dir
+    End Function
+
+    ' Closes a main window left by an earlier test, then starts a new one on a new data folder.
+    Public Function StartMain() As f000_Main
+        If mMain.fMain IsNot Nothing AndAlso Not mMain.fMain.IsDisposed Then mMain.fMain.Close()
+        mMain.EditMode = False
+        NewDataFolder()
+        Dim f As New f000_Main()
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+End Module
