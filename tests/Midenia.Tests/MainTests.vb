@@ -14,3 +14,51 @@ Public Class MainTests
         Assert.Null(mMain.CnData)
     End Sub
 End Class
+
+Public Class EditModeTests
+    <Fact>
+    Public Sub AdminModeAsksForStoredPasswordThenViewerModeTurnsItOff()
+        Dim f As f000_Main = MideniaApp.StartMain()
+        mSystem.ExecuteSql(mMain.CnData, "UPDATE T090_オプション SET 管理者パスワード = '" & mStringEnc.EncryptString("himitsu", mMain.EncPassword()) & "'")
+        Dim tries As New List(Of String) From {"wrong", "himitsu"}
+        Dim msgs As List(Of String) = Modal.CloseMessages(
+            Sub() mMain.fMainMenu.btn管理者モード.PerformClick(),
+            Sub(dlg As Form)
+                Dim p As f012_パスワード入力 = TryCast(dlg, f012_パスワード入力)
+                If p Is Nothing OrElse tries.Count = 0 Then Exit Sub
+                p.パスワード.Text = tries(0)
+                tries.RemoveAt(0)
+                p.btnOK.PerformClick()
+            End Sub)
+        Assert.Contains(msgs, Function(m) m.Contains("パスワードに誤りがあります。"))
+        Assert.Contains(msgs, Function(m) m.Contains("管理者モードへ切り替えました。"))
+        Assert.True(mMain.EditMode)
+        Assert.True(mMain.fMainMenu.btnマスタ管理.Enabled)
+        Assert.True(mMain.fMainMenu.btn閲覧者モード.Enabled)
+        Assert.False(mMain.fMainMenu.btn管理者モード.Enabled)
+        Assert.Equal("管理者モード", f.lbl編集モード.Text)
+
+        Modal.CloseMessages(Sub() mMain.fMainMenu.btn閲覧者モード.PerformClick())
+        Assert.False(mMain.EditMode)
+        Assert.False(mMain.fMainMenu.btnマスタ管理.Enabled)
+        Assert.True(mMain.fMainMenu.btn管理者モード.Enabled)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HomeClosesContentWindowsUnlessOneRefuses()
+        Dim f As f000_Main = MideniaApp.StartMain()
+        Dim child As New Form With {.MdiParent = f}
+        child.Show()
+        Dim stubborn As New Form With {.MdiParent = f}
+        AddHandler stubborn.FormClosing, Sub(s, e) e.Cancel = True
+        stubborn.Show()
+        Assert.False(f.MdiFormClose())
+        Assert.True(child.IsDisposed)
+        RemoveHandler stubborn.FormClosing, Nothing
+        stubborn.Dispose()
+        mMain.fMainMenu.btnホーム.PerformClick()
+        Assert.Equal(2, f.MdiChildren.Length)
+        f.Close()
+    End Sub
+End Class

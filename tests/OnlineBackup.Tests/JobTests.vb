@@ -26,6 +26,7 @@ Public Class JobTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Directory.Delete(work, True)
+        If Directory.Exists(Path.Combine(Path.GetTempPath(), "DATA")) Then Directory.Delete(Path.Combine(Path.GetTempPath(), "DATA"), True) ' fDownloading's own temp tree
     End Sub
 
     Private Shared Function Field(ByVal o As Object, ByVal name As String) As FieldInfo
@@ -159,10 +160,22 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub RenewalLinkOpensItsAddress()
-        Using menu As New fMenu()
-            menu.GetType().GetMethod("lnkRequest_LinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(menu, {menu.lnkRequest, New LinkLabelLinkClickedEventArgs(Nothing)})
-        End Using
+    Public Sub RenewalLinkOpensItsAddressWithTheDesktopOpener()
+        Dim opened As String = Path.Combine(work, "opened")
+        File.WriteAllText(Path.Combine(work, "browser.sh"), "echo ""$1"" > " & opened & vbLf)
+        Environment.SetEnvironmentVariable("BROWSER", "sh " & Path.Combine(work, "browser.sh")) ' xdg-open's choice of browser
+        Try
+            Using menu As New fMenu()
+                menu.GetType().GetMethod("lnkRequest_LinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(menu, {menu.lnkRequest, New LinkLabelLinkClickedEventArgs(Nothing)})
+                For i As Integer = 1 To 50
+                    If File.Exists(opened) AndAlso File.ReadAllText(opened).EndsWith(vbLf) Then Exit For
+                    Threading.Thread.Sleep(100)
+                Next
+                Assert.Equal(menu.lnkRequest.Tag.ToString() & vbLf, File.ReadAllText(opened))
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("BROWSER", Nothing)
+        End Try
     End Sub
 
     <Fact>

@@ -1,7 +1,8 @@
 ' Test helper: runs an action that may open modal message boxes, closes each one
-' as it appears and returns their texts, so that no test leaves a box open.
+' as it appears and returns their texts, so that no test leaves a box open. Any other
+' modal form that opens is handed to drive, which answers it as a user would.
 Public Module Modal
-    Public Function CloseMessages(ByVal action As Action) As List(Of String)
+    Public Function CloseMessages(ByVal action As Action, Optional ByVal drive As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick,
@@ -11,6 +12,8 @@ Public Module Modal
                         texts.Add(String.Join(vbLf, f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
                             Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(f)))))
                         f.Close()
+                    ElseIf drive IsNot Nothing AndAlso f.Modal Then
+                        drive(f)
                     End If
                 Next
             End Sub
