@@ -25,6 +25,8 @@ Public Module MideniaApp
     Public Function StartMain() As f000_Main
         If mMain.fMain IsNot Nothing AndAlso Not mMain.fMain.IsDisposed Then mMain.fMain.Close()
         mMain.EditMode = False
+        ' The previous window's menu and background would otherwise be laid out by the new window's first Resize.
+        mMain.fMainMenu = Nothing : mMain.fMainImage = Nothing
         NewDataFolder()
         Dim f As New f000_Main()
         f.Show()
