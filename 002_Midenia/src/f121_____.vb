@@ -82,19 +82,208 @@ ByVal shopObjectType As UInteger, _
 <MarshalAs(UnmanagedType.LPWStr)> ByVal pszPropertyPage As String) As Boolean
     End Function
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private Sub f121_宝物参照_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        HelpProvider1.HelpNamespace = HelpFilePath
+        fMain.SetEditModeEnabled()
+        SetRecord()
+    End Sub
+
+    Private Sub pnlFooter_Layout(sender As Object, e As LayoutEventArgs) Handles pnlFooter.Layout
+        pnlOuter.Height = pnlFooter.Top + pnlFooter.Height
+    End Sub
+
+    Private Sub pnlRow1_Layout(sender As Object, e As LayoutEventArgs) Handles flpRow1C.Layout, pnlRow1.Layout
+        ' 左の項目欄は右の画像枠とボタンより短くならない
+        pnlRow1A.Height = Math.Max(flpRow1C.Top + flpRow1C.Height, btn削除.Top + btn削除.Height)
+        pnlFooter_Layout(Nothing, Nothing)
+    End Sub
+
+    Private Sub btn編集_Click(sender As Object, e As EventArgs) Handles btn編集.Click
+        Dim myForm As New f122_宝物編集
+        myForm.Location = fMainImage.Location
+        myForm.Size = fMainImage.Size
+        myForm.MdiParent = fMain
+        myForm.RecordId = RecordId
+        myForm.Show()
+        fMain.f000_main_Resize(Nothing, Nothing)
+    End Sub
+
+    Private Sub btn印刷_Click(sender As Object, e As EventArgs) Handles btn印刷.Click
+        Dim myRpt As New r122_宝物詳細
+        myRpt.RecordId = RecordId
+        Dim myForm As New f090_PrintViewer
+        myForm.Text = "宝物詳細情報"
+        myForm.ActiveReport = myRpt
+        myForm.ShowDialog()
+    End Sub
+
+    Private Sub btn削除_Click(sender As Object, e As EventArgs) Handles btn削除.Click
+        ' 該当レコードを削除（削除確認メッセージ）
+        Dim msg As String = "宝物「" & 作品名.Text.Trim & "」を削除しますか？"
+        If MessageBox.Show(msg, "削除の確認",
+            MessageBoxButtons.YesNo, MessageBoxIcon.Question,
+            MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+            Try
+                Dim cm As New OleDb.OleDbCommand("DELETE FROM T110_添付ファイル WHERE 宝物台帳ID=?", CnData)
+                cm.Parameters.Add("宝物台帳ID", OleDb.OleDbType.Integer).Value = RecordId
+                cm.ExecuteNonQuery()
+                cm = New OleDb.OleDbCommand("DELETE FROM T100_宝物台帳 WHERE 宝物台帳ID=?", CnData)
+                cm.Parameters.Add("宝物台帳ID", OleDb.OleDbType.Integer).Value = RecordId
+                cm.ExecuteNonQuery()
+
+                '添付ファイルのフォルダを削除
+                Dim dir As String = AttachedFileDir & "\" & RecordId.ToString.PadLeft(6, "0")
+                If IO.Directory.Exists(dir) Then
+                    IO.Directory.Delete(dir, True)
+                End If
+
+                'f111_宝物一覧のレコードを再表示させる
+                Dim f As f111_宝物一覧 = GetForm("f111_宝物一覧")
+                If f IsNot Nothing Then
+                    f.UpdateRecord()
+                End If
+
+                '自分を閉じる
+                Me.Close()
+            Catch ex As Exception
+                ShowErrorMessage(ex)
+            End Try
+        End If
+    End Sub
+
+    Private Sub btn閉じる_Click(sender As Object, e As EventArgs) Handles btn閉じるH.Click, btn閉じるF.Click
+        Me.Close()
+    End Sub
+
     Private Sub 作者名_MouseClick(sender As Object, e As MouseEventArgs) Handles 作者名0.MouseClick
+        Dim txt As GrapeCity.Win.Editors.GcTextBox = sender
+        ' 文字列選択中と、作者台帳に無い作者名（Tag なし）は開かない
+        If txt.SelectedText.Length = 0 AndAlso txt.Tag IsNot Nothing Then
+            Dim f As New f221_作者参照
+            f.Location = fMainImage.Location
+            f.Size = fMainImage.Size
+            f.MdiParent = fMain
+            f.RecordId = txt.Tag
+            f.Show()
+            fMain.f000_main_Resize(Nothing, Nothing)
+        End If
+    End Sub
+
+    Private Sub 作品画像_Click(sender As Object, e As EventArgs) Handles 作品画像.Click
+        ファイル画像_Click(sender, e)
     End Sub
 
     Private Sub ファイル画像_Click(sender As Object, e As EventArgs) Handles ファイル画像0.Click
+        ' Tag は添付ファイルのフルパス（画像の無い作品画像は Nothing）
+        Dim pic As PictureBox = sender
+        If pic.Tag IsNot Nothing Then
+            Try
+                System.Diagnostics.Process.Start(pic.Tag.ToString)
+            Catch ex As Exception
+                ShowErrorMessage(ex)
+            End Try
+        End If
     End Sub
 
     Private Sub 貸出件名_MouseClick(sender As Object, e As MouseEventArgs) Handles 貸出件名.MouseClick
+        Dim ctlc As GrapeCity.Win.Editors.GcTextBox = sender
+        If ctlc.SelectedText.Length = 0 AndAlso ctlc.Tag IsNot Nothing Then
+            Dim fChild As New f321_貸出参照
+            fChild.Location = fMainImage.Location
+            fChild.Size = fMainImage.Size
+            fChild.MdiParent = fMain
+            fChild.RecordId = CInt(ctlc.Tag)
+            fChild.Show()
+            fMain.f000_main_Resize(Nothing, Nothing)
+            貸出件名_MouseLeave(sender, Nothing)
+        End If
     End Sub
 
     Private Sub 貸出件名_MouseEnter(sender As Object, e As EventArgs) Handles 貸出件名.MouseEnter
+        Dim ctlc As GrapeCity.Win.Editors.GcTextBox = sender
+        ctlc.ForeColor = Color.FromArgb(224, 0, 0)
     End Sub
 
     Private Sub 貸出件名_MouseLeave(sender As Object, e As EventArgs) Handles 貸出件名.MouseLeave
+        Dim ctlc As GrapeCity.Win.Editors.GcTextBox = sender
+        ctlc.ForeColor = Color.FromArgb(0, 0, 224)
+    End Sub
+
+    Private Sub ContextMenuStrip1_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
+        Try
+            Dim cms As ContextMenuStrip = DirectCast(sender, ContextMenuStrip)
+            Dim ctl As GrapeCity.Win.Editors.GcTextBox = DirectCast(cms.SourceControl, GrapeCity.Win.Editors.GcTextBox)
+            Me.tsmiコピー.Enabled = ctl.SelectionLength > 0
+            Me.tsmiすべて選択.Enabled = ctl.Text.Length > 0 And ctl.SelectionLength < ctl.Text.Length
+            Me.tsmiGoogleで検索.Enabled = ctl.SelectionLength > 0
+        Catch ex As System.Exception
+            ShowErrorMessage(ex)
+        End Try
+    End Sub
+
+    Private Sub ContextMenuStrip1_ItemClicked(sender As Object, e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ContextMenuStrip1.ItemClicked
+        Try
+            Dim cms As ContextMenuStrip = DirectCast(sender, ContextMenuStrip)
+            Dim ctl As GrapeCity.Win.Editors.GcTextBox = DirectCast(cms.SourceControl, GrapeCity.Win.Editors.GcTextBox)
+            cms.Close()
+            Select Case e.ClickedItem.Name
+                Case Me.tsmiコピー.Name
+                    ctl.Copy()
+                Case Me.tsmiすべて選択.Name
+                    ctl.SelectAll()
+                Case Me.tsmiGoogleで検索.Name
+                    Dim WebStr As String = System.Web.HttpUtility.UrlEncode(ctl.SelectedText)
+                    Dim searchUrl As String = "http://www.google.co.jp/search?hl=ja&q=" & WebStr & "&lr=lang_ja"
+                    System.Diagnostics.Process.Start(searchUrl)
+            End Select
+        Catch ex As System.Exception
+            ShowErrorMessage(ex)
+        End Try
+    End Sub
+
+    Private Sub ContextMenuStrip2_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip2.Opening
+        ' ファイルの無い画像（NoImage）ではメニューを出さない
+        Dim cms As ContextMenuStrip = DirectCast(sender, ContextMenuStrip)
+        e.Cancel = cms.SourceControl Is Nothing OrElse cms.SourceControl.Tag Is Nothing
+    End Sub
+
+    Private Sub ContextMenuStrip2_ItemClicked(sender As Object, e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ContextMenuStrip2.ItemClicked
+        Try
+            Dim cms As ContextMenuStrip = DirectCast(sender, ContextMenuStrip)
+            Dim strFile As String = cms.SourceControl.Tag.ToString
+            cms.Close()
+            Select Case e.ClickedItem.Name
+                Case Me.tsmiファイルを開く.Name
+                    System.Diagnostics.Process.Start(strFile)
+                Case Me.tsmiクリップボードへコピー.Name
+                    Dim files As New System.Collections.Specialized.StringCollection
+                    files.Add(strFile)
+                    Clipboard.SetFileDropList(files)
+                Case Me.tsmi名前を付けて保存.Name
+                    Dim dlg As New SaveFileDialog
+                    dlg.FileName = IO.Path.GetFileName(strFile)
+                    dlg.Filter = "*" & IO.Path.GetExtension(strFile) & "|*" & IO.Path.GetExtension(strFile) & "|すべてのファイル (*.*)|*.*"
+                    If dlg.ShowDialog(Me) = DialogResult.OK Then
+                        IO.File.Copy(strFile, dlg.FileName, True)
+                    End If
+                Case Me.tsmiプロパティを表示.Name
+                    ' SHOP_FILEPATH = 2
+                    SHObjectProperties(Me.Handle, 2, strFile, Nothing)
+            End Select
+        Catch ex As System.Exception
+            ShowErrorMessage(ex)
+        End Try
     End Sub
 
 End Class
