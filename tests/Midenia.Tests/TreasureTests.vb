@@ -33,14 +33,6 @@ Public Class TreasureTests
         Return texts
     End Function
 
-    ' The main window of an earlier test leaves fMainMenu set, and f000's Resize then runs before its
-    ' MDI client exists; clear it first.
-    Private Shared Sub StartMain()
-        If mMain.fMain IsNot Nothing AndAlso Not mMain.fMain.IsDisposed Then mMain.fMain.Close()
-        mMain.fMainMenu = Nothing
-        MideniaApp.StartMain()
-    End Sub
-
     Private Shared Function Open(Of T As Form)(f As T) As T
         f.MdiParent = mMain.fMain
         f.Show()
@@ -74,7 +66,7 @@ Public Class TreasureTests
 
     <Fact>
     Public Sub NewTreasureIsSavedShownPrintedEditedAndDeleted()
-        StartMain()
+        MideniaApp.StartMain()
         mMain.EditMode = True
         mSystem.ExecuteSql(mMain.CnData, "INSERT INTO T200_作者台帳 (作者台帳ID, 作者名) VALUES (1, '雪舟')")
         Dim files() As String = NewFiles()
@@ -158,7 +150,7 @@ Public Class TreasureTests
 
     <Fact>
     Public Sub EditorRefusesMissingFieldsWarnsOnUnsavedCloseAndKeepsFileRows()
-        StartMain()
+        MideniaApp.StartMain()
         Dim f As f122_宝物編集 = Editor(-1)
         ' Untouched: closes without a question.
         Assert.Empty(Modals(Sub() f.Close()))
