@@ -7,6 +7,36 @@ Namespace GrapeCity.Win.Buttons
 
     Public Class GcButton
         Inherits Button
+
+        ' Mono draws no caption when a line of the (CJK fallback) font is taller than its inner text
+        ' area, which leaves 28-px buttons blank; the face is drawn without the caption, then the
+        ' caption over the whole client area.
+        Private _painting As Boolean
+
+        Public Overrides Property Text As String
+            Get
+                If _painting Then Return ""
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            _painting = True
+            Try
+                MyBase.OnPaint(e)
+            Finally
+                _painting = False
+            End Try
+            Using sf As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center,
+                                                .HotkeyPrefix = Drawing.Text.HotkeyPrefix.Show}
+                Using br As New SolidBrush(If(Enabled, ForeColor, SystemColors.GrayText))
+                    e.Graphics.DrawString(Text, Font, br, ClientRectangle, sf)
+                End Using
+            End Using
+        End Sub
     End Class
 
     Public Class GcCheckBox
