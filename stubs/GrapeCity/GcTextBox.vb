@@ -146,11 +146,20 @@ Namespace GrapeCity.Win.Editors
         Public Function GetLineCount() As Integer
             If TextLength = 0 Then Return 1
             Try
-                Return GetLineFromCharIndex(TextLength - 1) + 1
+                ' Mono numbers the lines from 1, .NET from 0: count from the first character's line.
+                Return GetLineFromCharIndex(TextLength - 1) - GetLineFromCharIndex(0) + 1
             Catch ex As Exception
                 Return Math.Max(1, Lines.Length)
             End Try
         End Function
+
+        ''' <summary>複数行のときは表示されている行すべての高さ（TextBox は 1 行分しか返さない）。</summary>
+        Public Shadows ReadOnly Property PreferredHeight As Integer
+            Get
+                If Not Multiline OrElse TextLength = 0 Then Return MyBase.PreferredHeight
+                Return MyBase.PreferredHeight + GetPositionFromCharIndex(TextLength - 1).Y - GetPositionFromCharIndex(0).Y
+            End Get
+        End Property
 
         Protected Overrides Sub OnEnter(e As EventArgs)
             MyBase.OnEnter(e)
