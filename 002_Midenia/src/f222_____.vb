@@ -154,7 +154,7 @@ Public Class f222_作者編集
                     ' Substring(1, Length - 2) then strips the two added pipes, e.g. "A|B" ->
                     ' "|A|B|" -> replace -> "A|B".
                     Dim s As String = "|" & dr("作者名").ToString & "|"
-                    s = s.Replace(更新前作者名.Text, 作者名.Text)
+                    s = s.Replace("|" & 更新前作者名.Text & "|", "|" & 作者名.Text & "|")
                     dr("作者名") = s.Substring(1, s.Length - 2)
                 Next
                 d_dad.Update(dt)

@@ -696,7 +696,7 @@ Partial Class f322_貸出編集
         Me.lbl日付書式.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl日付書式.ForeColor = System.Drawing.Color.Brown
         Me.lbl日付書式.Location = New System.Drawing.Point(235, 30)
-        Me.lbl日付書式.Size = New System.Drawing.Size(250, 24)
+        Me.lbl日付書式.Size = New System.Drawing.Size(330, 24)
         Me.lbl日付書式.TabIndex = 20
         Me.lbl日付書式.Text = "（日付は 2010/04/01 のように入力します）"
         Me.lbl日付書式.Name = "lbl日付書式"
