@@ -14,7 +14,7 @@ Public Class f011_パスワード設定
 
     Private Sub btnOK_Click(sender As System.Object, e As EventArgs) Handles btnOK.Click
         ErrorProvider1.Clear()
-        If 古いパスワード.Text <> mStringEnc.DecryptString(OldPass, EncPassword) Then
+        If OldPass.Length > 0 AndAlso 古いパスワード.Text <> mStringEnc.DecryptString(OldPass, EncPassword) Then
             System.Windows.Forms.MessageBox.Show("古いパスワードの内容を確認してください。", "入力内容の確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             ErrorProvider1.SetError(古いパスワード, "パスワードを確認してください。")
             古いパスワード.Focus()
