@@ -1,0 +1,193 @@
+Imports System.Reflection
+Imports Midenia
+
+' Issue 10: masters, the administrator password, backup and restore, the about box and the background.
+Public Class AdminTests
+    Private ReadOnly Yes As DialogResult() = {DialogResult.Yes}
+
+    Private Shared Function Act(Of T As Form)(ByVal drive As Action(Of T)) As Action(Of Form)
+        Return Sub(f) drive(CType(f, T))
+    End Function
+
+    ' A new main window; the last test's menu and background are let go first, since the new window's
+    ' Resize would lay them out before its own exist.
+    Friend Shared Function Start() As f000_Main
+        mMain.fMainMenu = Nothing : mMain.fMainImage = Nothing
+        Return MideniaApp.StartMain()
+    End Function
+
+    ' Calls a form's grid handler as the grid calls it.
+    Private Shared Sub Grid(ByVal f As Form, ByVal handler As String, ByVal e As EventArgs)
+        f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.Controls("DataGridView1"), e})
+    End Sub
+
+    <Fact>
+    Public Sub OwnerMasterSavesAddRenameOrderAndDeleteAndCarriesTheRenameIntoTheLedger()
+        Start()
+        Query("INSERT INTO T811_所蔵者マスタ VALUES (1,'本堂',1,1),(2,'宝物殿',0,2),(3,'庫裏',0,3)")
+        Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 所蔵者名) VALUES (1,'本堂')")
+        mMain.EditMode = True : mMain.fMain.SetEditModeEnabled()
+        Dim msgs = Run(Sub() mMain.fMainMenu.btnマスタ管理.PerformClick(), Yes,
+            "f811_マスタ設定", Act(Of f811_マスタ設定)(Sub(f)
+                                             f.btnMaster1.PerformClick()
+                                             f.btn閉じる.PerformClick()
+                                         End Sub),
+            "f812_所蔵者マスタ", Act(Of f812_所蔵者マスタ)(
+                Sub(f)
+                    Dim t As DataTable = f.DataGridView1.DataSource
+                    t.Rows(0)("所蔵者名") = "本堂（旧）"
+                    t.Rows(1)("表示順") = 0
+                    t.Rows(2).Delete()
+                    t.Rows.Add(DBNull.Value, "収蔵庫", False, DBNull.Value)
+                    Grid(f, "DataGridView1_RowValidated", New DataGridViewCellEventArgs(1, f.DataGridView1.Rows.Count - 2))
+                    f.btn保存.PerformClick()
+                End Sub))
+        Assert.Equal({"変更を保存しますか？"}, Firsts(msgs))
+        Assert.Equal("宝物殿,本堂（旧）,収蔵庫", Query("SELECT group_concat(所蔵者名) FROM (SELECT 所蔵者名 FROM T811_所蔵者マスタ ORDER BY 表示順)"))
+        Assert.Equal("1,2,3", Query("SELECT group_concat(表示順) FROM (SELECT 表示順 FROM T811_所蔵者マスタ ORDER BY 表示順)"))
+        Assert.Equal(4L, Query("SELECT 所蔵者ID FROM T811_所蔵者マスタ WHERE 所蔵者名 = '収蔵庫'"))
+        Assert.Equal("本堂（旧）", Query("SELECT 所蔵者名 FROM T100_宝物台帳"))
+    End Sub
+
+    <Fact>
+    Public Sub MastersRefuseEmptyOrRepeatedNamesAndAskBeforeDroppingChanges()
+        Start()
+        Query("INSERT INTO T812_委託先マスタ VALUES (1,'博物館',0,1),(2,'美術館',0,2)")
+        Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 委託先名) VALUES (1,'博物館')")
+        Query("INSERT INTO T804_作者役割マスタ VALUES (1,'作',1),(2,'筆',2)")
+        Using f As New f813_委託先マスタ
+            f.Show()
+            Dim t As DataTable = f.DataGridView1.DataSource
+            Dim e As New DataGridViewCellCancelEventArgs(1, 1)
+            t.Rows(1)("委託先名") = DBNull.Value
+            Dim msgs = Run(Sub() Grid(f, "DataGridView1_RowValidating", e), Yes)
+            t.Rows(1)("委託先名") = "博物館"
+            msgs.AddRange(Run(Sub() Grid(f, "DataGridView1_RowValidating", e), Yes))
+            Assert.True(e.Cancel)
+            Assert.Equal({"委託先名に値を入力してください。", "この委託先名は既に登録されています。入力内容を確認してください。"}, Firsts(msgs))
+            t.Rows(0)("委託先名") = "歴史博物館" : t.Rows(1)("委託先名") = "美術館"
+            Assert.Equal({"変更は保存されません。よろしいですか？"}, Firsts(Run(Sub() f.btn閉じる.PerformClick(), {DialogResult.No})))
+            Assert.True(f.Visible)
+            Run(Sub() f.btn保存.PerformClick(), Yes)
+            Assert.True(f.IsDisposed)
+        End Using
+        Assert.Equal("歴史博物館", Query("SELECT 委託先名 FROM T100_宝物台帳"))
+        Using f As New f814_作者役割マスタ
+            f.Show()
+            Dim t As DataTable = f.DataGridView1.DataSource
+            t.Rows(0).Delete()
+            Run(Sub() f.btn閉じる.PerformClick(), Yes)
+            Assert.True(f.IsDisposed)
+        End Using
+        Assert.Equal(2L, Query("SELECT count(*) FROM T804_作者役割マスタ"))
+        Using f As New f814_作者役割マスタ
+            f.Show()
+            Dim t As DataTable = f.DataGridView1.DataSource
+            t.Rows(0).Delete()
+            t.Rows.Add(DBNull.Value, "画", DBNull.Value)
+            Grid(f, "DataGridView1_RowValidated", New DataGridViewCellEventArgs(1, 1))
+            Run(Sub() f.btn保存.PerformClick(), Yes)
+        End Using
+        Assert.Equal("筆:1,画:2", Query("SELECT group_concat(x) FROM (SELECT 作者役割名 || ':' || 表示順 AS x FROM T804_作者役割マスタ ORDER BY 表示順)"))
+        Assert.Equal(3L, Query("SELECT 作者役割ID FROM T804_作者役割マスタ WHERE 作者役割名 = '画'"))
+    End Sub
+
+    <Fact>
+    Public Sub PasswordIsSetFromTheMenuAndAskedForWhenSwitchingToAdministratorMode()
+        Dim main As f000_Main = Start()
+        mMain.EditMode = True : main.SetEditModeEnabled()
+        Dim msgs = Run(Sub() main.mnuパスワード設定.PerformClick(), Yes,
+            "f011_パスワード設定", Act(Of f011_パスワード設定)(
+                Sub(f)
+                    f.新しいパスワード1.Text = "zen" : f.新しいパスワード2.Text = "zem" : f.btnOK.PerformClick()
+                    f.新しいパスワード2.Text = "zen" : f.btnOK.PerformClick()
+                End Sub))
+        Assert.Equal({"新しいパスワードの内容を確認してください。"}, Firsts(msgs))
+        Dim stored As String = Query("SELECT 管理者パスワード FROM T090_オプション")
+        Assert.Equal("zen", mStringEnc.DecryptString(stored, mMain.EncPassword()))
+
+        msgs = Run(Sub()
+                       mMain.fMainMenu.btn閲覧者モード.PerformClick()
+                       mMain.fMainMenu.btn管理者モード.PerformClick()
+                   End Sub, Yes,
+            "f012_パスワード入力", Act(Of f012_パスワード入力)(
+                Sub(f)
+                    f.パスワード.Text = "zzz" : f.btnOK.PerformClick()
+                    f.パスワード.Text = "zen" : f.btnOK.PerformClick()
+                End Sub))
+        Assert.Equal({"閲覧者モードへ切り替えました。", "パスワードに誤りがあります。", "管理者モードへ切り替えました。"}, Firsts(msgs))
+        Assert.True(mMain.EditMode)
+
+        msgs = Run(Sub() main.mnuパスワード設定.PerformClick(), Yes,
+            "f011_パスワード設定", Act(Of f011_パスワード設定)(
+                Sub(f)
+                    f.古いパスワード.Text = "zzz" : f.新しいパスワード1.Text = "x" : f.新しいパスワード2.Text = "x" : f.btnOK.PerformClick()
+                    f.btnCancel.PerformClick()
+                End Sub))
+        Assert.Equal({"古いパスワードの内容を確認してください。"}, Firsts(msgs))
+        Assert.Equal(stored, Query("SELECT 管理者パスワード FROM T090_オプション"))
+    End Sub
+
+    <Fact>
+    Public Sub BackupAndRestoreWorkDisconnectedAndTheMainWindowShowsTheRestoredBackground()
+        Dim main As f000_Main = Start()
+        Dim dest As String = Path.Combine(Path.GetTempPath(), "midenia-bk-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dest)
+        Dim whileOpen As New List(Of Boolean)
+        Dim msgs As List(Of String)
+        Using f As New f013_バックアップ作成
+            f.指定フォルダ.Text = dest
+            msgs = Run(Sub() f.ShowDialog(main), Yes, "f013_バックアップ作成",
+                       Act(Of f013_バックアップ作成)(Sub(x)
+                                                    whileOpen.Add(mMain.CnData Is Nothing)
+                                                    x.btnOK.PerformClick()
+                                                End Sub))
+        End Using
+        Assert.Equal({"バックアップファイルの作成を行ないますか？", "バックアップファイルの作成を完了しました。"}, Firsts(msgs))
+        Assert.True(File.Exists(Path.Combine(dest, "JKBACKUP", "Midenia.mdb")))
+
+        ' Later changes: a red stretched picture background and a new owner.
+        Dim png As String = Path.Combine(dest, "bg.png")
+        Using bmp As New Bitmap(40, 20)
+            bmp.Save(png, Imaging.ImageFormat.Png)
+        End Using
+        Query("UPDATE T090_オプション SET 背景色 = 255, 背景画像 = ?, 画像配置 = 2", png)
+        Query("INSERT INTO T811_所蔵者マスタ VALUES (1,'本堂',1,1)")
+        mMain.fMainImage.SetImage()
+        Dim pb As PictureBox = mMain.fMainImage.PictureBox1
+        Assert.Equal(Color.FromArgb(255, 0, 0).ToArgb(), pb.BackColor.ToArgb())
+        Assert.Equal(ImageLayout.Stretch, pb.BackgroundImageLayout)
+        Assert.Equal(mMain.fMainImage.Size, pb.Size)
+
+        Using f As New f014_バックアップ復元
+            f.指定フォルダ.Text = Path.Combine(dest, "JKBACKUP")
+            msgs = Run(Sub() f.ShowDialog(main), Yes, "f014_バックアップ復元",
+                       Act(Of f014_バックアップ復元)(Sub(x)
+                                                    whileOpen.Add(mMain.CnData Is Nothing)
+                                                    x.btnOK.PerformClick()
+                                                End Sub))
+        End Using
+        Assert.Equal("バックアップファイルの復元を完了しました。", Firsts(msgs).Last())
+        Assert.Equal({True, True}, whileOpen)
+        Assert.Equal(ConnectionState.Open, mMain.CnData.State)
+        Assert.Equal(0L, Query("SELECT count(*) FROM T811_所蔵者マスタ"))
+        Assert.False(Directory.Exists(mMain.DataFileDir & ".Delete"))
+        ' The menu item re-applies the background after the dialog, even when the folder choice is cancelled.
+        mMain.EditMode = True : main.SetEditModeEnabled()
+        Run(Sub() main.mnuバックアップ復元.PerformClick(), Yes, "", New Action(Of Form)(Sub(f) f.DialogResult = DialogResult.Cancel))
+        Assert.Equal(Color.White.ToArgb(), pb.BackColor.ToArgb())
+        Assert.Null(pb.BackgroundImage)
+    End Sub
+
+    <Fact>
+    Public Sub AboutBoxShowsTitleVersionCompanyAndCopyrightOnTwoLines()
+        Dim main As f000_Main = Start()
+        Dim seen As String() = Nothing
+        Run(Sub() main.mnuバージョン情報.PerformClick(), Yes, "f009_AboutBox", Act(Of f009_AboutBox)(
+            Sub(f)
+                seen = {f.Text, f.LabelProductName.Text, f.LabelVersion.Text, f.LabelCompanyName.Text, f.LabelCopyright1.Text, f.LabelCopyright2.Text}
+                f.OKButton.PerformClick()
+            End Sub))
+        Assert.Equal({"Midenia　のバージョン情報", "禅の至宝", "バージョン 1.00", "Midenia", "Copyright (C) Midenia.", "All rights reserved."}, seen)
+    End Sub
+End Class

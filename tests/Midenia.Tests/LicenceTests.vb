@@ -1,0 +1,163 @@
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports Midenia
+
+' Issue 10: licence registration (f023 with f022, f025, f024 and r023) and mMain.CheckLicense.
+Public Class LicenceTests
+    Private ReadOnly Yes As DialogResult() = {DialogResult.Yes}
+    ' A CD key in the designer's format whose last character is its check character.
+    Private Const CdKey As String = "123-45678-9012D"
+
+    Private Shared Function Act(Of T As Form)(ByVal drive As Action(Of T)) As Action(Of Form)
+        Return Sub(f) drive(CType(f, T))
+    End Function
+
+    Private Shared Function OsId() As String
+        Return mMain.GetOSProductName() & "." & mMain.GetOSVolumeSerialNumber().Substring(2, 6)
+    End Function
+
+    Private Shared Sub Company()
+        With mMain.AppSetting
+            .法人名 = "禅林寺" : .役職名 = "代表役員" : .代表者氏名 = "山田太郎" : .郵便番号 = "100-0001"
+            .住所１ = "東京都千代田区千代田" : .TEL = "03-0000-0000" : .MAIL = "info@temple.example" : .CDKey = CdKey
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub CompanyInfoIsEditedFromTheLicenceWindowAndSaved()
+        Dim main As f000_Main = AdminTests.Start()
+        Dim shown As String = Nothing
+        Dim msgs = Run(Sub() main.mnuライセンス登録.PerformClick(), Yes,
+            "f023_ライセンス登録", Act(Of f023_ライセンス登録)(
+                Sub(f)
+                    f.法人情報編集.PerformClick()
+                    shown = f.法人名.Text
+                    f.btn閉じる.PerformClick()
+                End Sub),
+            "f022_法人情報編集", Act(Of f022_法人情報編集)(
+                Sub(f)
+                    f.役職名.Text = "代表役員" : f.代表者氏名.Text = "山田太郎" : f.TEL.Text = "03-0000-0000"
+                    f.郵便番号.Text = "100-0001"
+                    f.btnOk.PerformClick()
+                    f.法人名.Text = "禅林寺"
+                    f.btnOk.PerformClick()
+                End Sub))
+        Assert.Equal({"「法人名」 に値を入力してください。", "法人情報を保存しますか？"}, Firsts(msgs))
+        Assert.Equal("禅林寺", shown)
+        Assert.True(main.Visible)
+        mMain.LoadAppSetting()
+        Assert.Equal("禅林寺", mMain.AppSetting.法人名)
+        Assert.Equal("東京都千代田区千代田", mMain.AppSetting.住所１)
+    End Sub
+
+    <Fact>
+    Public Sub KeysAreEnteredWithTheCdKeyCheckedAndTheLicenceStaysUnverified()
+        Dim main As f000_Main = AdminTests.Start()
+        Dim state As String = Nothing
+        Dim msgs = Run(Sub() main.mnuライセンス登録.PerformClick(), Yes,
+            "f023_ライセンス登録", Act(Of f023_ライセンス登録)(
+                Sub(f)
+                    f.キー登録.PerformClick()
+                    state = f.認証状態.Text
+                    f.btn閉じる.PerformClick()
+                End Sub),
+            "f025_ライセンスキー入力", Act(Of f025_ライセンスキー入力)(
+                Sub(f)
+                    For Each key As String In {"", "123-45678-90123", "1234567890121", CdKey}
+                        f.CDキー.Text = key : f.ライセンスキー.Text = "ABCD-EFGH"
+                        f.btnOK.PerformClick()
+                    Next
+                End Sub))
+        Assert.Equal({"CDキーが入力されていません。", "CDキーが正しくありません。入力内容を確認してください。",
+                      "CDキーが正しくありません。入力内容を確認してください。"}, Firsts(msgs))
+        Assert.Equal("ラインセンス認証不可", state)
+        mMain.LoadAppSetting()
+        Assert.Equal(CdKey, mMain.AppSetting.CDKey)
+        Assert.Equal("ABCD-EFGH", mMain.AppSetting.LicenseKey)
+    End Sub
+
+    <Fact>
+    Public Sub CheckLicenseAnswersByWhatIsStoredAndNothingPassesIt()
+        MideniaApp.NewDataFolder()
+        Dim answers As New List(Of Integer)
+        Dim msgs As New List(Of String)
+        For Each keys As String() In {({"", ""}), ({"123-45678-90123", "X"}), ({CdKey, ""}), ({CdKey, "ABCD-EFGH"})}
+            mMain.AppSetting.CDKey = keys(0) : mMain.AppSetting.LicenseKey = keys(1)
+            msgs.AddRange(Run(Sub() answers.Add(mMain.CheckLicense(True)), Yes))
+        Next
+        Assert.Equal({1, 1, 2, 3}, answers)
+        Assert.Equal({"CDキーが登録されていないか、正しくありません。", "CDキーが登録されていないか、正しくありません。",
+                      "ライセンスキーが登録されていません。", "ライセンスキーが正しくありません。"}, Firsts(msgs))
+    End Sub
+
+    <Fact>
+    Public Sub RegistrationIsShownAndPostedToTheServiceAndAFailedSendIsReported()
+        Dim main As f000_Main = AdminTests.Start()
+        Company()
+        Dim port As Integer
+        Dim probe As New TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start() : port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port : probe.Stop()
+        Dim record As String = Path.Combine(mMain.DataFileDir, "registrations.txt")
+        Dim stub As Process = Process.Start(New ProcessStartInfo(Process.GetCurrentProcess().MainModule.FileName,
+            """" & Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "bin", "Registration.exe")) & """ " & port & " """ & record & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Try
+            stub.StandardOutput.ReadLine()
+            Global.Midenia.My.MySettings.Default("RegistrationAddress") = "http://127.0.0.1:" & port & "/midenia/register"
+            Dim shown As String = Nothing
+            Dim msgs = Run(Sub() main.mnuライセンス登録.PerformClick(), Yes,
+                "f023_ライセンス登録", Act(Of f023_ライセンス登録)(
+                    Sub(f)
+                        f.btn情報送信.PerformClick()
+                        f.btn閉じる.PerformClick()
+                    End Sub),
+                "f024_登録情報送信", Act(Of f024_登録情報送信)(
+                    Sub(f)
+                        shown = f.送信内容.Text
+                        f.btn送信.PerformClick()
+                    End Sub))
+            Assert.Equal({"ユーザー登録情報を送信しますか？", "ユーザー登録情報を送信しました。"}, Firsts(msgs))
+            Assert.Contains("法人名：禅林寺", shown)
+            Assert.Contains("CDキー：" & CdKey, shown)
+            Assert.Contains("OS：" & OsId(), shown)
+            Dim sent As String = File.ReadAllText(record)
+            Assert.Contains("法人名=禅林寺", sent)
+            Assert.Contains("CDキー=" & CdKey, sent)
+            Assert.Contains("OS=" & OsId(), sent)
+        Finally
+            stub.Kill()
+            stub.WaitForExit()
+        End Try
+        Using f As New f024_登録情報送信
+            f.Show()
+            Dim msgs = Run(Sub() f.btn送信.PerformClick(), Yes)
+            Assert.Equal("ユーザー登録情報の送信に失敗しました。処理を中止します。", Firsts(msgs).Last())
+            Assert.True(f.Visible)
+            mMain.AppSetting.CDKey = ""
+            Assert.Equal({"法人情報とCDキーを登録してから送信してください。"}, Firsts(Run(Sub() f.btn送信.PerformClick(), Yes)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UserRegistrationFormPrintsTheCompanyDataAndOsId()
+        Dim main As f000_Main = AdminTests.Start()
+        Company()
+        Dim rpt As Object = Nothing
+        Run(Sub() main.mnuライセンス登録.PerformClick(), Yes,
+            "f023_ライセンス登録", Act(Of f023_ライセンス登録)(
+                Sub(f)
+                    f.btn用紙印刷.PerformClick()
+                    f.btn閉じる.PerformClick()
+                End Sub),
+            "f090_PrintViewer", Act(Of f090_PrintViewer)(
+                Sub(f)
+                    rpt = f.ActiveReport
+                    f.Close()
+                End Sub))
+        Dim text = Function(name As String) CStr(rpt.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(rpt).Text)
+        Assert.Equal("禅林寺", text("法人名"))
+        Assert.Equal("東京都千代田区千代田", text("住所１"))
+        Assert.Equal(CdKey, text("CDキー"))
+        Assert.Equal(OsId(), text("OS"))
+        Assert.Equal(1, rpt.Document.Pages.Count)
+    End Sub
+End Class
