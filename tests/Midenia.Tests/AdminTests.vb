@@ -9,13 +9,6 @@ Public Class AdminTests
         Return Sub(f) drive(CType(f, T))
     End Function
 
-    ' A new main window; the last test's menu and background are let go first, since the new window's
-    ' Resize would lay them out before its own exist.
-    Friend Shared Function Start() As f000_Main
-        mMain.fMainMenu = Nothing : mMain.fMainImage = Nothing
-        Return MideniaApp.StartMain()
-    End Function
-
     ' Calls a form's grid handler as the grid calls it.
     Private Shared Sub Grid(ByVal f As Form, ByVal handler As String, ByVal e As EventArgs)
         f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.Controls("DataGridView1"), e})
@@ -23,7 +16,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub OwnerMasterSavesAddRenameOrderAndDeleteAndCarriesTheRenameIntoTheLedger()
-        Start()
+        MideniaApp.StartMain()
         Query("INSERT INTO T811_所蔵者マスタ VALUES (1,'本堂',1,1),(2,'宝物殿',0,2),(3,'庫裏',0,3)")
         Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 所蔵者名) VALUES (1,'本堂')")
         mMain.EditMode = True : mMain.fMain.SetEditModeEnabled()
@@ -51,7 +44,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub MastersRefuseEmptyOrRepeatedNamesAndAskBeforeDroppingChanges()
-        Start()
+        MideniaApp.StartMain()
         Query("INSERT INTO T812_委託先マスタ VALUES (1,'博物館',0,1),(2,'美術館',0,2)")
         Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 委託先名) VALUES (1,'博物館')")
         Query("INSERT INTO T804_作者役割マスタ VALUES (1,'作',1),(2,'筆',2)")
@@ -94,7 +87,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub PasswordIsSetFromTheMenuAndAskedForWhenSwitchingToAdministratorMode()
-        Dim main As f000_Main = Start()
+        Dim main As f000_Main = MideniaApp.StartMain()
         mMain.EditMode = True : main.SetEditModeEnabled()
         Dim msgs = Run(Sub() main.mnuパスワード設定.PerformClick(), Yes,
             "f011_パスワード設定", Act(Of f011_パスワード設定)(
@@ -130,7 +123,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub BackupAndRestoreWorkDisconnectedAndTheMainWindowShowsTheRestoredBackground()
-        Dim main As f000_Main = Start()
+        Dim main As f000_Main = MideniaApp.StartMain()
         Dim dest As String = Path.Combine(Path.GetTempPath(), "midenia-bk-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dest)
         Dim whileOpen As New List(Of Boolean)
@@ -181,7 +174,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub AboutBoxShowsTitleVersionCompanyAndCopyrightOnTwoLines()
-        Dim main As f000_Main = Start()
+        Dim main As f000_Main = MideniaApp.StartMain()
         Dim seen As String() = Nothing
         Run(Sub() main.mnuバージョン情報.PerformClick(), Yes, "f009_AboutBox", Act(Of f009_AboutBox)(
             Sub(f)

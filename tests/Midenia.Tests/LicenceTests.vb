@@ -25,7 +25,7 @@ Public Class LicenceTests
 
     <Fact>
     Public Sub CompanyInfoIsEditedFromTheLicenceWindowAndSaved()
-        Dim main As f000_Main = AdminTests.Start()
+        Dim main As f000_Main = MideniaApp.StartMain()
         Dim shown As String = Nothing
         Dim msgs = Run(Sub() main.mnuライセンス登録.PerformClick(), Yes,
             "f023_ライセンス登録", Act(Of f023_ライセンス登録)(
@@ -52,7 +52,7 @@ Public Class LicenceTests
 
     <Fact>
     Public Sub KeysAreEnteredWithTheCdKeyCheckedAndTheLicenceStaysUnverified()
-        Dim main As f000_Main = AdminTests.Start()
+        Dim main As f000_Main = MideniaApp.StartMain()
         Dim state As String = Nothing
         Dim msgs = Run(Sub() main.mnuライセンス登録.PerformClick(), Yes,
             "f023_ライセンス登録", Act(Of f023_ライセンス登録)(
@@ -92,7 +92,7 @@ Public Class LicenceTests
 
     <Fact>
     Public Sub RegistrationIsShownAndPostedToTheServiceAndAFailedSendIsReported()
-        Dim main As f000_Main = AdminTests.Start()
+        Dim main As f000_Main = MideniaApp.StartMain()
         Company()
         Dim port As Integer
         Dim probe As New TcpListener(Net.IPAddress.Loopback, 0)
@@ -139,7 +139,7 @@ Public Class LicenceTests
 
     <Fact>
     Public Sub UserRegistrationFormPrintsTheCompanyDataAndOsId()
-        Dim main As f000_Main = AdminTests.Start()
+        Dim main As f000_Main = MideniaApp.StartMain()
         Company()
         Dim rpt As Object = Nothing
         Run(Sub() main.mnuライセンス登録.PerformClick(), Yes,

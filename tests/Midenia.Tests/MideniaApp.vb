@@ -24,6 +24,8 @@ Public Module MideniaApp
     ' Closes a main window left by an earlier test, then starts a new one on a new data folder.
     Public Function StartMain() As f000_Main
         If mMain.fMain IsNot Nothing AndAlso Not mMain.fMain.IsDisposed Then mMain.fMain.Close()
+        ' The closed window's menu and background go too: the new window's Resize would lay them out.
+        mMain.fMainMenu = Nothing : mMain.fMainImage = Nothing
         mMain.EditMode = False
         NewDataFolder()
         Dim f As New f000_Main()
