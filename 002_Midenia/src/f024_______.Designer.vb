@@ -59,10 +59,10 @@ Partial Class f024_登録情報送信
         '
         'btn送信
         '
-        Me.btn送信.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.btn送信.Location = New System.Drawing.Point(338, 330)
+        Me.btn送信.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.btn送信.Location = New System.Drawing.Point(378, 330)
         Me.btn送信.Name = "btn送信"
-        Me.btn送信.Size = New System.Drawing.Size(120, 30)
+        Me.btn送信.Size = New System.Drawing.Size(100, 32)
         Me.btn送信.TabIndex = 2
         Me.btn送信.Text = "送信(&S)"
         Me.btn送信.UseVisualStyleBackColor = True
@@ -70,10 +70,10 @@ Partial Class f024_登録情報送信
         'btn閉じる
         '
         Me.btn閉じる.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btn閉じる.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.btn閉じる.Location = New System.Drawing.Point(464, 330)
+        Me.btn閉じる.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.btn閉じる.Location = New System.Drawing.Point(484, 330)
         Me.btn閉じる.Name = "btn閉じる"
-        Me.btn閉じる.Size = New System.Drawing.Size(120, 30)
+        Me.btn閉じる.Size = New System.Drawing.Size(100, 32)
         Me.btn閉じる.TabIndex = 3
         Me.btn閉じる.Text = "閉じる(&C)"
         Me.btn閉じる.UseVisualStyleBackColor = True

@@ -48,7 +48,7 @@ Partial Class f025_ライセンスキー入力
         Me.GcLabel1.Name = "GcLabel1"
         Me.GcLabel1.Size = New System.Drawing.Size(420, 17)
         Me.GcLabel1.TabIndex = 0
-        Me.GcLabel1.Text = "CDケースに記載のCDキーと、お送りしたライセンスキーを入力してください。"
+        Me.GcLabel1.Text = "CDキーとライセンスキーを入力してください。"
         '
         'GcLabel2
         '
