@@ -39,10 +39,7 @@ Public Class f000_Main
     ''' </summary>
     Public Sub f000_main_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         If fMainMenu Is Nothing OrElse fMainImage Is Nothing OrElse Me.WindowState = FormWindowState.Minimized Then Exit Sub
-        ' While InitializeComponent runs there is no MdiClient yet (fMainMenu may still be an earlier window's).
-        Dim mdi As MdiClient = Me.Controls.OfType(Of MdiClient)().FirstOrDefault()
-        If mdi Is Nothing Then Exit Sub
-        Dim client As Size = mdi.ClientSize
+        Dim client As Size = Me.Controls.OfType(Of MdiClient)().First().ClientSize
 
         fMainMenu.Location = New Point(0, 0)
         fMainMenu.Height = client.Height

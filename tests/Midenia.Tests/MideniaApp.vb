@@ -27,8 +27,6 @@ Public Module MideniaApp
         ' The closed window's menu and background go too: the new window's Resize would lay them out.
         mMain.fMainMenu = Nothing : mMain.fMainImage = Nothing
         mMain.EditMode = False
-        ' The previous window's menu and background would otherwise be laid out by the new window's first Resize.
-        mMain.fMainMenu = Nothing : mMain.fMainImage = Nothing
         NewDataFolder()
         Dim f As New f000_Main()
         f.Show()
