@@ -53,8 +53,8 @@ Public Class f164_図版目録キャッシュ作成
             End If
             Dim imagefile As String = dr("作品画像").ToString
             If Array.IndexOf(imageext, IO.Path.GetExtension(imagefile)) > -1 Then
-                Dim orgimagefile As String = AttachedFileDir & "\" & dr("宝物台帳ID").ToString.PadLeft(6, "0"c) & "\" & dr("作品画像").ToString
-                Dim cacheimagefile As String = IO.Path.GetTempPath & "Midenia\Print\" & dr("宝物台帳ID").ToString.PadLeft(6, "0"c) & "\" & dr("作品画像").ToString
+                Dim orgimagefile As String = IO.Path.Combine(AttachedFileDir, dr("宝物台帳ID").ToString.PadLeft(6, "0"c), dr("作品画像").ToString)
+                Dim cacheimagefile As String = IO.Path.Combine(IO.Path.GetTempPath, "Midenia", "Print", dr("宝物台帳ID").ToString.PadLeft(6, "0"c), dr("作品画像").ToString)
                 If IO.File.Exists(orgimagefile) Then
                     IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(cacheimagefile))
 

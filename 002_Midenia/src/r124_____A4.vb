@@ -40,7 +40,7 @@ Public Class r124_図版目録A4
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
         '図版はキャッシュから（ないときは NoImage）
         Dim imagefile As String = Me.Fields("作品画像ファイル名").Value.ToString
-        Dim cacheimagefile As String = IO.Path.GetTempPath & "Midenia\Print\" & Me.Fields("宝物台帳ID").Value.ToString.PadLeft(6, "0"c) & "\" & imagefile
+        Dim cacheimagefile As String = IO.Path.Combine(IO.Path.GetTempPath, "Midenia", "Print", Me.Fields("宝物台帳ID").Value.ToString.PadLeft(6, "0"c), imagefile)
         If imagefile.Length > 0 AndAlso IO.File.Exists(cacheimagefile) Then
             Using bmp As New Bitmap(cacheimagefile)
                 Me.Picture1.Image = New Bitmap(bmp)
