@@ -28,7 +28,7 @@ Public Class EditModeTests
                 If p Is Nothing OrElse tries.Count = 0 Then Exit Sub
                 p.パスワード.Text = tries(0)
                 tries.RemoveAt(0)
-                p.btnOK.PerformClick()
+                p.BeginInvoke(New Action(AddressOf p.btnOK.PerformClick))
             End Sub)
         Assert.Contains(msgs, Function(m) m.Contains("パスワードに誤りがあります。"))
         Assert.Contains(msgs, Function(m) m.Contains("管理者モードへ切り替えました。"))
