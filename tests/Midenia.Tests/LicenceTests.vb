@@ -99,7 +99,7 @@ Public Class LicenceTests
         probe.Start() : port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port : probe.Stop()
         Dim record As String = Path.Combine(mMain.DataFileDir, "registrations.txt")
         Dim stub As Process = Process.Start(New ProcessStartInfo(Process.GetCurrentProcess().MainModule.FileName,
-            """" & Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "bin", "Registration.exe")) & """ " & port & " """ & record & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            """" & Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(MideniaApp).Assembly.Location), "..", "..", "..", "..", "..", "bin", "Registration.exe")) & """ " & port & " """ & record & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Try
             stub.StandardOutput.ReadLine()
             Global.Midenia.My.MySettings.Default("RegistrationAddress") = "http://127.0.0.1:" & port & "/midenia/register"

@@ -260,7 +260,7 @@ Public Class TreasureListTests
 
         f.btn宝物追加H.PerformClick()
         Dim ed As f122_宝物編集 = main.MdiChildren.OfType(Of f122_宝物編集).Single
-        Assert.Equal(-1, ed.RecordId)
+        Assert.True(ed.RecordAdd)
         ed.Close()
 
         ' The print form is modal: note it and close it.

@@ -4,6 +4,7 @@
 Public Module Modal
     Public Function CloseMessages(ByVal action As Action, Optional ByVal drive As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
+        Dim driven As New HashSet(Of Form)
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick,
             Sub()
@@ -13,6 +14,7 @@ Public Module Modal
                             Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(f)))))
                         f.Close()
                     ElseIf drive IsNot Nothing AndAlso f.Modal Then
+                        driven.Add(f)
                         drive(f)
                     End If
                 Next
@@ -24,6 +26,10 @@ Public Module Modal
         Finally
             timer.Stop()
             timer.Dispose()
+            ' The program leaves these undisposed; Mono can't finalize an owned form.
+            For Each f As Form In driven
+                f.Dispose()
+            Next
         End Try
         Return texts
     End Function
