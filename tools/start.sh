@@ -4,7 +4,7 @@
 set -u
 . "$(dirname "$0")/common.sh"
 prog=${1:-}
-[ -f "$bin/$prog.exe" ] && [ -f "$bin/lib_blowfish.so" ] || build_all || exit 1
+[ -f "$bin/$prog.exe" ] && [ -f "$bin/lib_blowfish.so" ] && [ -f "$bin/Registration.exe" ] || build_all || exit 1
 case "$prog" in
 OnlineBackup)
     "$root/stubs/sftp/sftp.sh" start || exit 1
