@@ -29,7 +29,7 @@ Partial Class f812_所蔵者マスタ
         Me.GcShortcut1 = New GrapeCity.Win.Editors.GcShortcut(Me.components)
         Me.btn閉じる = New GrapeCity.Win.Buttons.GcButton()
         Me.btn保存 = New GrapeCity.Win.Buttons.GcButton()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New RowValidatingDataGridView()
         Me.所蔵者ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.所蔵者名 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.既定YN = New System.Windows.Forms.DataGridViewCheckBoxColumn()

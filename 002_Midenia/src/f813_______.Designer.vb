@@ -29,7 +29,7 @@ Partial Class f813_委託先マスタ
         Me.GcShortcut1 = New GrapeCity.Win.Editors.GcShortcut(Me.components)
         Me.btn閉じる = New GrapeCity.Win.Buttons.GcButton()
         Me.btn保存 = New GrapeCity.Win.Buttons.GcButton()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New RowValidatingDataGridView()
         Me.委託先ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.委託先名 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.既定YN = New System.Windows.Forms.DataGridViewCheckBoxColumn()

@@ -28,7 +28,7 @@ Partial Class f814_作者役割マスタ
         Me.GcShortcut1 = New GrapeCity.Win.Editors.GcShortcut(Me.components)
         Me.btn閉じる = New GrapeCity.Win.Buttons.GcButton()
         Me.btn保存 = New GrapeCity.Win.Buttons.GcButton()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New RowValidatingDataGridView()
         Me.作者役割ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.作者役割名 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.表示順 = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Midenia
 
 ' Issue 10: masters, the administrator password, backup and restore, the about box and the background.
@@ -9,9 +8,12 @@ Public Class AdminTests
         Return Sub(f) drive(CType(f, T))
     End Function
 
-    ' Calls a form's grid handler as the grid calls it.
-    Private Shared Sub Grid(ByVal f As Form, ByVal handler As String, ByVal e As EventArgs)
-        f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.Controls("DataGridView1"), e})
+    ' Types into a grid cell as a user does (the new-row line too) and then moves to another row.
+    Private Shared Sub Type(ByVal g As DataGridView, ByVal row As Integer, ByVal col As Integer, ByVal text As String)
+        g.CurrentCell = g.Rows(row).Cells(col)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.CurrentCell = g.Rows(If(g.CurrentCell.RowIndex = 0, 1, 0)).Cells(col)
     End Sub
 
     <Fact>
@@ -27,12 +29,11 @@ Public Class AdminTests
                                          End Sub),
             "f812_所蔵者マスタ", Act(Of f812_所蔵者マスタ)(
                 Sub(f)
-                    Dim t As DataTable = f.DataGridView1.DataSource
-                    t.Rows(0)("所蔵者名") = "本堂（旧）"
-                    t.Rows(1)("表示順") = 0
-                    t.Rows(2).Delete()
-                    t.Rows.Add(DBNull.Value, "収蔵庫", False, DBNull.Value)
-                    Grid(f, "DataGridView1_RowValidated", New DataGridViewCellEventArgs(1, f.DataGridView1.Rows.Count - 2))
+                    Dim g As DataGridView = f.DataGridView1
+                    Type(g, 0, 1, "本堂（旧）")
+                    Type(g, 1, 3, "0")
+                    CType(g.DataSource, DataTable).Rows(2).Delete()
+                    Type(g, g.NewRowIndex, 1, "収蔵庫")
                     f.btn保存.PerformClick()
                 End Sub))
         Assert.Equal({"変更を保存しますか？"}, Firsts(msgs))
@@ -50,15 +51,13 @@ Public Class AdminTests
         Query("INSERT INTO T804_作者役割マスタ VALUES (1,'作',1),(2,'筆',2)")
         Using f As New f813_委託先マスタ
             f.Show()
-            Dim t As DataTable = f.DataGridView1.DataSource
-            Dim e As New DataGridViewCellCancelEventArgs(1, 1)
-            t.Rows(1)("委託先名") = DBNull.Value
-            Dim msgs = Run(Sub() Grid(f, "DataGridView1_RowValidating", e), Yes)
-            t.Rows(1)("委託先名") = "博物館"
-            msgs.AddRange(Run(Sub() Grid(f, "DataGridView1_RowValidating", e), Yes))
-            Assert.True(e.Cancel)
+            Dim g As DataGridView = f.DataGridView1
+            Dim msgs = Run(Sub() Type(g, 1, 1, ""), Yes)
+            msgs.AddRange(Run(Sub() Type(g, 1, 1, "博物館"), Yes))
+            Assert.Equal(1, g.CurrentCell.RowIndex)
             Assert.Equal({"委託先名に値を入力してください。", "この委託先名は既に登録されています。入力内容を確認してください。"}, Firsts(msgs))
-            t.Rows(0)("委託先名") = "歴史博物館" : t.Rows(1)("委託先名") = "美術館"
+            Type(g, 1, 1, "美術館")
+            Type(g, 0, 1, "歴史博物館")
             Assert.Equal({"変更は保存されません。よろしいですか？"}, Firsts(Run(Sub() f.btn閉じる.PerformClick(), {DialogResult.No})))
             Assert.True(f.Visible)
             Run(Sub() f.btn保存.PerformClick(), Yes)
@@ -75,10 +74,8 @@ Public Class AdminTests
         Assert.Equal(2L, Query("SELECT count(*) FROM T804_作者役割マスタ"))
         Using f As New f814_作者役割マスタ
             f.Show()
-            Dim t As DataTable = f.DataGridView1.DataSource
-            t.Rows(0).Delete()
-            t.Rows.Add(DBNull.Value, "画", DBNull.Value)
-            Grid(f, "DataGridView1_RowValidated", New DataGridViewCellEventArgs(1, 1))
+            CType(f.DataGridView1.DataSource, DataTable).Rows(0).Delete()
+            Type(f.DataGridView1, f.DataGridView1.NewRowIndex, 1, "画")
             Run(Sub() f.btn保存.PerformClick(), Yes)
         End Using
         Assert.Equal("筆:1,画:2", Query("SELECT group_concat(x) FROM (SELECT 作者役割名 || ':' || 表示順 AS x FROM T804_作者役割マスタ ORDER BY 表示順)"))
