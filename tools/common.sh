@@ -12,9 +12,13 @@ build_all() {
 
 start_xvfb() {
     if [ -z "${DISPLAY:-}" ]; then
-        export DISPLAY=:97
-        Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+        # A display number of Xvfb's own choosing, so that no other X server is met.
+        local fd_file
+        fd_file=$(mktemp)
+        Xvfb -displayfd 3 -screen 0 1280x1024x24 3>"$fd_file" >/dev/null 2>&1 &
         xvfb_pid=$!
-        sleep 1
+        for _ in $(seq 100); do [ -s "$fd_file" ] && break; sleep 0.1; done
+        export DISPLAY=:$(cat "$fd_file")
+        rm -f "$fd_file"
     fi
 }
