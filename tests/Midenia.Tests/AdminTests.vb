@@ -2,12 +2,6 @@ Imports Midenia
 
 ' Issue 10: masters, the administrator password, backup and restore, the about box and the background.
 Public Class AdminTests
-    Private ReadOnly Yes As DialogResult() = {DialogResult.Yes}
-
-    Private Shared Function Act(Of T As Form)(ByVal drive As Action(Of T)) As Action(Of Form)
-        Return Sub(f) drive(CType(f, T))
-    End Function
-
     ' Types into a grid cell as a user does (the new-row line too) and then moves to another row.
     Private Shared Sub Type(ByVal g As DataGridView, ByVal row As Integer, ByVal col As Integer, ByVal text As String)
         g.CurrentCell = g.Rows(row).Cells(col)
@@ -22,20 +16,19 @@ Public Class AdminTests
         Query("INSERT INTO T811_所蔵者マスタ VALUES (1,'本堂',1,1),(2,'宝物殿',0,2),(3,'庫裏',0,3)")
         Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 所蔵者名) VALUES (1,'本堂')")
         mMain.EditMode = True : mMain.fMain.SetEditModeEnabled()
-        Dim msgs = Run(Sub() mMain.fMainMenu.btnマスタ管理.PerformClick(), Yes,
-            "f811_マスタ設定", Act(Of f811_マスタ設定)(Sub(f)
-                                             f.btnMaster1.PerformClick()
-                                             f.btn閉じる.PerformClick()
-                                         End Sub),
-            "f812_所蔵者マスタ", Act(Of f812_所蔵者マスタ)(
-                Sub(f)
-                    Dim g As DataGridView = f.DataGridView1
-                    Type(g, 0, 1, "本堂（旧）")
-                    Type(g, 1, 3, "0")
-                    CType(g.DataSource, DataTable).Rows(2).Delete()
-                    Type(g, g.NewRowIndex, 1, "収蔵庫")
-                    f.btn保存.PerformClick()
-                End Sub))
+        Dim msgs = Answer(Sub() mMain.fMainMenu.btnマスタ管理.PerformClick(), Yes,
+            Sub(f As f811_マスタ設定)
+                f.btnMaster1.PerformClick()
+                f.btn閉じる.PerformClick()
+            End Sub,
+            Sub(f As f812_所蔵者マスタ)
+                Dim g As DataGridView = f.DataGridView1
+                Type(g, 0, 1, "本堂（旧）")
+                Type(g, 1, 3, "0")
+                CType(g.DataSource, DataTable).Rows(2).Delete()
+                Type(g, g.NewRowIndex, 1, "収蔵庫")
+                f.btn保存.PerformClick()
+            End Sub)
         Assert.Equal({"変更を保存しますか？"}, Firsts(msgs))
         Assert.Equal("宝物殿,本堂（旧）,収蔵庫", Query("SELECT group_concat(所蔵者名) FROM (SELECT 所蔵者名 FROM T811_所蔵者マスタ ORDER BY 表示順)"))
         Assert.Equal("1,2,3", Query("SELECT group_concat(表示順) FROM (SELECT 表示順 FROM T811_所蔵者マスタ ORDER BY 表示順)"))
@@ -52,15 +45,15 @@ Public Class AdminTests
         Using f As New f813_委託先マスタ
             f.Show()
             Dim g As DataGridView = f.DataGridView1
-            Dim msgs = Run(Sub() Type(g, 1, 1, ""), Yes)
-            msgs.AddRange(Run(Sub() Type(g, 1, 1, "博物館"), Yes))
+            Dim msgs = Answer(Sub() Type(g, 1, 1, ""), Yes)
+            msgs.AddRange(Answer(Sub() Type(g, 1, 1, "博物館"), Yes))
             Assert.Equal(1, g.CurrentCell.RowIndex)
             Assert.Equal({"委託先名に値を入力してください。", "この委託先名は既に登録されています。入力内容を確認してください。"}, Firsts(msgs))
             Type(g, 1, 1, "美術館")
             Type(g, 0, 1, "歴史博物館")
-            Assert.Equal({"変更は保存されません。よろしいですか？"}, Firsts(Run(Sub() f.btn閉じる.PerformClick(), {DialogResult.No})))
+            Assert.Equal({"変更は保存されません。よろしいですか？"}, Firsts(Answer(Sub() f.btn閉じる.PerformClick(), {DialogResult.No})))
             Assert.True(f.Visible)
-            Run(Sub() f.btn保存.PerformClick(), Yes)
+            Answer(Sub() f.btn保存.PerformClick(), Yes)
             Assert.True(f.IsDisposed)
         End Using
         Assert.Equal("歴史博物館", Query("SELECT 委託先名 FROM T100_宝物台帳"))
@@ -68,7 +61,7 @@ Public Class AdminTests
             f.Show()
             Dim t As DataTable = f.DataGridView1.DataSource
             t.Rows(0).Delete()
-            Run(Sub() f.btn閉じる.PerformClick(), Yes)
+            Answer(Sub() f.btn閉じる.PerformClick(), Yes)
             Assert.True(f.IsDisposed)
         End Using
         Assert.Equal(2L, Query("SELECT count(*) FROM T804_作者役割マスタ"))
@@ -76,7 +69,7 @@ Public Class AdminTests
             f.Show()
             CType(f.DataGridView1.DataSource, DataTable).Rows(0).Delete()
             Type(f.DataGridView1, f.DataGridView1.NewRowIndex, 1, "画")
-            Run(Sub() f.btn保存.PerformClick(), Yes)
+            Answer(Sub() f.btn保存.PerformClick(), Yes)
         End Using
         Assert.Equal("筆:1,画:2", Query("SELECT group_concat(x) FROM (SELECT 作者役割名 || ':' || 表示順 AS x FROM T804_作者役割マスタ ORDER BY 表示順)"))
         Assert.Equal(3L, Query("SELECT 作者役割ID FROM T804_作者役割マスタ WHERE 作者役割名 = '画'"))
@@ -86,34 +79,31 @@ Public Class AdminTests
     Public Sub PasswordIsSetFromTheMenuAndAskedForWhenSwitchingToAdministratorMode()
         Dim main As f000_Main = MideniaApp.StartMain()
         mMain.EditMode = True : main.SetEditModeEnabled()
-        Dim msgs = Run(Sub() main.mnuパスワード設定.PerformClick(), Yes,
-            "f011_パスワード設定", Act(Of f011_パスワード設定)(
-                Sub(f)
-                    f.新しいパスワード1.Text = "zen" : f.新しいパスワード2.Text = "zem" : f.btnOK.PerformClick()
-                    f.新しいパスワード2.Text = "zen" : f.btnOK.PerformClick()
-                End Sub))
+        Dim msgs = Answer(Sub() main.mnuパスワード設定.PerformClick(), Yes,
+            Sub(f As f011_パスワード設定)
+                f.新しいパスワード1.Text = "zen" : f.新しいパスワード2.Text = "zem" : f.btnOK.PerformClick()
+                f.新しいパスワード2.Text = "zen" : f.btnOK.PerformClick()
+            End Sub)
         Assert.Equal({"新しいパスワードの内容を確認してください。"}, Firsts(msgs))
         Dim stored As String = Query("SELECT 管理者パスワード FROM T090_オプション")
         Assert.Equal("zen", mStringEnc.DecryptString(stored, mMain.EncPassword()))
 
-        msgs = Run(Sub()
-                       mMain.fMainMenu.btn閲覧者モード.PerformClick()
-                       mMain.fMainMenu.btn管理者モード.PerformClick()
-                   End Sub, Yes,
-            "f012_パスワード入力", Act(Of f012_パスワード入力)(
-                Sub(f)
-                    f.パスワード.Text = "zzz" : f.btnOK.PerformClick()
-                    f.パスワード.Text = "zen" : f.btnOK.PerformClick()
-                End Sub))
+        msgs = Answer(Sub()
+                          mMain.fMainMenu.btn閲覧者モード.PerformClick()
+                          mMain.fMainMenu.btn管理者モード.PerformClick()
+                      End Sub, Yes,
+            Sub(f As f012_パスワード入力)
+                f.パスワード.Text = "zzz" : f.btnOK.PerformClick()
+                f.パスワード.Text = "zen" : f.btnOK.PerformClick()
+            End Sub)
         Assert.Equal({"閲覧者モードへ切り替えました。", "パスワードに誤りがあります。", "管理者モードへ切り替えました。"}, Firsts(msgs))
         Assert.True(mMain.EditMode)
 
-        msgs = Run(Sub() main.mnuパスワード設定.PerformClick(), Yes,
-            "f011_パスワード設定", Act(Of f011_パスワード設定)(
-                Sub(f)
-                    f.古いパスワード.Text = "zzz" : f.新しいパスワード1.Text = "x" : f.新しいパスワード2.Text = "x" : f.btnOK.PerformClick()
-                    f.btnCancel.PerformClick()
-                End Sub))
+        msgs = Answer(Sub() main.mnuパスワード設定.PerformClick(), Yes,
+            Sub(f As f011_パスワード設定)
+                f.古いパスワード.Text = "zzz" : f.新しいパスワード1.Text = "x" : f.新しいパスワード2.Text = "x" : f.btnOK.PerformClick()
+                f.btnCancel.PerformClick()
+            End Sub)
         Assert.Equal({"古いパスワードの内容を確認してください。"}, Firsts(msgs))
         Assert.Equal(stored, Query("SELECT 管理者パスワード FROM T090_オプション"))
     End Sub
@@ -127,11 +117,11 @@ Public Class AdminTests
         Dim msgs As List(Of String)
         Using f As New f013_バックアップ作成
             f.指定フォルダ.Text = dest
-            msgs = Run(Sub() f.ShowDialog(main), Yes, "f013_バックアップ作成",
-                       Act(Of f013_バックアップ作成)(Sub(x)
-                                                    whileOpen.Add(mMain.CnData Is Nothing)
-                                                    x.btnOK.PerformClick()
-                                                End Sub))
+            msgs = Answer(Sub() f.ShowDialog(main), Yes,
+                Sub(x As f013_バックアップ作成)
+                    whileOpen.Add(mMain.CnData Is Nothing)
+                    x.btnOK.PerformClick()
+                End Sub)
         End Using
         Assert.Equal({"バックアップファイルの作成を行ないますか？", "バックアップファイルの作成を完了しました。"}, Firsts(msgs))
         Assert.True(File.Exists(Path.Combine(dest, "JKBACKUP", "Midenia.mdb")))
@@ -151,11 +141,11 @@ Public Class AdminTests
 
         Using f As New f014_バックアップ復元
             f.指定フォルダ.Text = Path.Combine(dest, "JKBACKUP")
-            msgs = Run(Sub() f.ShowDialog(main), Yes, "f014_バックアップ復元",
-                       Act(Of f014_バックアップ復元)(Sub(x)
-                                                    whileOpen.Add(mMain.CnData Is Nothing)
-                                                    x.btnOK.PerformClick()
-                                                End Sub))
+            msgs = Answer(Sub() f.ShowDialog(main), Yes,
+                Sub(x As f014_バックアップ復元)
+                    whileOpen.Add(mMain.CnData Is Nothing)
+                    x.btnOK.PerformClick()
+                End Sub)
         End Using
         Assert.Equal("バックアップファイルの復元を完了しました。", Firsts(msgs).Last())
         Assert.Equal({True, True}, whileOpen)
@@ -164,7 +154,7 @@ Public Class AdminTests
         Assert.False(Directory.Exists(mMain.DataFileDir & ".Delete"))
         ' The menu item re-applies the background after the dialog, even when the folder choice is cancelled.
         mMain.EditMode = True : main.SetEditModeEnabled()
-        Run(Sub() main.mnuバックアップ復元.PerformClick(), Yes, "", New Action(Of Form)(Sub(f) f.DialogResult = DialogResult.Cancel))
+        Answer(Sub() main.mnuバックアップ復元.PerformClick(), Yes, Sub(f As Form) f.DialogResult = DialogResult.Cancel)
         Assert.Equal(Color.White.ToArgb(), pb.BackColor.ToArgb())
         Assert.Null(pb.BackgroundImage)
     End Sub
@@ -173,11 +163,11 @@ Public Class AdminTests
     Public Sub AboutBoxShowsTitleVersionCompanyAndCopyrightOnTwoLines()
         Dim main As f000_Main = MideniaApp.StartMain()
         Dim seen As String() = Nothing
-        Run(Sub() main.mnuバージョン情報.PerformClick(), Yes, "f009_AboutBox", Act(Of f009_AboutBox)(
-            Sub(f)
+        Answer(Sub() main.mnuバージョン情報.PerformClick(), Yes,
+            Sub(f As f009_AboutBox)
                 seen = {f.Text, f.LabelProductName.Text, f.LabelVersion.Text, f.LabelCompanyName.Text, f.LabelCopyright1.Text, f.LabelCopyright2.Text}
                 f.OKButton.PerformClick()
-            End Sub))
+            End Sub)
         Assert.Equal({"Midenia　のバージョン情報", "禅の至宝", "バージョン 1.00", "Midenia", "Copyright (C) Midenia.", "All rights reserved."}, seen)
     End Sub
 End Class

@@ -4,13 +4,8 @@ Imports Midenia
 
 ' Issue 10: licence registration (f023 with f022, f025, f024 and r023) and mMain.CheckLicense.
 Public Class LicenceTests
-    Private ReadOnly Yes As DialogResult() = {DialogResult.Yes}
     ' A CD key in the designer's format whose last character is its check character.
     Private Const CdKey As String = "123-45678-9012D"
-
-    Private Shared Function Act(Of T As Form)(ByVal drive As Action(Of T)) As Action(Of Form)
-        Return Sub(f) drive(CType(f, T))
-    End Function
 
     Private Shared Function OsId() As String
         Return mMain.GetOSProductName() & "." & mMain.GetOSVolumeSerialNumber().Substring(2, 6)
@@ -27,21 +22,19 @@ Public Class LicenceTests
     Public Sub CompanyInfoIsEditedFromTheLicenceWindowAndSaved()
         Dim main As f000_Main = MideniaApp.StartMain()
         Dim shown As String = Nothing
-        Dim msgs = Run(Sub() main.mnuライセンス登録.PerformClick(), Yes,
-            "f023_ライセンス登録", Act(Of f023_ライセンス登録)(
-                Sub(f)
-                    f.法人情報編集.PerformClick()
-                    shown = f.法人名.Text
-                    f.btn閉じる.PerformClick()
-                End Sub),
-            "f022_法人情報編集", Act(Of f022_法人情報編集)(
-                Sub(f)
-                    f.役職名.Text = "代表役員" : f.代表者氏名.Text = "山田太郎" : f.TEL.Text = "03-0000-0000"
-                    f.郵便番号.Text = "100-0001"
-                    f.btnOk.PerformClick()
-                    f.法人名.Text = "禅林寺"
-                    f.btnOk.PerformClick()
-                End Sub))
+        Dim msgs = Answer(Sub() main.mnuライセンス登録.PerformClick(), Yes,
+            Sub(f As f023_ライセンス登録)
+                f.法人情報編集.PerformClick()
+                shown = f.法人名.Text
+                f.btn閉じる.PerformClick()
+            End Sub,
+            Sub(f As f022_法人情報編集)
+                f.役職名.Text = "代表役員" : f.代表者氏名.Text = "山田太郎" : f.TEL.Text = "03-0000-0000"
+                f.郵便番号.Text = "100-0001"
+                f.btnOk.PerformClick()
+                f.法人名.Text = "禅林寺"
+                f.btnOk.PerformClick()
+            End Sub)
         Assert.Equal({"「法人名」 に値を入力してください。", "法人情報を保存しますか？"}, Firsts(msgs))
         Assert.Equal("禅林寺", shown)
         Assert.True(main.Visible)
@@ -54,20 +47,18 @@ Public Class LicenceTests
     Public Sub KeysAreEnteredWithTheCdKeyCheckedAndTheLicenceStaysUnverified()
         Dim main As f000_Main = MideniaApp.StartMain()
         Dim state As String = Nothing
-        Dim msgs = Run(Sub() main.mnuライセンス登録.PerformClick(), Yes,
-            "f023_ライセンス登録", Act(Of f023_ライセンス登録)(
-                Sub(f)
-                    f.キー登録.PerformClick()
-                    state = f.認証状態.Text
-                    f.btn閉じる.PerformClick()
-                End Sub),
-            "f025_ライセンスキー入力", Act(Of f025_ライセンスキー入力)(
-                Sub(f)
-                    For Each key As String In {"", "123-45678-90123", "1234567890121", CdKey}
-                        f.CDキー.Text = key : f.ライセンスキー.Text = "ABCD-EFGH"
-                        f.btnOK.PerformClick()
-                    Next
-                End Sub))
+        Dim msgs = Answer(Sub() main.mnuライセンス登録.PerformClick(), Yes,
+            Sub(f As f023_ライセンス登録)
+                f.キー登録.PerformClick()
+                state = f.認証状態.Text
+                f.btn閉じる.PerformClick()
+            End Sub,
+            Sub(f As f025_ライセンスキー入力)
+                For Each key As String In {"", "123-45678-90123", "1234567890121", CdKey}
+                    f.CDキー.Text = key : f.ライセンスキー.Text = "ABCD-EFGH"
+                    f.btnOK.PerformClick()
+                Next
+            End Sub)
         Assert.Equal({"CDキーが入力されていません。", "CDキーが正しくありません。入力内容を確認してください。",
                       "CDキーが正しくありません。入力内容を確認してください。"}, Firsts(msgs))
         Assert.Equal("ラインセンス認証不可", state)
@@ -83,7 +74,7 @@ Public Class LicenceTests
         Dim msgs As New List(Of String)
         For Each keys As String() In {({"", ""}), ({"123-45678-90123", "X"}), ({CdKey, ""}), ({CdKey, "ABCD-EFGH"})}
             mMain.AppSetting.CDKey = keys(0) : mMain.AppSetting.LicenseKey = keys(1)
-            msgs.AddRange(Run(Sub() answers.Add(mMain.CheckLicense(True)), Yes))
+            msgs.AddRange(Answer(Sub() answers.Add(mMain.CheckLicense(True)), Yes))
         Next
         Assert.Equal({1, 1, 2, 3}, answers)
         Assert.Equal({"CDキーが登録されていないか、正しくありません。", "CDキーが登録されていないか、正しくありません。",
@@ -104,17 +95,15 @@ Public Class LicenceTests
             stub.StandardOutput.ReadLine()
             Global.Midenia.My.MySettings.Default("RegistrationAddress") = "http://127.0.0.1:" & port & "/midenia/register"
             Dim shown As String = Nothing
-            Dim msgs = Run(Sub() main.mnuライセンス登録.PerformClick(), Yes,
-                "f023_ライセンス登録", Act(Of f023_ライセンス登録)(
-                    Sub(f)
-                        f.btn情報送信.PerformClick()
-                        f.btn閉じる.PerformClick()
-                    End Sub),
-                "f024_登録情報送信", Act(Of f024_登録情報送信)(
-                    Sub(f)
-                        shown = f.送信内容.Text
-                        f.btn送信.PerformClick()
-                    End Sub))
+            Dim msgs = Answer(Sub() main.mnuライセンス登録.PerformClick(), Yes,
+                Sub(f As f023_ライセンス登録)
+                    f.btn情報送信.PerformClick()
+                    f.btn閉じる.PerformClick()
+                End Sub,
+                Sub(f As f024_登録情報送信)
+                    shown = f.送信内容.Text
+                    f.btn送信.PerformClick()
+                End Sub)
             Assert.Equal({"ユーザー登録情報を送信しますか？", "ユーザー登録情報を送信しました。"}, Firsts(msgs))
             Assert.Contains("法人名：禅林寺", shown)
             Assert.Contains("CDキー：" & CdKey, shown)
@@ -129,11 +118,11 @@ Public Class LicenceTests
         End Try
         Using f As New f024_登録情報送信
             f.Show()
-            Dim msgs = Run(Sub() f.btn送信.PerformClick(), Yes)
+            Dim msgs = Answer(Sub() f.btn送信.PerformClick(), Yes)
             Assert.Equal("ユーザー登録情報の送信に失敗しました。処理を中止します。", Firsts(msgs).Last())
             Assert.True(f.Visible)
             mMain.AppSetting.CDKey = ""
-            Assert.Equal({"法人情報とCDキーを登録してから送信してください。"}, Firsts(Run(Sub() f.btn送信.PerformClick(), Yes)))
+            Assert.Equal({"法人情報とCDキーを登録してから送信してください。"}, Firsts(Answer(Sub() f.btn送信.PerformClick(), Yes)))
         End Using
     End Sub
 
@@ -142,17 +131,15 @@ Public Class LicenceTests
         Dim main As f000_Main = MideniaApp.StartMain()
         Company()
         Dim rpt As Object = Nothing
-        Run(Sub() main.mnuライセンス登録.PerformClick(), Yes,
-            "f023_ライセンス登録", Act(Of f023_ライセンス登録)(
-                Sub(f)
-                    f.btn用紙印刷.PerformClick()
-                    f.btn閉じる.PerformClick()
-                End Sub),
-            "f090_PrintViewer", Act(Of f090_PrintViewer)(
-                Sub(f)
-                    rpt = f.ActiveReport
-                    f.Close()
-                End Sub))
+        Answer(Sub() main.mnuライセンス登録.PerformClick(), Yes,
+            Sub(f As f023_ライセンス登録)
+                f.btn用紙印刷.PerformClick()
+                f.btn閉じる.PerformClick()
+            End Sub,
+            Sub(f As f090_PrintViewer)
+                rpt = f.ActiveReport
+                f.Close()
+            End Sub)
         Dim text = Function(name As String) CStr(rpt.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(rpt).Text)
         Assert.Equal("禅林寺", text("法人名"))
         Assert.Equal("東京都千代田区千代田", text("住所１"))

@@ -20,15 +20,10 @@ Public Class EditModeTests
     Public Sub AdminModeAsksForStoredPasswordThenViewerModeTurnsItOff()
         Dim f As f000_Main = MideniaApp.StartMain()
         mSystem.ExecuteSql(mMain.CnData, "UPDATE T090_オプション SET 管理者パスワード = '" & mStringEnc.EncryptString("himitsu", mMain.EncPassword()) & "'")
-        Dim tries As New List(Of String) From {"wrong", "himitsu"}
-        Dim msgs As List(Of String) = Modal.CloseMessages(
-            Sub() mMain.fMainMenu.btn管理者モード.PerformClick(),
-            Sub(dlg As Form)
-                Dim p As f012_パスワード入力 = TryCast(dlg, f012_パスワード入力)
-                If p Is Nothing OrElse tries.Count = 0 Then Exit Sub
-                p.パスワード.Text = tries(0)
-                tries.RemoveAt(0)
-                p.BeginInvoke(New Action(AddressOf p.btnOK.PerformClick))
+        Dim msgs = Answer(Sub() mMain.fMainMenu.btn管理者モード.PerformClick(), Nothing,
+            Sub(p As f012_パスワード入力)
+                p.パスワード.Text = "wrong" : p.btnOK.PerformClick()
+                p.パスワード.Text = "himitsu" : p.btnOK.PerformClick()
             End Sub)
         Assert.Contains(msgs, Function(m) m.Contains("パスワードに誤りがあります。"))
         Assert.Contains(msgs, Function(m) m.Contains("管理者モードへ切り替えました。"))
@@ -38,7 +33,7 @@ Public Class EditModeTests
         Assert.False(mMain.fMainMenu.btn管理者モード.Enabled)
         Assert.Equal("管理者モード", f.lbl編集モード.Text)
 
-        Modal.CloseMessages(Sub() mMain.fMainMenu.btn閲覧者モード.PerformClick())
+        Answer(Sub() mMain.fMainMenu.btn閲覧者モード.PerformClick(), Nothing)
         Assert.False(mMain.EditMode)
         Assert.False(mMain.fMainMenu.btnマスタ管理.Enabled)
         Assert.True(mMain.fMainMenu.btn管理者モード.Enabled)

@@ -2,8 +2,8 @@ Imports Midenia
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' Test helper: a fresh data folder with a database made from the shipped schema, and the main
-' window started on it as the program starts it.
+' Test helper: a fresh data folder with a database made from the shipped schema, the main window
+' started on it as the program starts it, and SQL on its connection.
 Public Module MideniaApp
     Public Function NewDataFolder() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "midenia-" & Guid.NewGuid().ToString("N"))
@@ -32,5 +32,17 @@ Public Module MideniaApp
         f.Show()
         Application.DoEvents()
         Return f
+    End Function
+
+    ' Runs sql (Jet SQL, values for its ? marks) on the program's open connection; returns the first column of the first row.
+    Public Function Query(ByVal sql As String, ParamArray values As Object()) As Object
+        ' The program's own OleDbCommand (the name is also in System.Data.dll).
+        Dim cmd As Object = Activator.CreateInstance(GetType(mMain).Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, mMain.CnData)
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("", v)
+        Next
+        Dim r As Object = cmd.ExecuteReader()
+        Query = If(r.Read(), r(0), Nothing)
+        r.Close()
     End Function
 End Module

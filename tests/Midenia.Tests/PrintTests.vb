@@ -4,56 +4,17 @@ Imports Midenia
 ' Print settings, reports, print preview and text export, driven through the menus' own buttons.
 Public Class PrintTests
 
-    ' Runs handler on the first visible form of type T, from a timer so that it also runs inside
-    ' modal loops; the handler closes the form.
-    Private Shared Sub OnShown(Of T As Form)(handler As Action(Of T))
-        Dim tm As New Timer With {.Interval = 150}
-        AddHandler tm.Tick,
-            Sub()
-                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                If f Is Nothing Then Return
-                tm.Stop()
-                tm.Dispose()
-                handler(f)
-            End Sub
-        tm.Start()
-    End Sub
-
-    ' Answers the next save dialog with fileName.
-    Private Shared Sub SaveAs(fileName As String)
-        Dim tm As New Timer With {.Interval = 150}
-        AddHandler tm.Tick,
-            Sub()
-                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType.Name = "DialogForm")
-                If f Is Nothing Then Return
-                tm.Stop()
-                tm.Dispose()
-                Dim box = AllControls(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                box.Text = fileName
+    ' Clicks save and answers the save dialog with fileName; returns the messages.
+    Private Shared Function SaveAs(save As Button, fileName As String) As List(Of String)
+        Return Answer(Sub() save.PerformClick(), Nothing,
+            Sub(f As Form)
+                AllControls(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                 CType(f.AcceptButton, Button).PerformClick()
-            End Sub
-        tm.Start()
-    End Sub
+            End Sub)
+    End Function
 
     Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
-    End Function
-
-    ' The program's own OleDbCommand (the name is also in System.Data.dll).
-    Private Shared Function Command(sql As String) As Object
-        Return Activator.CreateInstance(GetType(mMain).Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, mMain.CnData)
-    End Function
-
-    Private Shared Sub Exec(sql As String)
-        Command(sql).ExecuteNonQuery()
-    End Sub
-
-    Private Shared Function Scalar(sql As String) As Object
-        Dim r = Command(sql).ExecuteReader()
-        r.Read()
-        Dim v = r(0)
-        r.Close()
-        Return v
     End Function
 
     ' Three treasures, three authors and three loans.
@@ -63,36 +24,36 @@ Public Class PrintTests
         mMain.fMainMenu = Nothing
         mMain.fMainImage = Nothing
         MideniaApp.StartMain()
-        Exec("INSERT INTO T100_宝物台帳 (宝物台帳ID, 整理番号, 作品分類1ID, 作品名, 作者名, 作者役割, 所蔵者名, 作品画像) VALUES " &
+        Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 整理番号, 作品分類1ID, 作品名, 作者名, 作者役割, 所蔵者名, 作品画像) VALUES " &
              "(1, 'A-001', 2, '薬師如来坐像', '運慶', '作', '東寺', 'a.png'), (2, 'A-002', 1, '山水図', '雪舟|周文', '筆|', '本坊', NULL), " &
              "(3, 'A-003', 1, '花鳥図, 屏風', '狩野永徳', '', '别院', NULL)")
-        Exec("INSERT INTO T200_作者台帳 (作者台帳ID, 作者名, 作者名かな, 作者名英語, 生西暦年, 没西暦年) VALUES " &
+        Query("INSERT INTO T200_作者台帳 (作者台帳ID, 作者名, 作者名かな, 作者名英語, 生西暦年, 没西暦年) VALUES " &
              "(1, '運慶', 'うんけい', 'Unkei', '1150', '1224'), (2, '雪舟', 'せっしゅう', 'Sesshu', '1420', ''), (3, '今の人', 'いまのひと', 'Ima', '1950', '9999')")
-        Exec("INSERT INTO T300_貸出台帳 (貸出台帳ID, 貸出件名, 貸出日, 返却日, 返却確認YN, 貸出点数, 貸出金額) VALUES " &
+        Query("INSERT INTO T300_貸出台帳 (貸出台帳ID, 貸出件名, 貸出日, 返却日, 返却確認YN, 貸出点数, 貸出金額) VALUES " &
              "(1, '春の特別展', '2020-04-01', '2020-05-31', 1, 3, 150000), (2, '夏の企画展', '2020-07-01', NULL, 0, 1, NULL), (3, '秋の名品展', '2020-10-01', NULL, 0, NULL, 2000)")
     End Sub
 
     ' Opens menu (a print menu form) as the list does, and runs drive on the settings dialog it opens.
     Private Shared Sub FromMenu(Of TMenu As {Form, New}, TSettings As Form)(click As Func(Of TMenu, Button), drive As Action(Of TSettings))
-        OnShown(Of TMenu)(Sub(m)
-                              OnShown(Of TSettings)(Sub(s)
-                                                        drive(s)
-                                                        s.Close()
-                                                    End Sub)
-                              click(m).PerformClick()
-                              m.Close()
-                          End Sub)
-        Call New TMenu().ShowDialog(mMain.fMain)
+        Answer(Sub() Call New TMenu().ShowDialog(mMain.fMain), Nothing,
+            Sub(m As TMenu)
+                click(m).PerformClick()
+                m.Close()
+            End Sub,
+            Sub(s As TSettings)
+                drive(s)
+                s.Close()
+            End Sub)
     End Sub
 
     ' Clicks print and returns the report the preview showed (with its page count), closing the preview.
     Private Shared Function Preview(print As Button) As ActiveReport
         Dim rpt As ActiveReport = Nothing
-        OnShown(Of f090_PrintViewer)(Sub(v)
-                                         rpt = v.ActiveReport
-                                         v.Close()
-                                     End Sub)
-        print.PerformClick()
+        Answer(Sub() print.PerformClick(), Nothing,
+            Sub(v As f090_PrintViewer)
+                rpt = v.ActiveReport
+                v.Close()
+            End Sub)
         Return rpt
     End Function
 
@@ -118,8 +79,8 @@ Public Class PrintTests
         Assert.Equal("雪舟 筆／周文", Rows(rpt)(1)("作者表示"))
         Dim shown = rpt.Sections(1).Controls.OfType(Of TextBox).Where(Function(t) t.Visible).Select(Function(t) t.DataField)
         Assert.Equal({"作品名", "作者表示"}, shown.OrderBy(Function(x) x.Length))
-        Assert.Equal("作品名|作者", Scalar("SELECT Op2 FROM T098_印刷設定 WHERE FormName='f161_宝物台帳印刷設定'"))
-        Assert.Equal("rdoTargetAll", Scalar("SELECT Op1 FROM T098_印刷設定 WHERE FormName='f161_宝物台帳印刷設定'"))
+        Assert.Equal("作品名|作者", Query("SELECT Op2 FROM T098_印刷設定 WHERE FormName='f161_宝物台帳印刷設定'"))
+        Assert.Equal("rdoTargetAll", Query("SELECT Op1 FROM T098_印刷設定 WHERE FormName='f161_宝物台帳印刷設定'"))
     End Sub
 
     <Fact>
@@ -148,7 +109,7 @@ Public Class PrintTests
         Assert.IsType(Of r123_宝物目録A3袋とじ)(a3)
         Assert.True(a4.Document.Pages(0).Width < a4.Document.Pages(0).Height)
         Assert.True(a3.Document.Pages(0).Width > 16)
-        Assert.Equal("A3横長縦書（袋とじ）", Scalar("SELECT Op4 FROM T098_印刷設定 WHERE FormName='f162_宝物目録印刷設定'"))
+        Assert.Equal("A3横長縦書（袋とじ）", Query("SELECT Op4 FROM T098_印刷設定 WHERE FormName='f162_宝物目録印刷設定'"))
     End Sub
 
     <Fact>
@@ -192,7 +153,7 @@ Public Class PrintTests
         Assert.Equal({"いまのひと", "うんけい", "せっしゅう"}, Rows(authors).Cast(Of DataRow).Select(Function(r) r("作者名かな").ToString))
         Assert.Equal({"秋の名品展", "夏の企画展", "春の特別展"}, Rows(loans).Cast(Of DataRow).Select(Function(r) r("貸出件名").ToString))
         Assert.True(authors.Document.Pages.Count > 0 AndAlso loans.Document.Pages.Count > 0)
-        Assert.Equal("rdoTargetAll", Scalar("SELECT Op1 FROM T098_印刷設定 WHERE FormName='f361_貸出台帳印刷設定'"))
+        Assert.Equal("rdoTargetAll", Query("SELECT Op1 FROM T098_印刷設定 WHERE FormName='f361_貸出台帳印刷設定'"))
     End Sub
 
     <Fact>
@@ -201,24 +162,19 @@ Public Class PrintTests
         Dim dir = Path.Combine(Path.GetTempPath(), "export-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Dim messages As New List(Of String)
-        messages.AddRange(Modal.CloseMessages(
-            Sub()
-                FromMenu(Of f116_宝物印刷, f169_宝物テキスト出力設定)(Function(m) m.btnExport,
-                    Sub(s)
-                        s.rdoTargetAll.Checked = True
-                        SaveAs(Path.Combine(dir, "t.csv")) : s.btn保存.PerformClick()
-                        SaveAs(Path.Combine(dir, "t.xls")) : s.btn保存.PerformClick()
-                    End Sub)
-                FromMenu(Of f216_作者印刷, f269_作者テキスト出力設定)(Function(m) m.btnExport,
-                    Sub(s)
-                        SaveAs(Path.Combine(dir, "a.csv")) : s.btn保存.PerformClick()
-                        SaveAs(Path.Combine(dir, "a.xls")) : s.btn保存.PerformClick()
-                    End Sub)
-                FromMenu(Of f316_貸出印刷, f369_貸出テキスト出力設定)(Function(m) m.btnExport,
-                    Sub(s)
-                        SaveAs(Path.Combine(dir, "l.csv")) : s.btn保存.PerformClick()
-                    End Sub)
-            End Sub))
+        FromMenu(Of f116_宝物印刷, f169_宝物テキスト出力設定)(Function(m) m.btnExport,
+            Sub(s)
+                s.rdoTargetAll.Checked = True
+                messages.AddRange(SaveAs(s.btn保存, Path.Combine(dir, "t.csv")))
+                messages.AddRange(SaveAs(s.btn保存, Path.Combine(dir, "t.xls")))
+            End Sub)
+        FromMenu(Of f216_作者印刷, f269_作者テキスト出力設定)(Function(m) m.btnExport,
+            Sub(s)
+                messages.AddRange(SaveAs(s.btn保存, Path.Combine(dir, "a.csv")))
+                messages.AddRange(SaveAs(s.btn保存, Path.Combine(dir, "a.xls")))
+            End Sub)
+        FromMenu(Of f316_貸出印刷, f369_貸出テキスト出力設定)(Function(m) m.btnExport,
+            Sub(s) messages.AddRange(SaveAs(s.btn保存, Path.Combine(dir, "l.csv"))))
         Assert.Equal(5, messages.Where(Function(x) x.Contains("テキスト出力を完了しました。")).Count)
 
         Dim sjis = System.Text.Encoding.GetEncoding("shift_jis")
@@ -261,29 +217,26 @@ Public Class PrintTests
         For i = 0 To 1
             Dim first = (i = 0)
             FromMenu(Of f216_作者印刷, f261_作者台帳印刷設定)(Function(m) m.btnReport1,
-                Sub(s)
-                    OnShown(Of f090_PrintViewer)(
-                        Sub(v)
-                            If first Then
-                                OnShown(Of f091_PrintSetting)(Sub(p)
-                                                                  p.numTop.Value = 1.25D
-                                                                  p.rdoLandscape.Checked = True
-                                                                  p.btnOK.PerformClick()
-                                                              End Sub)
-                                Dim strip = AllControls(v).OfType(Of ToolStrip)().First()
-                                Assert.DoesNotContain(strip.Items.Cast(Of ToolStripItem), Function(x) x.Text = "コピー")
-                                strip.Items.Cast(Of ToolStripItem)().First(Function(x) x.Text = "設定(&U)...").PerformClick()
-                                pages.Add(v.ActiveReport.Document.Pages(0).Width)
-                            End If
-                            margins.Add(v.ActiveReport.PageSettings.Margins.Top)
-                            v.Close()
-                        End Sub)
-                    s.btn印刷.PerformClick()
-                End Sub)
+                Sub(s) Answer(Sub() s.btn印刷.PerformClick(), Nothing,
+                    Sub(v As f090_PrintViewer)
+                        If first Then
+                            Dim strip = AllControls(v).OfType(Of ToolStrip)().First()
+                            Assert.DoesNotContain(strip.Items.Cast(Of ToolStripItem), Function(x) x.Text = "コピー")
+                            strip.Items.Cast(Of ToolStripItem)().First(Function(x) x.Text = "設定(&U)...").PerformClick()
+                            pages.Add(v.ActiveReport.Document.Pages(0).Width)
+                        End If
+                        margins.Add(v.ActiveReport.PageSettings.Margins.Top)
+                        v.Close()
+                    End Sub,
+                    Sub(p As f091_PrintSetting)
+                        p.numTop.Value = 1.25D
+                        p.rdoLandscape.Checked = True
+                        p.btnOK.PerformClick()
+                    End Sub))
         Next
         Assert.Equal({1.25F, 1.25F}, margins)
         Assert.True(pages(0) > 11)
-        Assert.Equal(1.25, CDbl(Scalar("SELECT MarginsTop FROM T099_ページ設定 WHERE ReportName='r221_作者一覧'")))
+        Assert.Equal(1.25, CDbl(Query("SELECT MarginsTop FROM T099_ページ設定 WHERE ReportName='r221_作者一覧'")))
     End Sub
 
 End Class

@@ -1,25 +1,12 @@
-Imports Mono.Data.Sqlite
 Imports System.Reflection
 Imports Midenia
 
 ' The treasure list (f111_宝物一覧): opened from the menu on a database filled here.
 Public Class TreasureListTests
 
-    Private Shared Sub Execute(sql As String, ParamArray values As Object())
-        Using cn As New SqliteConnection("Data Source=" & Path.Combine(mMain.DataFileDir, mMain.DataFileName))
-            cn.Open()
-            Using cmd As New SqliteCommand(sql, cn)
-                For Each v As Object In values
-                    cmd.Parameters.Add(New SqliteParameter With {.Value = v})
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ' 宝物 rows: id, name, authors and roles ("|"-lists), 文化財指定ID; the first one gets a 300x200 image.
     Private Shared Sub AddTreasure(id As Integer, name As String, authors As String, roles As String, designation As Integer, Optional image As Boolean = False)
-        Execute("INSERT INTO T100_宝物台帳 (宝物台帳ID, 整理番号, 作品名, 作者名, 作者役割, 文化財指定ID, 作品分類1ID, 作品画像) VALUES (?, ?, ?, ?, ?, ?, 1, ?)",
+        Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 整理番号, 作品名, 作者名, 作者役割, 文化財指定ID, 作品分類1ID, 作品画像) VALUES (?, ?, ?, ?, ?, ?, 1, ?)",
                 id, "A-" & id.ToString("000"), name, authors, roles, designation, If(image, "img.png", CObj(DBNull.Value)))
         If image Then
             Dim dir As String = Path.Combine(mMain.AttachedFileDir, id.ToString.PadLeft(6, "0"c))
@@ -31,7 +18,7 @@ Public Class TreasureListTests
     End Sub
 
     Private Shared Sub AddAuthor(id As Integer, name As String, kana As String)
-        Execute("INSERT INTO T200_作者台帳 (作者台帳ID, 作者名, 作者名かな) VALUES (?, ?, ?)", id, name, kana)
+        Query("INSERT INTO T200_作者台帳 (作者台帳ID, 作者名, 作者名かな) VALUES (?, ?, ?)", id, name, kana)
     End Sub
 
     ' The list as the menu button opens it.
@@ -265,18 +252,11 @@ Public Class TreasureListTests
 
         ' The print form is modal: note it and close it.
         Dim opened As String = Nothing
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick,
-            Sub()
-                Dim p As Form = mSystem.GetForm("f116_宝物印刷")
-                If p IsNot Nothing Then
-                    opened = p.Name
-                    p.Close()
-                End If
-            End Sub
-        timer.Start()
-        f.btn宝物印刷H.PerformClick()
-        timer.Stop()
+        Answer(Sub() f.btn宝物印刷H.PerformClick(), Nothing,
+            Sub(p As f116_宝物印刷)
+                opened = p.Name
+                p.Close()
+            End Sub)
         Assert.Equal("f116_宝物印刷", opened)
         main.Close()
     End Sub

@@ -4,35 +4,6 @@ Imports Midenia
 ' loan-history sub-report (r122_宝物詳細サブ), driven through their buttons as a user would.
 Public Class TreasureTests
 
-    ' Runs action; every modal form that opens is given to answer (message boxes: their text is
-    ' recorded and they are answered Yes unless answer closes them otherwise).
-    Private Shared Function Modals(action As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim timer As New Timer With {.Interval = 150}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Not f.Modal OrElse Not f.Visible OrElse f.Tag Is "done" Then Continue For
-                    f.Tag = "done"
-                    If f.GetType.Name = "MessageBoxForm" Then
-                        texts.Add(String.Join(vbLf, f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                            Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(f)))))
-                    End If
-                    If answer IsNot Nothing Then answer(f)
-                    If Not f.IsDisposed AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Yes
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-            Application.DoEvents()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
-        Return texts
-    End Function
-
     Private Shared Function Open(Of T As Form)(f As T) As T
         f.MdiParent = mMain.fMain
         f.Show()
@@ -48,10 +19,6 @@ Public Class TreasureTests
         Dim args As New DragEventArgs(New DataObject(DataFormats.FileDrop, files), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
         GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.lblFileAdd, {args})
     End Sub
-
-    Private Shared Function Q(sql As String) As Object
-        Return mSystem.DLookup(mMain.CnData, "(" & sql & ")", "*")
-    End Function
 
     Private Shared Function NewFiles() As String()
         Dim dir As String = mMain.DataFileDir
@@ -87,10 +54,10 @@ Public Class TreasureTests
         Assert.Equal("200", f.Wide0.Text)
         Dim id As Integer = f.RecordId
         Assert.Equal(1, id)
-        Modals(Sub() f.btn保存F.PerformClick())
+        Answer(Sub() f.btn保存F.PerformClick(), Yes)
         Assert.True(f.IsDisposed)
-        Assert.Equal("雪舟|周文", Q("SELECT 作者名 FROM T100_宝物台帳 WHERE 宝物台帳ID=1"))
-        Assert.Equal("picture.png", Q("SELECT 作品画像 FROM T100_宝物台帳 WHERE 宝物台帳ID=1"))
+        Assert.Equal("雪舟|周文", Query("SELECT 作者名 FROM T100_宝物台帳 WHERE 宝物台帳ID=1"))
+        Assert.Equal("picture.png", Query("SELECT 作品画像 FROM T100_宝物台帳 WHERE 宝物台帳ID=1"))
         Assert.Equal(2, mSystem.DCount(mMain.CnData, "T110_添付ファイル", "宝物台帳ID=1"))
         Dim dir As String = Path.Combine(mMain.AttachedFileDir, "000001")
         Assert.True(File.Exists(Path.Combine(dir, "memo.txt")))
@@ -110,13 +77,12 @@ Public Class TreasureTests
 
         ' Print: the detail report with the loan-history sub-report.
         Dim pages As Integer = -1
-        Modals(Sub() r.btn印刷.PerformClick(), Sub(v)
-                                                 If TypeOf v Is f090_PrintViewer Then
-                                                     pages = CType(v, f090_PrintViewer).ActiveReport.Document.Pages.Count
-                                                     Assert.Equal("宝物詳細情報", v.Text)
-                                                     v.Close()
-                                                 End If
-                                             End Sub)
+        Answer(Sub() r.btn印刷.PerformClick(), Yes,
+            Sub(v As f090_PrintViewer)
+                pages = v.ActiveReport.Document.Pages.Count
+                Assert.Equal("宝物詳細情報", v.Text)
+                v.Close()
+            End Sub)
         Assert.True(pages > 0)
         Dim subRpt As New r122_宝物詳細サブ With {.RecordId = id}
         subRpt.Run()
@@ -130,16 +96,16 @@ Public Class TreasureTests
         Assert.Equal("周文", f.作者名0.Text)
         Assert.Null(mSystem.GetControl(f, "作者名2"))
         f.製作和暦年.Text = "昭和35"
-        Modals(Sub() f.btn元号西暦変換2.PerformClick(), Sub(c) CType(c, f901_元号西暦変換).btn元号西暦.PerformClick())
+        Answer(Sub() f.btn元号西暦変換2.PerformClick(), Yes, Sub(c As f901_元号西暦変換) c.btn元号西暦.PerformClick())
         Assert.Equal("1960", f.製作西暦年.Text)
-        Modals(Sub() f.btn保存H.PerformClick())
-        Assert.Equal("周文", Q("SELECT 作者名 FROM T100_宝物台帳 WHERE 宝物台帳ID=1"))
-        Assert.Equal(1960L, Q("SELECT 製作西暦年 FROM T100_宝物台帳 WHERE 宝物台帳ID=1"))
+        Answer(Sub() f.btn保存H.PerformClick(), Yes)
+        Assert.Equal("周文", Query("SELECT 作者名 FROM T100_宝物台帳 WHERE 宝物台帳ID=1"))
+        Assert.Equal(1960L, Query("SELECT 製作西暦年 FROM T100_宝物台帳 WHERE 宝物台帳ID=1"))
 
         ' The reopened reference window deletes it with its files.
         r = mSystem.GetForm("f121_宝物参照")
         Assert.Equal("1960(昭和35)年", r.製作年月.Text)
-        Dim msgs = Modals(Sub() r.btn削除.PerformClick())
+        Dim msgs = Answer(Sub() r.btn削除.PerformClick(), Yes)
         Assert.Contains("宝物「山水図」を削除しますか？", msgs(0))
         Assert.Equal(0, mSystem.DCount(mMain.CnData, "T100_宝物台帳", "宝物台帳ID=1"))
         Assert.Equal(0, mSystem.DCount(mMain.CnData, "T110_添付ファイル", "宝物台帳ID=1"))
@@ -153,12 +119,12 @@ Public Class TreasureTests
         MideniaApp.StartMain()
         Dim f As f122_宝物編集 = Editor(-1)
         ' Untouched: closes without a question.
-        Assert.Empty(Modals(Sub() f.Close()))
+        Assert.Empty(Answer(Sub() f.Close(), Yes))
         Assert.True(f.IsDisposed)
 
         f = Editor(-1)
-        Dim msgs = Modals(Sub() f.btn保存F.PerformClick())
-        Assert.Equal({"必須項目に値を入力してください。"}, msgs.Select(Function(m) m.Split(vbLf)(0)))
+        Dim msgs = Answer(Sub() f.btn保存F.PerformClick(), Yes)
+        Assert.Equal({"必須項目に値を入力してください。"}, Firsts(msgs))
         Assert.Equal("整理番号は必須項目です。", f.ErrorProvider1.GetError(f.整理番号))
         Assert.Equal("作品名は必須項目です。", f.ErrorProvider1.GetError(f.作品名))
         Assert.Equal(0, mSystem.DCount(mMain.CnData, "T100_宝物台帳", Nothing))
@@ -166,7 +132,7 @@ Public Class TreasureTests
         ' Files: a second file of the same name is refused; removing the first row moves the next up.
         Dim files() As String = NewFiles()
         DropFiles(f, files)
-        Assert.Contains("memo.txt", Modals(Sub() DropFiles(f, files(1)))(0))
+        Assert.Contains("memo.txt", Answer(Sub() DropFiles(f, files(1)), Yes)(0))
         f.btnファイル削除0.PerformClick()
         Assert.Equal("memo.txt", f.ファイル名0.Text)
         Assert.Null(mSystem.GetControl(f, "pnlファイル1"))
@@ -175,10 +141,10 @@ Public Class TreasureTests
 
         ' Unsaved change: answering No keeps the editor open, Yes drops the changes.
         f.作品名.Text = "x"
-        msgs = Modals(Sub() f.Close(), Sub(m) m.DialogResult = DialogResult.No)
+        msgs = Answer(Sub() f.Close(), {DialogResult.No})
         Assert.Contains("変更は保存されません。よろしいですか？", msgs(0))
         Assert.False(f.IsDisposed)
-        Modals(Sub() f.Close())
+        Answer(Sub() f.Close(), Yes)
         Assert.True(f.IsDisposed)
         mMain.fMain.Close()
     End Sub
@@ -213,7 +179,7 @@ Public Class TreasureTests
         Dim w As New GrapeCity.Win.Editors.GcTextBox With {.Text = wareki}
         Dim f As New f901_元号西暦変換 With {.cSeireki = s, .cWareki = w}
         f.Show()
-        Dim msgs = Modals(Sub() If wareki.Length > 0 Then f.btn元号西暦.PerformClick() Else f.btn西暦元号.PerformClick())
+        Dim msgs = Answer(Sub() If wareki.Length > 0 Then f.btn元号西暦.PerformClick() Else f.btn西暦元号.PerformClick(), Yes)
         Assert.Contains(message, msgs(0))
         Assert.Equal(seireki, s.Text)
         Assert.Equal(wareki, w.Text)

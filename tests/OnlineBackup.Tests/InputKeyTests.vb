@@ -32,7 +32,7 @@ Public Class InputKeyTests
         Using f As New fInputKey()
             f.Show()
             f.tbxLicenseKey.Text = "   "
-            Dim msgs As List(Of String) = Modal.CloseMessages(Sub() f.btnOK.PerformClick())
+            Dim msgs As List(Of String) = Answer(Sub() f.btnOK.PerformClick(), Nothing)
             Assert.Single(msgs)
             Assert.Contains("ライセンスキーが入力されていません。", msgs(0))
             Assert.Equal(DialogResult.None, f.DialogResult)

@@ -56,29 +56,9 @@ Public Class JobTests
         Return f
     End Function
 
-    ' Answers each message box the action opens with the given button; returns their texts.
-    Private Shared Function Answer(ByVal result As DialogResult, ByVal action As Action) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList()
-                    texts.Add(String.Join(vbLf, f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(f)))))
-                    f.DialogResult = result
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Dispose()
-        End Try
-        Return texts
-    End Function
-
     Private Function BackUp() As List(Of String)
         Using f As fUploading = Behind(New fUploading())
-            Dim msgs = Modal.CloseMessages(Sub() Run(f, "fUpLoading_Shown"))
+            Dim msgs = Answer(Sub() Run(f, "fUpLoading_Shown"), Nothing)
             Assert.Equal("オンラインバックアップを完了しました。", f.Label2.Text)
             Return msgs
         End Using
@@ -125,7 +105,7 @@ Public Class JobTests
         File.AppendAllText(Remote & "/list/manual-01", Path.GetFileName(RemoteFile("b.txt")) & vbTab & "..\..\evil.txt" & vbTab & vbCrLf &
                            Path.GetFileName(RemoteFile("b.txt")) & vbTab & "evil.txt" & vbTab & "\..\..\out" & vbCrLf)
         Using f As fDownloading = Behind(New fDownloading("manual-01"))
-            Assert.Empty(Modal.CloseMessages(Sub() Run(f, "fDownLoading_Shown")))
+            Assert.Empty(Answer(Sub() Run(f, "fDownLoading_Shown"), Nothing))
             Assert.Equal(DialogResult.OK, f.DialogResult)
         End Using
         Assert.Equal(aBytes, File.ReadAllBytes(a))
@@ -185,10 +165,10 @@ Public Class JobTests
               rs As fRestore = NoLoad(New fRestore(), "fRestore_Load")
             bk.Owner = menu : rs.Owner = menu
             bk.Show() : rs.Show()
-            Assert.Equal({"削除を行なう対象のバックアップファイルを選択してください。"}, Modal.CloseMessages(Sub() bk.btnDelete.PerformClick()).Select(Function(m) m.Split(vbLf)(0)))
-            Assert.Equal({"復元を行なう対象のバックアップファイルを選択してください。"}, Modal.CloseMessages(Sub() rs.btnRestore.PerformClick()).Select(Function(m) m.Split(vbLf)(0)))
+            Assert.Equal({"削除を行なう対象のバックアップファイルを選択してください。"}, Firsts(Answer(Sub() bk.btnDelete.PerformClick(), Nothing)))
+            Assert.Equal({"復元を行なう対象のバックアップファイルを選択してください。"}, Firsts(Answer(Sub() rs.btnRestore.PerformClick(), Nothing)))
             bk.lvBackupList.Items.Add(New ListViewItem({"2024-01-02 03:04:05", "manual-00"})).Selected = True
-            Dim msgs = Answer(DialogResult.No, Sub() bk.btnDelete.PerformClick())
+            Dim msgs = Answer(Sub() bk.btnDelete.PerformClick(), {DialogResult.No})
             Assert.Contains("「2024-01-02 03:04:05」のバックアップファイルを削除しますか？", msgs.Single())
             Assert.Equal(1, bk.lvBackupList.Items.Count)
         End Using
@@ -203,12 +183,12 @@ Public Class JobTests
               held As New FileStream(Path.Combine(data, "sub", "b.txt"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
             bk.Owner = menu : rs.Owner = menu
             bk.Show() : rs.Show()
-            Dim msgs = Answer(DialogResult.Yes, Sub() bk.btnBackup.PerformClick())
+            Dim msgs = Answer(Sub() bk.btnBackup.PerformClick(), Yes)
             Assert.Equal(3, msgs.Count)
             Assert.Contains("バックアップ対象に使用中のファイルがあるのでバックアップ処理を中止します。", msgs(1))
             Assert.Contains("データファイルのバックアップを中止しました。", msgs(2))
             rs.lvBackupList.Items.Add(New ListViewItem({"2024-01-02 03:04:05", "manual-00"}, rs.lvBackupList.Groups(0))).Selected = True
-            msgs = Answer(DialogResult.Yes, Sub() rs.btnRestore.PerformClick())
+            msgs = Answer(Sub() rs.btnRestore.PerformClick(), Yes)
             Assert.Equal(3, msgs.Count)
             Assert.Contains("リストア対象に使用中のファイルがあります。リストア処理を中止します。", msgs(1))
             Assert.Contains("データファイルの復元を中止しました。", msgs(2))
@@ -219,7 +199,7 @@ Public Class JobTests
     Public Sub WithoutDataFileDirTheDataBesideTheAppIsUsedAndARefusedLogInStops()
         File.WriteAllText(mMain.xmlFileMidenia, "<cSetting/>")
         Using f As New fUploading()
-            Dim msgs = Modal.CloseMessages(Sub() f.ShowDialog())
+            Dim msgs = Answer(Sub() f.ShowDialog(), Nothing)
             Assert.Equal(Path.Combine(Path.GetDirectoryName(Application.StartupPath), "DATA"), Path.GetFullPath(CStr(Field(f, "BkLocalDirectory").GetValue(f))))
             Assert.Contains("バックアップサーバーの接続に失敗しました。処理を中止します。", msgs.Single())
             Assert.Equal(DialogResult.Cancel, f.DialogResult)
