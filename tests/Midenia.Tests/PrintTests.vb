@@ -195,6 +195,37 @@ Public Class PrintTests
         Assert.Equal("rdoTargetAll", Scalar("SELECT Op1 FROM T098_印刷設定 WHERE FormName='f361_貸出台帳印刷設定'"))
     End Sub
 
+    ' Each list is searched and its print menu opened while it is the open list; only the records it shows are printed.
+    <Fact>
+    Public Sub SearchResultsPrintOnlyTheRecordsTheListShows()
+        StartWithData()
+        mMain.fMainMenu.btn宝物一覧.PerformClick() : Application.DoEvents()
+        Dim t = CType(mSystem.GetForm("f111_宝物一覧"), f111_宝物一覧)
+        t.簡単キーワード.Text = "図" : t.btn簡単検索実行.PerformClick()
+        Dim r1 As ActiveReport = Nothing, r2 As ActiveReport = Nothing, r3 As ActiveReport = Nothing
+        FromMenu(Of f116_宝物印刷, f161_宝物台帳印刷設定)(Function(m) m.btnReport1, Sub(s)
+                                                                                 s.rdoTargetSearch.Checked = True
+                                                                                 r1 = Preview(s.btn印刷)
+                                                                             End Sub)
+        mMain.fMainMenu.btn作者一覧.PerformClick() : Application.DoEvents()
+        Dim a = CType(mSystem.GetForm("f211_作者一覧"), f211_作者一覧)
+        a.検索キーワード.Text = "雪舟" : a.btn検索実行.PerformClick()
+        FromMenu(Of f216_作者印刷, f261_作者台帳印刷設定)(Function(m) m.btnReport1, Sub(s)
+                                                                                 s.rdoTargetSearch.Checked = True
+                                                                                 r2 = Preview(s.btn印刷)
+                                                                             End Sub)
+        mMain.fMainMenu.btn貸出一覧.PerformClick() : Application.DoEvents()
+        Dim l = CType(mSystem.GetForm("f311_貸出一覧"), f311_貸出一覧)
+        l.検索キーワード.Text = "特別" : l.btn検索実行.PerformClick()
+        FromMenu(Of f316_貸出印刷, f361_貸出台帳印刷設定)(Function(m) m.btnReport1, Sub(s)
+                                                                                 s.rdoTargetSearch.Checked = True
+                                                                                 r3 = Preview(s.btn印刷)
+                                                                             End Sub)
+        Assert.Equal({"山水図", "花鳥図, 屏風"}, Rows(r1).Cast(Of DataRow).Select(Function(r) r("作品名").ToString))
+        Assert.Equal({"雪舟"}, Rows(r2).Cast(Of DataRow).Select(Function(r) r("作者名").ToString))
+        Assert.Equal({"春の特別展"}, Rows(r3).Cast(Of DataRow).Select(Function(r) r("貸出件名").ToString))
+    End Sub
+
     <Fact>
     Public Sub ExportsWriteEveryRowWithAHeader()
         StartWithData()
