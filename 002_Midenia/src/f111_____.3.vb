@@ -402,7 +402,8 @@ Partial Public Class f111_宝物一覧
             Loop
             ' Fits the list height to the number of entries shown. With no matches it becomes
             ' zero.
-            pnlItems.Height = (pnlItem.Margin.Top + pnlItem.Height + pnlItem.Margin.Bottom) * row
+            ' Mono never shows a panel again once it was sized 0 high, so an empty list keeps 1.
+            pnlItems.Height = Math.Max(1, (pnlItem.Margin.Top + pnlItem.Height + pnlItem.Margin.Bottom) * row)
             ' Hides the panels left over from a fuller page, counting down to the first unused
             ' one. On a full page nothing is hidden.
             For idx = ListViewCnt To row + 1 Step -1

@@ -185,8 +185,9 @@ Namespace DataDynamics.ActiveReports
             Using f = st.PixelFont(MeasureDpi), sf = st.Format()
                 Dim chars, lines As Integer
                 Dim size = Measurer.MeasureString(tb.Text, f, New SizeF(w, 100000.0F), sf, chars, lines)
-                ' A text on one line keeps the designed height even where the font's line is a little taller.
-                If lines <= 1 Then Return tb.Height
+                ' A text on one line keeps the designed height even where the font's line is a little taller;
+                ' a box designed (or set) 0 high grows to its line.
+                If lines <= 1 AndAlso tb.Height > 0 Then Return tb.Height
                 Return size.Height / MeasureDpi + (pad.Top + pad.Bottom) / 72.0F
             End Using
         End Function

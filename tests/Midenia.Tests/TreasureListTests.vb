@@ -99,6 +99,8 @@ Public Class TreasureListTests
         Assert.Empty(Shown(f))
         Assert.Equal("", f.lbl検索結果件数H.Text)
         Assert.False(f.pnlItemsFooter.Visible)
+        ' Mono never shows a window again once it was 0 high, so the empty list keeps 1 for a treasure saved later.
+        Assert.Equal(1, f.pnlItems.Height)
 
         AddTreasure(1, "青磁花生", "雪舟", "筆", 1)
         f.簡単キーワード.Text = "金"
