@@ -22,7 +22,7 @@ Public Class fAutoBackup
         If chkAutoBackup.Checked = True Then
             f.tbxAutoBackup.Text = "有効"
             f.lblBackupInfo.Visible = False
-            f.ErrorProvider1.Clear()
+            f.ErrorProvider1.SetError(f.tbxAutoBackup, "")
         Else
             f.tbxAutoBackup.Text = "無効"
             f.lblBackupInfo.Visible = True

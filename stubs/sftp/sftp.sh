@@ -1,7 +1,7 @@
 #!/bin/bash
 # Stand-in for the backup service's SFTP server: Debian's OpenSSH sshd with its own config,
 # on 127.0.0.1:22, internal-sftp only, password log-in, a host key of its own.
-#   sftp.sh start   creates the account (if missing), sets its password, starts sshd
+#   sftp.sh start   creates the account (if missing) with its backup folders, sets its password, starts sshd
 #   sftp.sh stop    stops that sshd by its pid file
 # The account is $SFTP_USER with home /home/$SFTP_USER and the fixed password $SFTP_PASSWORD below
 # (the password the program derives from a licence key can't be had; tests set the form's fields to these).
@@ -22,7 +22,7 @@ start() {
   id "$SFTP_USER" >/dev/null 2>&1 || useradd -m -d "/home/$SFTP_USER" -s /usr/sbin/nologin "$SFTP_USER"
   echo "$SFTP_USER:$SFTP_PASSWORD" | chpasswd
   # the service's own files: days left and size limit (GB), as the program reads them
-  install -d -o "$SFTP_USER" -g "$SFTP_USER" "/home/$SFTP_USER/s1obackup"
+  for d in "" /info /list /file; do install -d -o "$SFTP_USER" -g "$SFTP_USER" "/home/$SFTP_USER/s1obackup$d"; done
   for f in "expiration 365" "sizelimit 100"; do
     set -- $f
     [ -e "/home/$SFTP_USER/s1obackup/$1" ] || { echo "$2" > "/home/$SFTP_USER/s1obackup/$1"; chown "$SFTP_USER:$SFTP_USER" "/home/$SFTP_USER/s1obackup/$1"; }

@@ -12,9 +12,9 @@ Public Class JobTests
     Private ReadOnly data As String = Path.Combine(work, "DATA")
 
     Public Sub New()
-        For Each p As String In Directory.GetFileSystemEntries(Remote)
-            If Path.GetFileName(p) = "expiration" OrElse Path.GetFileName(p) = "sizelimit" Then Continue For
-            If Directory.Exists(p) Then Directory.Delete(p, True) Else File.Delete(p)
+        ' The account as the stand-in makes it: expiration, sizelimit and the empty info, list and file folders.
+        For Each p As String In Directory.GetFiles(Remote, "*", SearchOption.AllDirectories)
+            If Path.GetDirectoryName(p) <> Remote Then File.Delete(p)
         Next
         Directory.CreateDirectory(Path.Combine(data, "sub"))
         mMain.xmlFileMidenia = Path.Combine(work, "MideniaSetting.xml")
@@ -72,6 +72,11 @@ Public Class JobTests
     Public Sub BackUpNowZipsEncryptsUploadsAndKeepsFiveBackups()
         File.WriteAllBytes(Path.Combine(data, "a.mdb"), Enumerable.Range(0, 70000).Select(Function(i) CByte(i Mod 251)).ToArray())
         File.WriteAllText(Path.Combine(data, "sub", "b.txt"), "b")
+        Dim con As New Rebex.Net.Sftp() ' a fresh account's list, as fBackup and fRestore read it, is there and empty
+        con.Connect(mMain.ServerAddress, mMain.ServerPort)
+        con.Login("s1b00001", "s1obk-stand-in-pw")
+        Assert.Empty(con.GetList(Remote & "/info"))
+        con.Disconnect()
         Assert.Empty(BackUp())
         Dim a As String = RemoteFile("a.mdb")
         Assert.Equal("a.mdb." & File.GetLastWriteTime(Path.Combine(data, "a.mdb")).ToString("yyyyMMddHHmmssfff") & "-70000", Path.GetFileName(a))
@@ -121,6 +126,7 @@ Public Class JobTests
     Public Sub AutoBackupIsSavedOnCloseAndTheMenuFollows()
         Using menu As fMenu = NoLoad(New fMenu(), "fMenu_Load")
             menu.Show()
+            menu.ErrorProvider1.SetError(menu.tbxExpiration, "days left") ' as fMenu_Load sets it with few days left
             For Each onOff As Boolean In {True, False}
                 menu.btnAutoBackup.PerformClick()
                 Dim f As fAutoBackup = Application.OpenForms.OfType(Of fAutoBackup)().Single()
@@ -135,6 +141,7 @@ Public Class JobTests
                 Assert.Equal(If(onOff, "有効", "無効"), menu.tbxAutoBackup.Text)
                 Assert.Equal(Not onOff, menu.lblBackupInfo.Visible)
                 Assert.Equal(If(onOff, "", menu.lblBackupInfo.Text), menu.ErrorProvider1.GetError(menu.tbxAutoBackup))
+                Assert.Equal("days left", menu.ErrorProvider1.GetError(menu.tbxExpiration))
             Next
         End Using
     End Sub
