@@ -161,6 +161,38 @@ Namespace GrapeCity.Win.Editors
             End Get
         End Property
 
+        ' Mono の TextBox は自前の ContextMenu（元に戻す/切り取り…）を持ち、それが ContextMenuStrip より先に出る。フォームのメニューが付いたら外す。
+        Protected Overrides Sub OnContextMenuStripChanged(e As EventArgs)
+            If ContextMenuStrip IsNot Nothing Then ContextMenu = Nothing
+            MyBase.OnContextMenuStripChanged(e)
+        End Sub
+
+        ' Mono の TextBoxBase は 1 行のボックスを文字の高さに固める（SetBoundsCore と、フォント変更・ハンドル作成時の FixupHeight）。
+        ' InputMan のボックスはデザイナの高さで置かれるので、1 行なら Control の SetBoundsCore を直に呼び、固める呼び出しは無視する。
+        Private Delegate Sub BoundsSetter(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+        Private _fixing As Boolean
+
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            If Multiline Then
+                MyBase.SetBoundsCore(x, y, width, height, specified)
+            ElseIf Not _fixing Then
+                Dim p As IntPtr = GetType(Control).GetMethod("SetBoundsCore", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).MethodHandle.GetFunctionPointer()
+                DirectCast(Activator.CreateInstance(GetType(BoundsSetter), Me, p), BoundsSetter)(x, y, width, height, specified)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            _fixing = True
+            MyBase.OnHandleCreated(e)
+            _fixing = False
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            _fixing = True
+            MyBase.OnFontChanged(e)
+            _fixing = False
+        End Sub
+
         Protected Overrides Sub OnEnter(e As EventArgs)
             MyBase.OnEnter(e)
             If HighlightText Then SelectAll()
