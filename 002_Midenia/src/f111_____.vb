@@ -421,7 +421,7 @@ Partial Public Class f111_宝物一覧
                 Case "tsmiGoogleで検索"
                     Dim googleword As String = System.Web.HttpUtility.UrlEncode(txt.SelectedText)
                     Dim url As String = "http://www.google.co.jp/search?hl=ja&q=" & googleword & "&lr=lang_ja"
-                    System.Diagnostics.Process.Start(url)
+                    OpenWithDefaultApp(url)
             End Select
         Catch ex As Exception
             ShowErrorMessage(ex)

@@ -189,7 +189,7 @@ ByVal shopObjectType As UInteger, _
         Dim pic As PictureBox = sender
         If pic.Tag IsNot Nothing Then
             Try
-                System.Diagnostics.Process.Start(pic.Tag.ToString)
+                OpenWithDefaultApp(pic.Tag.ToString)
             Catch ex As Exception
                 ShowErrorMessage(ex)
             End Try
@@ -245,7 +245,7 @@ ByVal shopObjectType As UInteger, _
                 Case Me.tsmiGoogleで検索.Name
                     Dim WebStr As String = System.Web.HttpUtility.UrlEncode(ctl.SelectedText)
                     Dim searchUrl As String = "http://www.google.co.jp/search?hl=ja&q=" & WebStr & "&lr=lang_ja"
-                    System.Diagnostics.Process.Start(searchUrl)
+                    OpenWithDefaultApp(searchUrl)
             End Select
         Catch ex As System.Exception
             ShowErrorMessage(ex)
@@ -265,7 +265,7 @@ ByVal shopObjectType As UInteger, _
             cms.Close()
             Select Case e.ClickedItem.Name
                 Case Me.tsmiファイルを開く.Name
-                    System.Diagnostics.Process.Start(strFile)
+                    OpenWithDefaultApp(strFile)
                 Case Me.tsmiクリップボードへコピー.Name
                     Dim files As New System.Collections.Specialized.StringCollection
                     files.Add(strFile)

@@ -529,7 +529,7 @@ Public Class f211_作者一覧
                     ' Only the selected text is sent to the web search, URL-encoded.
                     Dim googleword As String = System.Web.HttpUtility.UrlEncode(txt.SelectedText)
                     Dim url As String = "http://www.google.co.jp/search?hl=ja&q=" & googleword & "&lr=lang_ja"
-                    System.Diagnostics.Process.Start(url)
+                    OpenWithDefaultApp(url)
             End Select
         Catch ex As Exception
             ShowErrorMessage(ex)

@@ -179,7 +179,7 @@ Public Class f221_作者参照
                     ' words.
                     Dim WebStr As String = System.Web.HttpUtility.UrlEncode(ctl.SelectedText)
                     Dim searchUrl As String = "http://www.google.co.jp/search?hl=ja&q=" & WebStr & "&lr=lang_ja"
-                    System.Diagnostics.Process.Start(searchUrl)
+                    OpenWithDefaultApp(searchUrl)
             End Select
 
         Catch ex As System.Exception

@@ -588,7 +588,7 @@ Public Class f311_貸出一覧
                     ' URL encoding keeps spaces and Japanese text intact in the query string.
                     SearchWords = System.Web.HttpUtility.UrlEncode(CTL.SelectedText) '検索したい文字列を指定します
                     SearchURL = "http://www.google.co.jp/search?hl=ja&q=" & SearchWords & "&lr=lang_ja"
-                    System.Diagnostics.Process.Start(SearchURL)
+                    OpenWithDefaultApp(SearchURL)
             End Select
         Catch ex As Exception
             ShowErrorMessage(ex)

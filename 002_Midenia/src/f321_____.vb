@@ -229,7 +229,7 @@ Public Class f321_貸出参照
                 Case Me.tsmiGoogleで検索.Name
                     Dim WebStr As String = System.Web.HttpUtility.UrlEncode(ctl.SelectedText)
                     Dim searchUrl As String = "http://www.google.co.jp/search?hl=ja&q=" & WebStr & "&lr=lang_ja"
-                    System.Diagnostics.Process.Start(searchUrl)
+                    OpenWithDefaultApp(searchUrl)
             End Select
 
         Catch ex As System.Exception

@@ -450,7 +450,7 @@ Public Class f322_貸出編集
                     ctl.SelectAll()
                 Case Me.tsmiGoogleで検索.Name
                     Dim WebStr As String = System.Web.HttpUtility.UrlEncode(ctl.SelectedText)
-                    System.Diagnostics.Process.Start("http://www.google.co.jp/search?hl=ja&q=" & WebStr & "&lr=lang_ja")
+                    OpenWithDefaultApp("http://www.google.co.jp/search?hl=ja&q=" & WebStr & "&lr=lang_ja")
             End Select
         Catch ex As System.Exception
             ShowErrorMessage(ex)

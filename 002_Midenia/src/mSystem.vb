@@ -17,6 +17,15 @@ Module mSystem
         MessageBox.Show(msg, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
+    ''' <summary>ファイルや URL を既定のアプリで開く。Mono の Process.Start で開けなければデスクトップのオープナー（xdg-open）に渡す。</summary>
+    Public Sub OpenWithDefaultApp(ByVal target As String)
+        Try
+            Process.Start(target)
+        Catch ex As System.ComponentModel.Win32Exception
+            Process.Start("xdg-open", """" & target.Replace("\", "/") & """")
+        End Try
+    End Sub
+
 #Region "フォーム・コントロール"
     ''' <summary>開いているフォームを名前で探す。なければ Nothing。</summary>
     Public Function GetForm(ByVal name As String) As Form
