@@ -630,7 +630,7 @@ Partial Public Class f122_宝物編集
         End Try
     End Sub
 
-    Private Sub Multiline_TextChanged(sender As System.Object, e As System.EventArgs) Handles 材質技法.TextChanged, サイズ.TextChanged, 付属物.TextChanged, 讃銘遺文.TextChanged, 解説和文.TextChanged, 解説英文.TextChanged, 展示キャプション和文.TextChanged, 展示キャプション英文.TextChanged, 宝物備考.TextChanged
+    Private Sub Multiline_TextChanged(sender As System.Object, e As System.EventArgs) Handles 材質技法.TextChanged, サイズ.TextChanged, 員数.TextChanged, 付属物.TextChanged, 讃銘遺文.TextChanged, 解説和文.TextChanged, 解説英文.TextChanged, 展示キャプション和文.TextChanged, 展示キャプション英文.TextChanged, 宝物備考.TextChanged
         Try
             Dim txt As GrapeCity.Win.Editors.GcTextBox = sender
             Dim lbl As GrapeCity.Win.Buttons.GcLabel = GetControl(Me, "lbl" & txt.Name)
