@@ -340,7 +340,7 @@ Partial Public Class r222_作者詳細
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Padding = New DataDynamics.ActiveReports.PaddingEx(2, 4, 2, 4)
         Me.TextBox8.Style = "font-family: ＭＳ Ｐ明朝; font-size: 11.25pt; vertical-align: top"
-        Me.TextBox8.Text = "展示キャプション英文" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.TextBox8.Text = "展示キャプション英文"
         Me.TextBox8.Top = 2.044!
         Me.TextBox8.Width = 5.188002!
         '
