@@ -187,7 +187,7 @@ Public Class f812_所蔵者マスタ
                     '他の行がONの場合の処理
                     For Each r As DataGridViewRow In DataGridView1.Rows
                         If r.Index <> e.RowIndex Then               'クリックされた行以外
-                            If r.Cells(2).Value Then                '既定項目がOnの場合→Offにする（選択される行以外）
+                            If Nz(r.Cells(2).Value, False) Then                '既定項目がOnの場合→Offにする（選択される行以外）
                                 r.Cells(2).Value = False
                             End If
                         End If

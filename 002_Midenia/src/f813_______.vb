@@ -146,7 +146,7 @@ Public Class f813_委託先マスタ
                 If Not Nz(Row.Cells(2).Value, False) Then
                     For Each Row2 As DataGridViewRow In DataGridView1.Rows
                         If Row2.Index <> e.RowIndex Then
-                            If Row2.Cells(2).Value Then
+                            If Nz(Row2.Cells(2).Value, False) Then
                                 Row2.Cells(2).Value = False
                             End If
                         End If
