@@ -52,7 +52,7 @@ Public Class RowValidatingDataGridView
         MyBase.OnValidating(e)
     End Sub
 
-    ' Ends the edit of the current row. An added row left empty is removed (kept when moving on to the new-row line);
+    ' Ends the edit of the current row (its cell and its DataRowView). An added row left empty is removed (kept when moving on to the new-row line);
     ' any other row goes through RowValidating and then RowValidated. False keeps the row current.
     Private Function 行確定(ByVal 新規行へ As Boolean) As Boolean
         If IsCurrentCellInEditMode AndAlso Not EndEdit() Then Return False
@@ -75,6 +75,7 @@ Public Class RowValidatingDataGridView
         OnRowValidating(e)
         If e.Cancel Then Return False
         OnRowValidated(New DataGridViewCellEventArgs(CurrentCellAddress.X, 行.Index))
+        CType(行.DataBoundItem, DataRowView).EndEdit()
         Return True
     End Function
 End Class
