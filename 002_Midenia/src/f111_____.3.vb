@@ -400,8 +400,7 @@ Partial Public Class f111_宝物一覧
                 End If
                 idx += 1
             Loop
-            ' Fits the list height to the number of entries shown. With no matches it becomes
-            ' zero.
+            ' Fits the list height to the number of entries shown.
             ' Mono never shows a panel again once it was sized 0 high, so an empty list keeps 1.
             pnlItems.Height = Math.Max(1, (pnlItem.Margin.Top + pnlItem.Height + pnlItem.Margin.Bottom) * row)
             ' Hides the panels left over from a fuller page, counting down to the first unused
