@@ -169,15 +169,25 @@ Namespace GrapeCity.Win.Editors
 
         ' Mono の TextBoxBase は 1 行のボックスを文字の高さに固める（SetBoundsCore と、フォント変更・ハンドル作成時の FixupHeight）。
         ' InputMan のボックスはデザイナの高さで置かれるので、1 行なら Control の SetBoundsCore を直に呼び、固める呼び出しは無視する。
-        Private Delegate Sub BoundsSetter(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+        Private Shared ReadOnly ControlSetBoundsCore As Action(Of Control, Integer, Integer, Integer, Integer, BoundsSpecified) = NonVirtualSetBoundsCore()
         Private _fixing As Boolean
+
+        Private Shared Function NonVirtualSetBoundsCore() As Action(Of Control, Integer, Integer, Integer, Integer, BoundsSpecified)
+            Dim m As New Reflection.Emit.DynamicMethod("SetBoundsCore", Nothing, {GetType(Control), GetType(Integer), GetType(Integer), GetType(Integer), GetType(Integer), GetType(BoundsSpecified)}, GetType(GcTextBox), True)
+            Dim il As Reflection.Emit.ILGenerator = m.GetILGenerator()
+            For i As Short = 0 To 5
+                il.Emit(Reflection.Emit.OpCodes.Ldarg, i)
+            Next
+            il.Emit(Reflection.Emit.OpCodes.Call, GetType(Control).GetMethod("SetBoundsCore", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance))
+            il.Emit(Reflection.Emit.OpCodes.Ret)
+            Return CType(m.CreateDelegate(GetType(Action(Of Control, Integer, Integer, Integer, Integer, BoundsSpecified))), Action(Of Control, Integer, Integer, Integer, Integer, BoundsSpecified))
+        End Function
 
         Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
             If Multiline Then
                 MyBase.SetBoundsCore(x, y, width, height, specified)
             ElseIf Not _fixing Then
-                Dim p As IntPtr = GetType(Control).GetMethod("SetBoundsCore", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).MethodHandle.GetFunctionPointer()
-                DirectCast(Activator.CreateInstance(GetType(BoundsSetter), Me, p), BoundsSetter)(x, y, width, height, specified)
+                ControlSetBoundsCore(Me, x, y, width, height, specified)
             End If
         End Sub
 
