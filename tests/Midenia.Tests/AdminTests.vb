@@ -170,4 +170,36 @@ Public Class AdminTests
             End Sub)
         Assert.Equal({"Midenia　のバージョン情報", "禅の至宝", "バージョン 1.00", "Midenia", "Copyright (C) Midenia.", "All rights reserved."}, seen)
     End Sub
+
+    <Fact>
+    Public Sub DefaultClickedBesideANewRowMovesTheDefault()
+        MideniaApp.StartMain()
+        Query("INSERT INTO T811_所蔵者マスタ VALUES (?,?,?,?),(?,?,?,?)", 1, "本堂", 1, 1, 2, "宝物殿", 0, 2)
+        Using f As New f812_所蔵者マスタ
+            f.Show()
+            Dim g As DataGridView = f.DataGridView1
+            Type(g, g.NewRowIndex, 1, "収蔵庫")
+            ' The click on 宝物殿's 既定 box; the new row's box is still unset.
+            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(2, 1)})
+            Assert.Equal(False, g.Rows(0).Cells(2).Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RenameTypedAndSavedAtOnceIsSaved()
+        MideniaApp.StartMain()
+        Query("INSERT INTO T812_委託先マスタ VALUES (?,?,?,?)", 1, "ConsV", 0, 1)
+        Using f As New f813_委託先マスタ
+            f.Show()
+            Dim g As DataGridView = f.DataGridView1
+            g.CurrentCell = g.Rows(0).Cells(1)
+            g.BeginEdit(True)
+            g.EditingControl.Text = "ConsDirect"
+            Answer(Sub()
+                       f.btn保存.Focus()
+                       f.btn保存.PerformClick()
+                   End Sub, Yes)
+        End Using
+        Assert.Equal("ConsDirect", Query("SELECT 委託先名 FROM T812_委託先マスタ"))
+    End Sub
 End Class

@@ -94,7 +94,7 @@ Public Class AuthorLoanTests
     <Fact>
     Public Sub AuthorRenameReachesTreasuresThenPrintsAndIsDeleted()
         StartAdmin()
-        Query("INSERT INTO T200_作者台帳 (作者台帳ID, 作者名, 解説和文, 更新日時) VALUES (7, '雪舟', '画僧', ?)", #1/1/2020#)
+        Query("INSERT INTO T200_作者台帳 (作者台帳ID, 作者名, 解説和文, 更新日時, 展示キャプション英文) VALUES (7, '雪舟', '画僧', ?, ?)", #1/1/2020#, "Sesshu")
         Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 作品名, 作者名) VALUES (1, '山水図', '雪舟|雪舟等楊')")
         mMain.fMainMenu.btn作者一覧.PerformClick()
         Dim ref As New f221_作者参照 With {.MdiParent = mMain.fMain, .RecordId = 7}
@@ -110,12 +110,13 @@ Public Class AuthorLoanTests
         Assert.Equal("拙宗", ref.作者名.Text)
 
         Assert.Equal({"f090 1"}, Shown(Sub() ref.btn印刷.PerformClick()))
-        ' The commentary rows start 0 high: a one-line text grows its row into the report, empty ones stay out.
+        ' The commentary and caption rows start 0 high: a one-line text grows its row into the report, empty ones stay out.
         Dim rpt As New r222_作者詳細 With {.RecordId = 7}
         rpt.Run()
         Dim detail = rpt.Sections.OfType(Of DataDynamics.ActiveReports.Detail)().Single()
         Assert.True(detail.Controls("TextBox5").Visible AndAlso detail.Controls("TextBox5").Height > 0)
         Assert.False(detail.Controls("TextBox6").Visible)
+        Assert.True(detail.Controls("TextBox8").Visible)
         Answer(Sub() ref.btn削除.PerformClick(), {DialogResult.No})
         Assert.Equal(1, CInt(Query("SELECT COUNT(*) FROM T200_作者台帳")))
         Answer(Sub() ref.btn削除.PerformClick(), Yes)
