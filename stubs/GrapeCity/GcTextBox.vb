@@ -161,6 +161,48 @@ Namespace GrapeCity.Win.Editors
             End Get
         End Property
 
+        ' Mono の TextBox は自前の ContextMenu（元に戻す/切り取り…）を持ち、それが ContextMenuStrip より先に出る。フォームのメニューが付いたら外す。
+        Protected Overrides Sub OnContextMenuStripChanged(e As EventArgs)
+            If ContextMenuStrip IsNot Nothing Then ContextMenu = Nothing
+            MyBase.OnContextMenuStripChanged(e)
+        End Sub
+
+        ' Mono の TextBoxBase は 1 行のボックスを文字の高さに固める（SetBoundsCore と、フォント変更・ハンドル作成時の FixupHeight）。
+        ' InputMan のボックスはデザイナの高さで置かれるので、1 行なら Control の SetBoundsCore を直に呼び、固める呼び出しは無視する。
+        Private Shared ReadOnly ControlSetBoundsCore As Action(Of Control, Integer, Integer, Integer, Integer, BoundsSpecified) = NonVirtualSetBoundsCore()
+        Private _fixing As Boolean
+
+        Private Shared Function NonVirtualSetBoundsCore() As Action(Of Control, Integer, Integer, Integer, Integer, BoundsSpecified)
+            Dim m As New Reflection.Emit.DynamicMethod("SetBoundsCore", Nothing, {GetType(Control), GetType(Integer), GetType(Integer), GetType(Integer), GetType(Integer), GetType(BoundsSpecified)}, GetType(GcTextBox), True)
+            Dim il As Reflection.Emit.ILGenerator = m.GetILGenerator()
+            For i As Short = 0 To 5
+                il.Emit(Reflection.Emit.OpCodes.Ldarg, i)
+            Next
+            il.Emit(Reflection.Emit.OpCodes.Call, GetType(Control).GetMethod("SetBoundsCore", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance))
+            il.Emit(Reflection.Emit.OpCodes.Ret)
+            Return CType(m.CreateDelegate(GetType(Action(Of Control, Integer, Integer, Integer, Integer, BoundsSpecified))), Action(Of Control, Integer, Integer, Integer, Integer, BoundsSpecified))
+        End Function
+
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            If Multiline Then
+                MyBase.SetBoundsCore(x, y, width, height, specified)
+            ElseIf Not _fixing Then
+                ControlSetBoundsCore(Me, x, y, width, height, specified)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            _fixing = True
+            MyBase.OnHandleCreated(e)
+            _fixing = False
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            _fixing = True
+            MyBase.OnFontChanged(e)
+            _fixing = False
+        End Sub
+
         Protected Overrides Sub OnEnter(e As EventArgs)
             MyBase.OnEnter(e)
             If HighlightText Then SelectAll()
