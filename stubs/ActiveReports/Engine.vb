@@ -389,6 +389,9 @@ Namespace DataDynamics.ActiveReports
                     Dim inner As New RectangleF(r.X + Padding.Left * dpi / 72, r.Y + Padding.Top * dpi / 72,
                                                 r.Width - (Padding.Left + Padding.Right) * dpi / 72, r.Height - (Padding.Top + Padding.Bottom) * dpi / 72)
                     Using f = Style.PixelFont(dpi), sf = Style.Format(), br As New SolidBrush(Style.Fore)
+                        ' Not clipped, as the installed font's line can be taller or wider than the designed box; a box
+                        ' under two lines of its font high holds one line and is not wrapped.
+                        sf.FormatFlags = StringFormatFlags.NoClip Or If(inner.Height < 2 * f.Size, StringFormatFlags.NoWrap, 0)
                         g.DrawString(s, f, br, inner, sf)
                     End Using
                 Case ItemKind.Borders

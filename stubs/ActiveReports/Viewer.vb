@@ -275,23 +275,34 @@ Namespace DataDynamics.ActiveReports.Viewer
                 first = Math.Max(0, settings.FromPage - 1)
                 last = Math.Min(PageCount - 1, settings.ToPage - 1)
             End If
-            Dim index = first
-            Using pd As New PrintDocument
-                pd.PrinterSettings = settings
-                pd.DocumentName = _document.Name
-                pd.DefaultPageSettings.Landscape = _document.Pages(first).Width > _document.Pages(first).Height
-                AddHandler pd.PrintPage,
-                    Sub(sender As Object, e As PrintPageEventArgs)
-                        Dim page = _document.Pages(index)
-                        Using bmp = page.Render(200)
-                            e.Graphics.DrawImage(bmp, New RectangleF(-e.PageSettings.HardMarginX, -e.PageSettings.HardMarginY, page.Width * 100, page.Height * 100))
-                        End Using
-                        index += 1
-                        e.HasMorePages = index <= last
-                    End Sub
+            Using pd = NewPrintDocument(settings, first, last)
                 pd.Print()
             End Using
         End Sub
+
+        ' Pages first to last on sheets of the first page's size (Mono prints every page on the sheet set before
+        ' printing), the printer's paper of that size where it has one. A landscape page gets that paper turned rather
+        ' than Landscape, for which Mono has CUPS turn the page, and every sheet after the first came out sideways.
+        Friend Function NewPrintDocument(settings As PrinterSettings, first As Integer, last As Integer) As PrintDocument
+            Dim index = first
+            Dim pd As New PrintDocument With {.PrinterSettings = settings, .DocumentName = _document.Name}
+            Dim w = CInt(_document.Pages(first).Width * 100), h = CInt(_document.Pages(first).Height * 100)
+            Dim paper = settings.PaperSizes.Cast(Of PaperSize)().FirstOrDefault(
+                Function(p) Math.Abs(p.Width - Math.Min(w, h)) <= 2 AndAlso Math.Abs(p.Height - Math.Max(w, h)) <= 2)
+            pd.DefaultPageSettings.PaperSize = If(paper Is Nothing, New PaperSize("Custom", w, h),
+                                                  New PaperSize(paper.PaperName, If(w > h, paper.Height, paper.Width), If(w > h, paper.Width, paper.Height)))
+            pd.DefaultPageSettings.Landscape = False
+            AddHandler pd.PrintPage,
+                Sub(sender As Object, e As PrintPageEventArgs)
+                    Dim page = _document.Pages(index)
+                    Using bmp = page.Render(200)
+                        e.Graphics.DrawImage(bmp, New RectangleF(-e.PageSettings.HardMarginX, -e.PageSettings.HardMarginY, page.Width * 100, page.Height * 100))
+                    End Using
+                    index += 1
+                    e.HasMorePages = index <= last
+                End Sub
+            Return pd
+        End Function
 
         ' The area the shown page is drawn in, scrolled when it is larger than the window.
         Private Class PagePanel
