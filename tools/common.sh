@@ -22,3 +22,14 @@ start_xvfb() {
         rm -f "$fd_file"
     fi
 }
+
+# CUPS with its PDF printer, which stands in for a printer (printed pages land as PDF files in ~/PDF).
+# cups_pid is the cupsd started here, if one was.
+start_cups() {
+    cups_pid=
+    if ! lpstat -r 2>/dev/null | grep -q "is running"; then
+        cupsd -f & cups_pid=$!
+        for _ in $(seq 50); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.1; done
+    fi
+    lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF; }
+}

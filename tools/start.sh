@@ -22,9 +22,7 @@ Midenia)
     (exec 3<>/dev/tcp/127.0.0.1/8710) 2>/dev/null || \
         mono "$bin/Registration.exe" 8710 "$bin/registrations.txt" >/dev/null 2>&1 &
     sed -i "s#<value>[^<]*/midenia/register</value>#<value>http://127.0.0.1:8710/midenia/register</value>#" "$bin/Midenia.exe.config"
-    # CUPS with its PDF printer stands in for a printer (files go to ~/PDF).
-    lpstat -r 2>/dev/null | grep -q "is running" || { cupsd; sleep 1; }
-    lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF; }
+    start_cups
     ;;
 *)
     echo "usage: tools/start.sh OnlineBackup|Midenia" >&2; exit 2 ;;

@@ -7,23 +7,18 @@ build_all || exit 1
 xvfb_pid=
 start_xvfb
 "$root/stubs/sftp/sftp.sh" start || exit 1
-# CUPS with its PDF printer, as tools/start.sh sets it up: the print tests hand pages to it (they print nothing).
-cups_pid=
-if ! lpstat -r 2>/dev/null | grep -q "is running"; then
-    cupsd -f & cups_pid=$!
-    for _ in $(seq 50); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.1; done
-fi
-lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF; }
+# The print tests hand pages to the PDF printer (they print nothing).
+start_cups
 cleanup() {
     "$root/stubs/sftp/sftp.sh" stop
     [ -n "$xvfb_pid" ] && kill "$xvfb_pid" 2>/dev/null
     [ -n "$cups_pid" ] && kill "$cups_pid" 2>/dev/null
 }
 trap cleanup EXIT
-runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net48*' | head -n 1)
+runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*/net48/*' | head -n 1)
 status=0 passed=0 failed=0
 for dll in "$root"/tests/*/bin/Debug/net48/*.Tests.dll; do
-    out=$(mono "$runner" "$dll" -noshadow -parallel none 2>&1)
+    out=$(mono "$runner" "$dll" -noshadow -noappdomain -parallel none 2>&1)
     rc=$?
     echo "$out"
     [ $rc -eq 0 ] || status=1

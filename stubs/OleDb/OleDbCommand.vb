@@ -38,9 +38,6 @@ Namespace Global.System.Data.OleDb
         Public Property Connection As OleDbConnection
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal cmdText As String, Optional ByVal connection As OleDbConnection = Nothing)
             CommandText = cmdText
             Me.Connection = connection

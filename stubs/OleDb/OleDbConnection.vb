@@ -8,19 +8,9 @@ Namespace Global.System.Data.OleDb
         Friend 接続 As Global.Mono.Data.Sqlite.SqliteConnection
         Public Property ConnectionString As String
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal connectionString As String)
             Me.ConnectionString = connectionString
         End Sub
-
-        Public ReadOnly Property State As ConnectionState
-            Get
-                If 接続 Is Nothing Then Return ConnectionState.Closed
-                Return 接続.State
-            End Get
-        End Property
 
         ''' <summary>Data Source のファイルを開く（ないときは SQLite が空のファイルを作る）。</summary>
         Public Sub Open()

@@ -9,7 +9,7 @@ Namespace Global.System.Windows.Forms
         Public ReadOnly Property ReadyState As WebBrowserReadyState = WebBrowserReadyState.Uninitialized
         Public ReadOnly Property Document As HtmlDocument
 
-        ' postData が空でなければ POST、空なら GET。additionalHeaders は「名前: 値」の行（CRLF 区切り）
+        ' GET で取得する（呼び出し側の postData は常に空）。additionalHeaders は「名前: 値」の行（CRLF 区切り）
         Public Sub Navigate(ByVal urlString As String, ByVal targetFrameName As String, ByVal postData As Byte(), ByVal additionalHeaders As String)
             _ReadyState = WebBrowserReadyState.Loading
             Dim req As WebRequest = WebRequest.Create(urlString)
@@ -18,13 +18,6 @@ Namespace Global.System.Windows.Forms
                     Dim i As Integer = line.IndexOf(":"c)
                     If i > 0 Then req.Headers(line.Substring(0, i).Trim()) = line.Substring(i + 1).Trim()
                 Next
-            End If
-            If postData IsNot Nothing AndAlso postData.Length > 0 Then
-                req.Method = "POST"
-                req.ContentType = "application/x-www-form-urlencoded"
-                Using s = req.GetRequestStream()
-                    s.Write(postData, 0, postData.Length)
-                End Using
             End If
             Dim html As New HtmlAgilityPack.HtmlDocument()
             Using res = req.GetResponse(), s = res.GetResponseStream()

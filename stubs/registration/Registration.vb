@@ -17,32 +17,23 @@ Module Registration
         Do
             Dim ctx As HttpListenerContext = listener.GetContext()
             Try
-                Dim status As Integer = 200
-                Dim answer As String = "受付完了"
                 Dim body As String
                 Using r As New StreamReader(ctx.Request.InputStream, Encoding.UTF8)
                     body = r.ReadToEnd()
                 End Using
-                If ctx.Request.HttpMethod <> "POST" Then
-                    status = 405 : answer = "POST で送信してください。"
-                ElseIf body.Length = 0 Then
-                    status = 400 : answer = "登録情報がありません。"
-                Else
-                    '受け取った項目を1行ずつ記録
-                    Dim sb As New StringBuilder
-                    sb.AppendLine("[" & DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss") & "] " & ctx.Request.Url.AbsolutePath)
-                    For Each pair As String In body.Split("&"c)
-                        Dim kv As String() = pair.Split(New Char() {"="c}, 2)
-                        sb.AppendLine(WebUtility.UrlDecode(kv(0)) & "=" & If(kv.Length > 1, WebUtility.UrlDecode(kv(1)), ""))
-                    Next
-                    IO.File.AppendAllText(file, sb.ToString() & Environment.NewLine, New UTF8Encoding(False))
-                End If
-                Dim bytes As Byte() = Encoding.UTF8.GetBytes(answer)
-                ctx.Response.StatusCode = status
+                '受け取った項目を1行ずつ記録
+                Dim sb As New StringBuilder
+                sb.AppendLine("[" & DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss") & "] " & ctx.Request.Url.AbsolutePath)
+                For Each pair As String In body.Split("&"c)
+                    Dim kv As String() = pair.Split(New Char() {"="c}, 2)
+                    sb.AppendLine(WebUtility.UrlDecode(kv(0)) & "=" & If(kv.Length > 1, WebUtility.UrlDecode(kv(1)), ""))
+                Next
+                IO.File.AppendAllText(file, sb.ToString() & Environment.NewLine, New UTF8Encoding(False))
+                Dim bytes As Byte() = Encoding.UTF8.GetBytes("受付完了")
                 ctx.Response.ContentType = "text/plain; charset=utf-8"
                 ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
                 ctx.Response.Close()
-                Console.WriteLine(status & " " & ctx.Request.HttpMethod & " " & ctx.Request.Url.AbsolutePath)
+                Console.WriteLine("200 " & ctx.Request.HttpMethod & " " & ctx.Request.Url.AbsolutePath)
             Catch ex As Exception
                 ' A request the listener has already answered (for example 411) leaves the next one unharmed.
                 Console.WriteLine("error: " & ex.Message)

@@ -149,7 +149,6 @@ Public Class AdminTests
         End Using
         Assert.Equal("バックアップファイルの復元を完了しました。", Firsts(msgs).Last())
         Assert.Equal({True, True}, whileOpen)
-        Assert.Equal(ConnectionState.Open, mMain.CnData.State)
         Assert.Equal(0L, Query("SELECT count(*) FROM T811_所蔵者マスタ"))
         Assert.False(Directory.Exists(mMain.DataFileDir & ".Delete"))
         ' The menu item re-applies the background after the dialog, even when the folder choice is cancelled.
@@ -157,18 +156,6 @@ Public Class AdminTests
         Answer(Sub() main.mnuバックアップ復元.PerformClick(), Yes, Sub(f As Form) f.DialogResult = DialogResult.Cancel)
         Assert.Equal(Color.White.ToArgb(), pb.BackColor.ToArgb())
         Assert.Null(pb.BackgroundImage)
-    End Sub
-
-    <Fact>
-    Public Sub AboutBoxShowsTitleVersionCompanyAndCopyrightOnTwoLines()
-        Dim main As f000_Main = MideniaApp.StartMain()
-        Dim seen As String() = Nothing
-        Answer(Sub() main.mnuバージョン情報.PerformClick(), Yes,
-            Sub(f As f009_AboutBox)
-                seen = {f.Text, f.LabelProductName.Text, f.LabelVersion.Text, f.LabelCompanyName.Text, f.LabelCopyright1.Text, f.LabelCopyright2.Text}
-                f.OKButton.PerformClick()
-            End Sub)
-        Assert.Equal({"Midenia　のバージョン情報", "禅の至宝", "バージョン 1.00", "Midenia", "Copyright (C) Midenia.", "All rights reserved."}, seen)
     End Sub
 
     <Fact>

@@ -78,7 +78,7 @@ Public Class AuthorLoanTests
     Public Sub AuthorListPagesByFifty()
         StartAdmin()
         For i = 1 To 55
-            Query("INSERT INTO T200_作者台帳 (作者台帳ID, 作者名, 作者名かな) VALUES (" & i & ", '作者" & i.ToString("00") & "', 'さくしゃ" & i.ToString("00") & "')")
+            Query("INSERT INTO T200_作者台帳 (作者台帳ID, 作者名, 作者名かな) VALUES (?, ?, ?)", i, "作者" & i.ToString("00"), "さくしゃ" & i.ToString("00"))
         Next
         mMain.fMainMenu.btn作者一覧.PerformClick()
         Dim list As f211_作者一覧 = Open(Of f211_作者一覧)()

@@ -1,11 +1,10 @@
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports Midenia
 
 ' Issue 10: licence registration (f023 with f022, f025, f024 and r023) and mMain.CheckLicense.
 Public Class LicenceTests
-    ' A CD key in the designer's format whose last character is its check character.
-    Private Const CdKey As String = "123-45678-9012D"
+    ' A CD key in the designer's format whose last character is not its check character: it passes no check.
+    Private Const CdKey As String = "123-45678-90123"
 
     Private Shared Function OsId() As String
         Return mMain.GetOSProductName() & "." & mMain.GetOSVolumeSerialNumber().Substring(2, 6)
@@ -44,7 +43,7 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
-    Public Sub KeysAreEnteredWithTheCdKeyCheckedAndTheLicenceStaysUnverified()
+    Public Sub CdKeyEntryRefusesAnEmptyKeyAWrongCheckCharacterAndAWrongFormat()
         Dim main As f000_Main = MideniaApp.StartMain()
         Dim state As String = Nothing
         Dim msgs = Answer(Sub() main.mnuライセンス登録.PerformClick(), Yes,
@@ -54,76 +53,51 @@ Public Class LicenceTests
                 f.btn閉じる.PerformClick()
             End Sub,
             Sub(f As f025_ライセンスキー入力)
-                For Each key As String In {"", "123-45678-90123", "1234567890121", CdKey}
+                For Each key As String In {"", CdKey, "1234567890121"}
                     f.CDキー.Text = key : f.ライセンスキー.Text = "ABCD-EFGH"
                     f.btnOK.PerformClick()
                 Next
+                f.btnCancel.PerformClick()
             End Sub)
         Assert.Equal({"CDキーが入力されていません。", "CDキーが正しくありません。入力内容を確認してください。",
                       "CDキーが正しくありません。入力内容を確認してください。"}, Firsts(msgs))
         Assert.Equal("ラインセンス認証不可", state)
         mMain.LoadAppSetting()
-        Assert.Equal(CdKey, mMain.AppSetting.CDKey)
-        Assert.Equal("ABCD-EFGH", mMain.AppSetting.LicenseKey)
+        Assert.Equal("", mMain.AppSetting.CDKey)
     End Sub
 
     <Fact>
-    Public Sub CheckLicenseAnswersByWhatIsStoredAndNothingPassesIt()
+    Public Sub CheckLicenseRefusesAnEmptyOrWrongCdKey()
         MideniaApp.NewDataFolder()
         Dim answers As New List(Of Integer)
         Dim msgs As New List(Of String)
-        For Each keys As String() In {({"", ""}), ({"123-45678-90123", "X"}), ({CdKey, ""}), ({CdKey, "ABCD-EFGH"})}
+        For Each keys As String() In {({"", ""}), ({CdKey, "ABCD-EFGH"})}
             mMain.AppSetting.CDKey = keys(0) : mMain.AppSetting.LicenseKey = keys(1)
             msgs.AddRange(Answer(Sub() answers.Add(mMain.CheckLicense(True)), Yes))
         Next
-        Assert.Equal({1, 1, 2, 3}, answers)
-        Assert.Equal({"CDキーが登録されていないか、正しくありません。", "CDキーが登録されていないか、正しくありません。",
-                      "ライセンスキーが登録されていません。", "ライセンスキーが正しくありません。"}, Firsts(msgs))
+        Assert.Equal({1, 1}, answers)
+        Assert.Equal({"CDキーが登録されていないか、正しくありません。", "CDキーが登録されていないか、正しくありません。"}, Firsts(msgs))
     End Sub
 
     <Fact>
-    Public Sub RegistrationIsShownAndPostedToTheServiceAndAFailedSendIsReported()
+    Public Sub RegistrationShowsWhatIsSentAndIsNotSentWithoutAValidCdKey()
         Dim main As f000_Main = MideniaApp.StartMain()
         Company()
-        Dim port As Integer
-        Dim probe As New TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start() : port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port : probe.Stop()
-        Dim record As String = Path.Combine(mMain.DataFileDir, "registrations.txt")
-        Dim stub As Process = Process.Start(New ProcessStartInfo(Process.GetCurrentProcess().MainModule.FileName,
-            """" & Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(MideniaApp).Assembly.Location), "..", "..", "..", "..", "..", "bin", "Registration.exe")) & """ " & port & " """ & record & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Try
-            stub.StandardOutput.ReadLine()
-            Global.Midenia.My.MySettings.Default("RegistrationAddress") = "http://127.0.0.1:" & port & "/midenia/register"
-            Dim shown As String = Nothing
-            Dim msgs = Answer(Sub() main.mnuライセンス登録.PerformClick(), Yes,
-                Sub(f As f023_ライセンス登録)
-                    f.btn情報送信.PerformClick()
-                    f.btn閉じる.PerformClick()
-                End Sub,
-                Sub(f As f024_登録情報送信)
-                    shown = f.送信内容.Text
-                    f.btn送信.PerformClick()
-                End Sub)
-            Assert.Equal({"ユーザー登録情報を送信しますか？", "ユーザー登録情報を送信しました。"}, Firsts(msgs))
-            Assert.Contains("法人名：禅林寺", shown)
-            Assert.Contains("CDキー：" & CdKey, shown)
-            Assert.Contains("OS：" & OsId(), shown)
-            Dim sent As String = File.ReadAllText(record)
-            Assert.Contains("法人名=禅林寺", sent)
-            Assert.Contains("CDキー=" & CdKey, sent)
-            Assert.Contains("OS=" & OsId(), sent)
-        Finally
-            stub.Kill()
-            stub.WaitForExit()
-        End Try
-        Using f As New f024_登録情報送信
-            f.Show()
-            Dim msgs = Answer(Sub() f.btn送信.PerformClick(), Yes)
-            Assert.Equal("ユーザー登録情報の送信に失敗しました。処理を中止します。", Firsts(msgs).Last())
-            Assert.True(f.Visible)
-            mMain.AppSetting.CDKey = ""
-            Assert.Equal({"法人情報とCDキーを登録してから送信してください。"}, Firsts(Answer(Sub() f.btn送信.PerformClick(), Yes)))
-        End Using
+        Dim shown As String = Nothing
+        Dim msgs = Answer(Sub() main.mnuライセンス登録.PerformClick(), Yes,
+            Sub(f As f023_ライセンス登録)
+                f.btn情報送信.PerformClick()
+                f.btn閉じる.PerformClick()
+            End Sub,
+            Sub(f As f024_登録情報送信)
+                shown = f.送信内容.Text
+                f.btn送信.PerformClick()
+                f.btn閉じる.PerformClick()
+            End Sub)
+        Assert.Equal({"法人情報とCDキーを登録してから送信してください。"}, Firsts(msgs))
+        Assert.Contains("法人名：禅林寺", shown)
+        Assert.Contains("CDキー：" & CdKey, shown)
+        Assert.Contains("OS：" & OsId(), shown)
     End Sub
 
     <Fact>

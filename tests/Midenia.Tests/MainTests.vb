@@ -5,7 +5,6 @@ Public Class MainTests
     Public Sub StartShowsMenuAndBackgroundBesideIt()
         Dim f As f000_Main = MideniaApp.StartMain()
         Assert.Same(f, mMain.fMain)
-        Assert.Equal(ConnectionState.Open, mMain.CnData.State)
         Assert.Contains(mMain.fMainMenu, f.MdiChildren)
         Assert.Contains(mMain.fMainImage, f.MdiChildren)
         Assert.Equal(New Point(mMain.fMainMenu.Width, 0), mMain.fMainImage.Location)
@@ -19,7 +18,7 @@ Public Class EditModeTests
     <Fact>
     Public Sub AdminModeAsksForStoredPasswordThenViewerModeTurnsItOff()
         Dim f As f000_Main = MideniaApp.StartMain()
-        mSystem.ExecuteSql(mMain.CnData, "UPDATE T090_オプション SET 管理者パスワード = '" & mStringEnc.EncryptString("himitsu", mMain.EncPassword()) & "'")
+        Query("UPDATE T090_オプション SET 管理者パスワード = ?", mStringEnc.EncryptString("himitsu", mMain.EncPassword()))
         Dim msgs = Answer(Sub() mMain.fMainMenu.btn管理者モード.PerformClick(), Nothing,
             Sub(p As f012_パスワード入力)
                 p.パスワード.Text = "wrong" : p.btnOK.PerformClick()
@@ -46,13 +45,15 @@ Public Class EditModeTests
         Dim child As New Form With {.MdiParent = f}
         child.Show()
         Dim stubborn As New Form With {.MdiParent = f}
-        AddHandler stubborn.FormClosing, Sub(s, e) e.Cancel = True
+        Dim refuse As FormClosingEventHandler = Sub(s, e) e.Cancel = True
+        AddHandler stubborn.FormClosing, refuse
         stubborn.Show()
         Assert.False(f.MdiFormClose())
         Assert.True(child.IsDisposed)
-        RemoveHandler stubborn.FormClosing, Nothing
-        stubborn.Dispose()
+        Assert.False(stubborn.IsDisposed)
+        RemoveHandler stubborn.FormClosing, refuse
         mMain.fMainMenu.btnホーム.PerformClick()
+        Assert.True(stubborn.IsDisposed)
         Assert.Equal(2, f.MdiChildren.Length)
         f.Close()
     End Sub

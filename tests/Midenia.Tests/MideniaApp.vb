@@ -11,7 +11,7 @@ Public Module MideniaApp
         Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(dir, mMain.DataFileName))
             cn.Open()
             Using cmd As Mono.Data.Sqlite.SqliteCommand = cn.CreateCommand()
-                cmd.CommandText = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Midenia.sql"))
+                cmd.CommandText = File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(MideniaApp).Assembly.Location), "Midenia.sql"))
                 cmd.ExecuteNonQuery()
             End Using
         End Using

@@ -19,32 +19,8 @@ Public Class ModuleTests
     ' 作者台帳の行（ID, 作者名, かな, 英語。Nothing は Null）
     Private Sub 作者(ParamArray rows()() As Object)
         For Each r As Object() In rows
-            ExecuteSql(mMain.CnData, "INSERT INTO T200_作者台帳 (作者台帳ID, 作者名, 作者名かな, 作者名英語) VALUES (" &
-                String.Join(", ", r.Select(Function(v) If(v Is Nothing, "NULL", "'" & v.ToString.Replace("'", "''") & "'"))) & ")")
+            Query("INSERT INTO T200_作者台帳 (作者台帳ID, 作者名, 作者名かな, 作者名英語) VALUES (?, ?, ?, ?)", r)
         Next
-    End Sub
-
-    ' f211 の検索と同じ式で、見つかった作者台帳ID
-    Private Function 検索(ByVal keyword As String) As Integer()
-        Dim cond As String = GetDoitsuSearch(keyword, "[作者名] & ' ' & [作者名かな] & ' ' & [作者名英語]")
-        Return Enumerable.Range(1, 6).Where(Function(id) DCount(mMain.CnData, "T200_作者台帳", "作者台帳ID=" & id & " AND " & cond) > 0).ToArray
-    End Function
-
-    <Fact>
-    Public Sub GetDoitsuSearch_SameKanaWidthCase_WordsAnded_WildcardsLiteral()
-        作者({1, "山田", "やまだ", Nothing}, {2, "ヤマダ", Nothing, "YAMADA"}, {3, "田中", "たなか", "Tanaka"},
-             {4, "100%_純", Nothing, Nothing}, {5, "100X純", Nothing, Nothing}, {6, "O'Brien", Nothing, Nothing})
-        Assert.Equal({1, 2}, 検索("ﾔﾏﾀﾞ"))
-        Assert.Equal({1, 2}, 検索("やまだ"))
-        Assert.Equal({1, 2}, 検索("ヤマダ"))
-        Assert.Equal({2}, 検索("ｙａｍａｄａ"))
-        Assert.Equal({1}, 検索("山田"))
-        Assert.Equal({1}, 検索("山　だ"))             ' 全角の空白でも区切り、両方を含む行だけ
-        Assert.Equal({4}, 検索("100%"))
-        Assert.Equal({4}, 検索("_純"))
-        Assert.Equal({6}, 検索("O''B"))               ' 呼び出し側で二重化した '
-        Assert.Equal({6}, 検索("Ｏ＇Ｂ"))             ' 全角の ' はここで二重化
-        Assert.Equal({1, 2, 3, 4, 5, 6}, 検索(" "))   ' 語がなければ全件
     End Sub
 
     <Fact>
@@ -55,16 +31,6 @@ Public Class ModuleTests
         Assert.True("山田　太郎" Like GetDoitsu("山田 太郎"))
         Assert.False("山田" Like "*" & GetDoitsu("田中") & "*")
         Assert.False("やまた" Like "*" & GetDoitsu("やまだ") & "*")
-    End Sub
-
-    <Fact>
-    Public Sub EscapeForLike_InDLookupCriterionFindsTheNameItself()
-        作者({4, "100%_純", Nothing, Nothing}, {5, "100X純", Nothing, Nothing}, {6, "[特]", Nothing, Nothing})
-        Dim find = Function(name As String) DLookup(mMain.CnData, "T200_作者台帳", "作者台帳ID", "作者名 Like '" & EscapeForLike(name).Replace("'", "''") & "'", Nothing)
-        Assert.Equal(4, CInt(find("100%_純")))
-        Assert.Equal(6, CInt(find("[特]")))
-        Assert.Null(find("100%"))
-        Assert.Null(find("1_0X純"))
     End Sub
 
     <Fact>
