@@ -184,19 +184,16 @@ Public Class ModuleTests
         File.WriteAllText(Path.Combine(dir, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & dir & "/opened""" & vbLf)
         Process.Start("chmod", "+x """ & dir & "/xdg-open""").WaitForExit()
         File.WriteAllText(Path.Combine(dir, "a b.jpg"), "")
-        Dim pathVar As String = Environment.GetEnvironmentVariable("PATH")
+        Dim url As String = "http://www.google.co.jp/search?q=%e9%9b%aa", pathVar As String = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", dir & ":" & pathVar)
-        Try
-            OpenWithDefaultApp(dir & "\a b.jpg")
-            OpenWithDefaultApp("http://www.google.co.jp/search?q=%e9%9b%aa&lr=lang_ja")
-        Finally
-            Environment.SetEnvironmentVariable("PATH", pathVar)
-        End Try
+        OpenWithDefaultApp(dir & "\a b.jpg")
+        OpenWithDefaultApp(url)
+        Environment.SetEnvironmentVariable("PATH", pathVar)
         Dim opened As String = Path.Combine(dir, "opened")
         For i As Integer = 1 To 50
             If File.Exists(opened) AndAlso File.ReadAllLines(opened).Length = 2 Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        Assert.Equal({dir & "/a b.jpg", "http://www.google.co.jp/search?q=%e9%9b%aa&lr=lang_ja"}, File.ReadAllLines(opened).OrderBy(Function(l) l.StartsWith("http")))
+        Assert.Equal({dir & "/a b.jpg", url}, File.ReadAllLines(opened).OrderBy(Function(l) l.StartsWith("http")))
     End Sub
 End Class

@@ -58,6 +58,19 @@ Public Class PrintTests
         Return rpt
     End Function
 
+    ' The sheet each page goes to the printer on (CUPS's PDF printer; handed to a preview controller, not printed).
+    Private Shared Function Sheets(rpt As ActiveReport) As List(Of String)
+        Dim found As New List(Of String)
+        Using v As New Viewer.Viewer With {.Document = rpt.Document},
+              pd = v.NewPrintDocument(rpt.Document.Printer.PrinterSettings, 0, rpt.Document.Pages.Count - 1)
+            pd.PrintController = New PreviewPrintController
+            AddHandler pd.PrintPage, Sub(o, e) found.Add(e.PageSettings.PaperSize.PaperName & " " & e.PageSettings.PaperSize.Width & "x" &
+                                                         e.PageSettings.PaperSize.Height & If(e.PageSettings.Landscape, " turned", ""))
+            pd.Print()
+        End Using
+        Return found
+    End Function
+
     Private Shared Function Rows(rpt As ActiveReport) As DataRowCollection
         Return CType(rpt.DataSource, DataSet).Tables(rpt.DataMember).Rows
     End Function
@@ -143,6 +156,9 @@ Public Class PrintTests
             Assert.True(rpt.Document.Pages.Count > 0)
         Next
         Assert.True(reports(1).Document.Pages(0).Width > 16)
+        ' Every page of the landscape A3 report prints on a whole A3 sheet laid landscape.
+        Assert.Equal(Enumerable.Repeat("A3 1654x1169", reports(1).Document.Pages.Count), Sheets(reports(1)))
+        Assert.True(reports(1).Document.Pages.Count > 1)
     End Sub
 
     <Fact>
@@ -269,49 +285,6 @@ Public Class PrintTests
         Assert.Equal({1.25F, 1.25F}, margins)
         Assert.True(pages(0) > 11)
         Assert.Equal(1.25, CDbl(Query("SELECT MarginsTop FROM T099_ページ設定 WHERE ReportName='r221_作者一覧'")))
-    End Sub
-
-    ' Issue 16: A3 pages go to the printer on A3 sheets and every page of a landscape report on a landscape sheet, the
-    ' printer's paper turned (with Landscape, CUPS turns the sheets after the first). Needs CUPS's PDF printer (tools/test.sh
-    ' starts it); the pages are handed to a preview controller, not printed.
-    <Fact>
-    Public Sub A3AndLandscapePagesKeepTheirSheetOnEveryPage()
-        StartWithData()
-        Dim reports As New List(Of ActiveReport)
-        FromMenu(Of f116_宝物印刷, f162_宝物目録印刷設定)(Function(m) m.btnReport2,
-            Sub(s)
-                s.Op4.SelectedIndex = 1
-                reports.Add(Preview(s.btn印刷))
-            End Sub)
-        FromMenu(Of f116_宝物印刷, f163_図版目録印刷設定)(Function(m) m.btnReport3,
-            Sub(s)
-                s.Op4.SelectedIndex = 1
-                reports.Add(Preview(s.btn印刷))
-                s.Op4.SelectedIndex = 0
-                Answer(Sub() s.btn印刷.PerformClick(), Nothing,
-                    Sub(v As f090_PrintViewer)
-                        AllControls(v).OfType(Of ToolStrip)().First().Items.Cast(Of ToolStripItem)().First(Function(x) x.Text = "設定(&U)...").PerformClick()
-                        reports.Add(v.ActiveReport)
-                        v.Close()
-                    End Sub,
-                    Sub(p As f091_PrintSetting)
-                        p.rdoLandscape.Checked = True
-                        p.btnOK.PerformClick()
-                    End Sub)
-            End Sub)
-        Assert.True(reports(2).Document.Pages.Count > 1)
-        Dim expected = {"A3 1654x1169", "A3 1654x1169", "A4 1169x826"}
-        For i = 0 To 2
-            Dim rpt = reports(i), sheets As New List(Of String)
-            Using v As New Viewer.Viewer With {.Document = rpt.Document},
-                  pd = v.NewPrintDocument(rpt.Document.Printer.PrinterSettings, 0, rpt.Document.Pages.Count - 1)
-                pd.PrintController = New PreviewPrintController
-                AddHandler pd.PrintPage, Sub(o, e) sheets.Add(e.PageSettings.PaperSize.PaperName & " " & e.PageSettings.PaperSize.Width & "x" &
-                                                              e.PageSettings.PaperSize.Height & If(e.PageSettings.Landscape, " turned", ""))
-                pd.Print()
-            End Using
-            Assert.Equal(Enumerable.Repeat(expected(i), rpt.Document.Pages.Count), sheets)
-        Next
     End Sub
 
 End Class

@@ -72,11 +72,7 @@ Public Class JobTests
     Public Sub BackUpNowZipsEncryptsUploadsAndKeepsFiveBackups()
         File.WriteAllBytes(Path.Combine(data, "a.mdb"), Enumerable.Range(0, 70000).Select(Function(i) CByte(i Mod 251)).ToArray())
         File.WriteAllText(Path.Combine(data, "sub", "b.txt"), "b")
-        Dim con As New Rebex.Net.Sftp() ' a fresh account's list, as fBackup and fRestore read it, is there and empty
-        con.Connect(mMain.ServerAddress, mMain.ServerPort)
-        con.Login("s1b00001", "s1obk-stand-in-pw")
-        Assert.Empty(con.GetList(Remote & "/info"))
-        con.Disconnect()
+        Assert.Empty(Directory.GetFiles(Remote & "/info")) ' a fresh account's backup list, which fBackup and fRestore read
         Assert.Empty(BackUp())
         Dim a As String = RemoteFile("a.mdb")
         Assert.Equal("a.mdb." & File.GetLastWriteTime(Path.Combine(data, "a.mdb")).ToString("yyyyMMddHHmmssfff") & "-70000", Path.GetFileName(a))
