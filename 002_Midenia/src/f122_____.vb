@@ -514,6 +514,7 @@ Partial Public Class f122_宝物編集
     Private Sub SetFileRowHeight()
         flpRow4A.Height = pnlファイル0.Height * FileCnt + pnlFileAdd.Height
         lblファイル.Height = flpRow4A.Height - lblファイル.Margin.Top - lblファイル.Margin.Bottom
+        pnlFooter_Layout(Nothing, Nothing)
     End Sub
 
     ''' <summary>ファイルを添付ファイル行に加える。画像なら大きさと解像度、縮小画像を添える。</summary>

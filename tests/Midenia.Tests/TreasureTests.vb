@@ -130,14 +130,17 @@ Public Class TreasureTests
         Assert.Equal(0, mSystem.DCount(mMain.CnData, "T100_宝物台帳", Nothing))
 
         ' Files: a second file of the same name is refused; removing the first row moves the next up.
+        ' The scrolled panel follows the file rows, so the footer stays within reach.
         Dim files() As String = NewFiles()
         DropFiles(f, files)
+        Assert.Equal(f.pnlFooter.Bottom, f.pnlOuter.Height)
         Assert.Contains("memo.txt", Answer(Sub() DropFiles(f, files(1)), Yes)(0))
         f.btnファイル削除0.PerformClick()
         Assert.Equal("memo.txt", f.ファイル名0.Text)
         Assert.Null(mSystem.GetControl(f, "pnlファイル1"))
         f.btnファイル削除0.PerformClick()
         Assert.False(f.pnlファイル0.Visible)
+        Assert.Equal(f.pnlFooter.Bottom, f.pnlOuter.Height)
 
         ' Unsaved change: answering No keeps the editor open, Yes drops the changes.
         f.作品名.Text = "x"
