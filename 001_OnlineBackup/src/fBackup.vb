@@ -19,8 +19,10 @@ Public Class fBackup
             Dim retsr As New System.IO.StreamReader(tempfn)
             Dim retstr As String = retsr.ReadLine()
             retsr.Close()
+            System.IO.File.Delete(tempfn)
             Return retstr
         Else
+            System.IO.File.Delete(tempfn)
             Return ""
         End If
     End Function
@@ -206,8 +208,17 @@ Public Class fBackup
                 Environment.Exit(0)
             End Try
 
-            SftpCon.DeleteFile(BkRemoteDirectory + "/info/" + lvBackupList.SelectedItems(0).SubItems(1).Text)
-            SftpCon.DeleteFile(BkRemoteDirectory + "/list/" + lvBackupList.SelectedItems(0).SubItems(1).Text)
+            Try
+                SftpCon.DeleteFile(BkRemoteDirectory + "/info/" + lvBackupList.SelectedItems(0).SubItems(1).Text)
+                SftpCon.DeleteFile(BkRemoteDirectory + "/list/" + lvBackupList.SelectedItems(0).SubItems(1).Text)
+            Catch ex As Exception
+                strMsg = "バックアップファイルの削除に失敗しました。" + _
+                    Environment.NewLine + Environment.NewLine + _
+                    "エラー内容：" + ex.Message
+                MessageBox.Show(strMsg, "禅の至宝オンラインバックアップ：エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Try : SftpCon.Disconnect() : Catch ex2 As Exception : End Try
+                Exit Sub
+            End Try
 
             Try : SftpCon.Disconnect() : Catch ex As Exception : End Try
 
