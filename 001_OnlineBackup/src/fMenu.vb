@@ -20,6 +20,7 @@ Public Class fMenu
             ret = ""
         End If
 
+        File.Delete(tempf)
         Return ret
     End Function
 
@@ -118,6 +119,7 @@ Public Class fMenu
                 End If
             End If
 
+            wb.Dispose()
             wb = Nothing
 
         Catch ex As Exception

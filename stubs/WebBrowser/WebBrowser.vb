@@ -6,6 +6,7 @@ Imports System.Net
 Namespace Global.System.Windows.Forms
 
     Public Class WebBrowser
+        Inherits Global.System.ComponentModel.Component
         Public ReadOnly Property ReadyState As WebBrowserReadyState = WebBrowserReadyState.Uninitialized
         Public ReadOnly Property Document As HtmlDocument
 
