@@ -28,8 +28,10 @@ Public Class fRestore
             Dim sr As New StreamReader(tmp)
             Dim RetVal As String = sr.ReadLine()
             sr.Close()
+            File.Delete(tmp)
             Return RetVal
         Else
+            File.Delete(tmp)
             Return ""
         End If
     End Function
