@@ -40,25 +40,32 @@ Module mFileEnc
             New CryptoStream(fsEncrypt, encryptor, System.Security.Cryptography.CryptoStreamMode.Write)
 
         '読み込むファイルを開く
-        Dim fsSource As System.IO.FileStream = _
-            New System.IO.FileStream(sourceFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+        Dim fsSource As System.IO.FileStream = Nothing
+        Try
+            fsSource = _
+                New System.IO.FileStream(sourceFile, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
-        'ファイルからデータを読み込み暗号化してストリームに書き込む
-        Dim data As Byte() = New Byte(1023) {}
-        Do
-            'ファイルから1024バイト読み込む
-            Dim len As Integer = fsSource.Read(data, 0, data.Length)
-            'データファイルの最後まで読み込んだ時は終了
-            If len = 0 Then Exit Do
-            '暗号化してストリームに書き込む
-            cryptStream.Write(data, 0, len)
-        Loop 'まだデータがある時は繰り返し
+            'ファイルからデータを読み込み暗号化してストリームに書き込む
+            Dim data As Byte() = New Byte(1023) {}
+            Do
+                'ファイルから1024バイト読み込む
+                Dim len As Integer = fsSource.Read(data, 0, data.Length)
+                'データファイルの最後まで読み込んだ時は終了
+                If len = 0 Then Exit Do
+                '暗号化してストリームに書き込む
+                cryptStream.Write(data, 0, len)
+            Loop 'まだデータがある時は繰り返し
 
-        '閉じる
-        fsSource.Close()
-        cryptStream.Close()
-        encryptor.Dispose()
-        fsEncrypt.Close()
+        Finally
+            '閉じる
+            If fsSource IsNot Nothing Then fsSource.Close()
+            Try
+                cryptStream.Close()
+            Finally
+                encryptor.Dispose()
+                fsEncrypt.Close()
+            End Try
+        End Try
     End Sub
 
     Public Sub DecryptFile(ByVal sourceFile As String, _
@@ -87,24 +94,31 @@ Module mFileEnc
             New CryptoStream(fsEncrypt, decryptor, System.Security.Cryptography.CryptoStreamMode.Read)
 
         '書き込むファイルを開く
-        Dim fsDecrypt As System.IO.FileStream = _
-            New System.IO.FileStream(destFile, System.IO.FileMode.Create, System.IO.FileAccess.Write)
+        Dim fsDecrypt As System.IO.FileStream = Nothing
+        Try
+            fsDecrypt = _
+                New System.IO.FileStream(destFile, System.IO.FileMode.Create, System.IO.FileAccess.Write)
 
-        '暗号化されたデータを復号化してファイルに書き込む
-        Dim data(1023) As Byte
-        Do
-            '復号化されたデータを取得
-            Dim len As Integer = cryptStream.Read(data, 0, data.Length)
-            'データストリームの最後まで読み込んだ時は終了
-            If len = 0 Then Exit Do
-            '復号化されたデータをファイルに書き込む
-            fsDecrypt.Write(data, 0, len)
-        Loop 'まだデータがある時は繰り返し
+            '暗号化されたデータを復号化してファイルに書き込む
+            Dim data(1023) As Byte
+            Do
+                '復号化されたデータを取得
+                Dim len As Integer = cryptStream.Read(data, 0, data.Length)
+                'データストリームの最後まで読み込んだ時は終了
+                If len = 0 Then Exit Do
+                '復号化されたデータをファイルに書き込む
+                fsDecrypt.Write(data, 0, len)
+            Loop 'まだデータがある時は繰り返し
 
-        '閉じる
-        fsDecrypt.Close()
-        cryptStream.Close()
-        decryptor.Dispose()
-        fsEncrypt.Close()
+        Finally
+            '閉じる
+            If fsDecrypt IsNot Nothing Then fsDecrypt.Close()
+            Try
+                cryptStream.Close()
+            Finally
+                decryptor.Dispose()
+                fsEncrypt.Close()
+            End Try
+        End Try
     End Sub
 End Module
