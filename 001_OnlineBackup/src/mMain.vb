@@ -32,9 +32,9 @@ Module mMain
         Try
             If File.Exists(xmlFile) Then
                 Dim xmlSerializer As New System.Xml.Serialization.XmlSerializer(GetType(cAppSetting))
-                Dim fs As New System.IO.FileStream(xmlFile, System.IO.FileMode.Open)
-                AppSetting = DirectCast(xmlSerializer.Deserialize(fs), cAppSetting)
-                fs.Close()
+                Using fs As New System.IO.FileStream(xmlFile, System.IO.FileMode.Open)
+                    AppSetting = DirectCast(xmlSerializer.Deserialize(fs), cAppSetting)
+                End Using
             Else
                 AppSetting = New cAppSetting()
             End If
