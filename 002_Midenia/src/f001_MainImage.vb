@@ -16,12 +16,14 @@ Public Class f001_MainImage
         ' Layout is stored zero-based; the Select in Resize adds 1, so the default 3 means tiling.
         haichiNum = DLookup(CnData, "T090_オプション", "画像配置", , 3)
         '画像設定
+        Dim oldImage As Image = PictureBox1.BackgroundImage
         If System.IO.File.Exists(gazouPath) Then
             ' Image.FromFile keeps the file locked while the image is in use.
             PictureBox1.BackgroundImage = Image.FromFile(gazouPath)
         Else
             PictureBox1.BackgroundImage = Nothing
         End If
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         'アレンジ
         f001_MainImage_Resize(Nothing, Nothing)
     End Sub
