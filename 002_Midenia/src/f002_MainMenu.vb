@@ -71,6 +71,7 @@ Public Class f002_MainMenu
         Dim frmObj As New f811_マスタ設定
 
         frmObj.ShowDialog(Me)
+        frmObj.Dispose()
 
     End Sub
 

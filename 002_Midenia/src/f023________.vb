@@ -40,6 +40,7 @@ Public Class f023_ライセンス登録
     Private Sub btn情報送信_Click(sender As Object, e As EventArgs) Handles btn情報送信.Click
         Dim f24 As New f024_登録情報送信
         f24.ShowDialog(Me)
+        f24.Dispose()
     End Sub
 
     Private Sub btn用紙印刷_Click(sender As Object, e As EventArgs) Handles btn用紙印刷.Click
@@ -49,12 +50,14 @@ Public Class f023_ライセンス登録
         vw.Text = "ユーザー登録票"
         vw.ActiveReport = rpt
         vw.ShowDialog()
+        vw.Dispose()
     End Sub
 
     Private Sub キー登録_Click(sender As Object, e As EventArgs) Handles キー登録.Click
         Dim f021 As New f025_ライセンスキー入力
         ' ShowDialog blocks, so the refresh below runs only after this dialog closes.
         f021.ShowDialog(Me)
+        f021.Dispose()
         ライセンス情報表示()
     End Sub
 
@@ -62,6 +65,7 @@ Public Class f023_ライセンス登録
         Dim fB As New f022_法人情報編集
         ' As above, the display is reloaded after the edit dialog closes.
         fB.ShowDialog(Me)
+        fB.Dispose()
         ライセンス情報表示()
     End Sub
 

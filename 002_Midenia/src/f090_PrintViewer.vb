@@ -215,6 +215,7 @@ Public Class f090_PrintViewer
                         ' with them.
                         Me._ActiveReport.Run()
                     End If
+                    prSetF.Dispose()
                 Case 99
                     Me.Close()
             End Select

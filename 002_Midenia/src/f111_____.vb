@@ -310,6 +310,7 @@ Partial Public Class f111_宝物一覧
     Private Sub btn宝物印刷_Click(sender As System.Object, e As System.EventArgs) Handles btn宝物印刷H.Click, btn宝物印刷F.Click
         Dim f As New f116_宝物印刷
         f.ShowDialog(fMain)
+        f.Dispose()
     End Sub
 
     Private Sub 作品名_MouseEnter(sender As Object, e As System.EventArgs) Handles 作品名.MouseEnter

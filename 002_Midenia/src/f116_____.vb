@@ -38,6 +38,7 @@ Public Class f116_宝物印刷
         ' Modal with this form as owner, so the menu is blocked until the dialog closes and only
         ' one dialog can be open at a time.
         frm.ShowDialog(Me)
+        frm.Dispose()
 
     End Sub
 
@@ -49,6 +50,7 @@ Public Class f116_宝物印刷
 
         Dim frm = New Midenia.f162_宝物目録印刷設定
         frm.ShowDialog(Me)
+        frm.Dispose()
 
     End Sub
 
@@ -60,6 +62,7 @@ Public Class f116_宝物印刷
 
         Dim frm = New Midenia.f163_図版目録印刷設定
         frm.ShowDialog(Me)
+        frm.Dispose()
 
     End Sub
 
@@ -70,6 +73,7 @@ Public Class f116_宝物印刷
     Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
         Dim frm = New Midenia.f169_宝物テキスト出力設定
         frm.ShowDialog(Me)
+        frm.Dispose()
     End Sub
 
     '/// <summary>

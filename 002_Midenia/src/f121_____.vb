@@ -126,6 +126,7 @@ ByVal shopObjectType As UInteger, _
         myForm.Text = "宝物詳細情報"
         myForm.ActiveReport = myRpt
         myForm.ShowDialog()
+        myForm.Dispose()
     End Sub
 
     Private Sub btn削除_Click(sender As Object, e As EventArgs) Handles btn削除.Click

@@ -615,6 +615,7 @@ Partial Public Class f122_宝物編集
             f.cSeireki = 文化財指定西暦年
             f.cWareki = 文化財指定和暦年
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             ShowErrorMessage(ex)
         End Try
@@ -626,6 +627,7 @@ Partial Public Class f122_宝物編集
             f.cSeireki = 製作西暦年
             f.cWareki = 製作和暦年
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             ShowErrorMessage(ex)
         End Try

@@ -167,6 +167,7 @@ Public Class f161_宝物台帳印刷設定
             dlg.Text = "宝物一覧情報"
             dlg.ActiveReport = rpt
             dlg.ShowDialog()
+            dlg.Dispose()
 
         Catch ex As Exception
             ShowErrorMessage(ex)

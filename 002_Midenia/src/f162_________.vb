@@ -297,6 +297,7 @@ Public Class f162_宝物目録印刷設定
                     viewer.Text = "宝物目録（A4）"
                     viewer.ActiveReport = r
                     viewer.ShowDialog()
+                    viewer.Dispose()
 
                 Case "A3横長縦書（袋とじ）"
                     Dim r As r123_宝物目録A3袋とじ = New r123_宝物目録A3袋とじ
@@ -317,6 +318,7 @@ Public Class f162_宝物目録印刷設定
                     viewer.Text = "宝物目録（A3袋とじ）"
                     viewer.ActiveReport = r
                     viewer.ShowDialog()
+                    viewer.Dispose()
 
             End Select
 

@@ -410,6 +410,7 @@ Public Class f211_作者一覧
     Private Sub btn作者印刷_Click(sender As System.Object, e As System.EventArgs) Handles btn作者印刷F.Click, btn作者印刷H.Click
         Dim f As New f216_作者印刷
         f.ShowDialog(fMain)
+        f.Dispose()
     End Sub
 
     Private Sub 作者名_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles 作者名.MouseEnter

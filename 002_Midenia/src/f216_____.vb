@@ -11,11 +11,13 @@ Public Class f216_作者印刷
         ' Opened modal with this form as owner, so the menu stays blocked until the setup dialog
         ' closes.
         frm.ShowDialog(Me)
+        frm.Dispose()
     End Sub
 
     Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
         Dim frm As f269_作者テキスト出力設定 = New f269_作者テキスト出力設定
         frm.ShowDialog(Me)
+        frm.Dispose()
     End Sub
 
     ''' <summary>

@@ -116,6 +116,7 @@ Public Class f221_作者参照
         myForm.Text = "作者詳細情報"
         myForm.ActiveReport = myRpt
         myForm.ShowDialog()
+        myForm.Dispose()
     End Sub
 
     Private Sub btn削除_Click(sender As Object, e As EventArgs) Handles btn削除.Click

@@ -246,6 +246,7 @@ Public Class f222_作者編集
             f.cSeireki = 生西暦年
             f.cWareki = 生和暦年
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             ShowErrorMessage(ex)
         End Try
@@ -257,6 +258,7 @@ Public Class f222_作者編集
             f.cSeireki = 没西暦年
             f.cWareki = 没和暦年
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             ShowErrorMessage(ex)
         End Try

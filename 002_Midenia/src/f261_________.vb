@@ -118,6 +118,7 @@ Public Class f261_作者台帳印刷設定
             p.ActiveReport = rpt
             'プレビュー表示
             p.ShowDialog()
+            p.Dispose()
         Catch ex As Exception
             mSystem.ShowErrorMessage(ex)
         End Try

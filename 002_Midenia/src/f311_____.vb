@@ -473,6 +473,7 @@ Public Class f311_貸出一覧
         '印刷中フォームを挟み込む
         Dim fChild As New f316_貸出印刷
         fChild.ShowDialog(mMain.fMain)
+        fChild.Dispose()
     End Sub
 
     Private Sub 貸出件名_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles 貸出件名.MouseEnter

@@ -162,6 +162,7 @@ Public Class f321_貸出参照
         myForm.Text = "貸出詳細情報"
         myForm.ActiveReport = myRpt
         myForm.ShowDialog()
+        myForm.Dispose()
     End Sub
 
     Private Sub btn削除_Click(sender As Object, e As EventArgs) Handles btn削除.Click

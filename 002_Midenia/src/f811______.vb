@@ -16,6 +16,7 @@ Public Class f811_マスタ設定
 
         '子画面として開く
         openForm.ShowDialog(Me)
+        openForm.Dispose()
 
     End Sub
 
@@ -25,6 +26,7 @@ Public Class f811_マスタ設定
 
         '子画面として開く
         openForm.ShowDialog(Me)
+        openForm.Dispose()
 
     End Sub
 
@@ -34,6 +36,7 @@ Public Class f811_マスタ設定
 
         '子画面として開く
         openForm.ShowDialog(Me)
+        openForm.Dispose()
 
     End Sub
 
