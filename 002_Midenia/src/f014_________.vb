@@ -36,7 +36,7 @@ Public Class f014_バックアップ復元
     ''' </summary>
     Private Sub btnOK_Click(sender As System.Object, e As System.EventArgs) Handles btnOK.Click
         Dim Msg As String
-        ' Result stays False if any step throws, and that leads to the failure message below.
+        ' Result is False if any step throws, and that leads to the failure message below.
         Dim Result As Boolean = False
 
         ' 確認メッセージを表示
@@ -53,19 +53,25 @@ Public Class f014_バックアップ復元
 
                 ' バックアップファイルからデータを復元する
                 CopyDirectory(BackupDirecory, Midenia.DataFileDir & ".Restore", False, True)
-                ' The copy goes into .Restore first, so the current data is moved aside only after
-                ' the copy succeeds. Directory.Move throws if the target exists, so a leftover
-                ' .Delete or .Restore folder stops the restore.
-                System.IO.Directory.Move(Midenia.DataFileDir, Midenia.DataFileDir & ".Delete")
-                System.IO.Directory.Move(Midenia.DataFileDir & ".Restore", Midenia.DataFileDir)
 
-                ' バックアップフォルダとデータファイルのフォルダを比較する。
-                Result = CompareDirectory(BackupDirecory, Midenia.DataFileDir)
+                ' バックアップフォルダと復元用にコピーしたフォルダを比較する。
+                Result = CompareDirectory(BackupDirecory, Midenia.DataFileDir & ".Restore")
 
                 ' 比較結果が一致したか
                 If Result Then
-                    ' The old data is removed only when the comparison matches. Otherwise .Delete
-                    ' stays on disk.
+                    ' The copy goes into .Restore first, so the current data is moved aside only after
+                    ' the copy succeeds. Directory.Move throws if the target exists, so a leftover
+                    ' .Delete or .Restore folder stops the restore.
+                    System.IO.Directory.Move(Midenia.DataFileDir, Midenia.DataFileDir & ".Delete")
+                    Try
+                        System.IO.Directory.Move(Midenia.DataFileDir & ".Restore", Midenia.DataFileDir)
+                    Catch
+                        System.IO.Directory.Move(Midenia.DataFileDir & ".Delete", Midenia.DataFileDir)
+                        Throw
+                    End Try
+
+                    ' The old data is removed only when the comparison matches and the restored
+                    ' copy is in place. Otherwise the current data stays live.
                     My.Computer.FileSystem.DeleteDirectory( _
                         Midenia.DataFileDir & ".Delete", _
                         FileIO.UIOption.OnlyErrorDialogs, _
@@ -74,6 +80,7 @@ Public Class f014_バックアップ復元
                 End If
 
             Catch ex As Exception
+                Result = False
                 ShowErrorMessage(ex)
             Finally
                 ' カーソルを元に戻す

@@ -139,6 +139,23 @@ Public Class AdminTests
         Assert.Equal(ImageLayout.Stretch, pb.BackgroundImageLayout)
         Assert.Equal(mMain.fMainImage.Size, pb.Size)
 
+        ' A file left in .Restore by an earlier restore makes the copy differ from the backup: the restore fails and
+        ' the current data stays in place.
+        Directory.CreateDirectory(mMain.DataFileDir & ".Restore")
+        File.WriteAllText(Path.Combine(mMain.DataFileDir & ".Restore", "stale.txt"), "x")
+        Using f As New f014_バックアップ復元
+            f.指定フォルダ.Text = Path.Combine(dest, "JKBACKUP")
+            msgs = Answer(Sub() f.ShowDialog(main), Yes,
+                Sub(x As f014_バックアップ復元)
+                    x.btnOK.PerformClick()
+                    x.btnCancel.PerformClick()
+                End Sub)
+        End Using
+        Assert.Equal("バックアップファイルの復元に失敗しました。処理を中止します。", Firsts(msgs).Last())
+        Assert.Equal(1L, Query("SELECT count(*) FROM T811_所蔵者マスタ"))
+        Assert.False(Directory.Exists(mMain.DataFileDir & ".Delete"))
+        Directory.Delete(mMain.DataFileDir & ".Restore", True)
+
         Using f As New f014_バックアップ復元
             f.指定フォルダ.Text = Path.Combine(dest, "JKBACKUP")
             msgs = Answer(Sub() f.ShowDialog(main), Yes,
