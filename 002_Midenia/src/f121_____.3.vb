@@ -9,6 +9,7 @@ Partial Public Class f121_宝物参照
     ''' </summary>
     Private Sub SetRecord()
 
+        Dim dr As OleDbDataReader = Nothing
         Try
             Dim strSQL As String
             strSQL = "SELECT T100_宝物台帳.*, T803_作品分類マスタ_1.作品分類1, T803_作品分類マスタ_2.作品分類2, T805_国時代マスタ_1.国名, T805_国時代マスタ_2.時代名, T802_文化財指定マスタ.文化財指定名, T801_都道府県マスタ.都道府県名 FROM (((((T100_宝物台帳 LEFT JOIN T803_作品分類マスタ AS T803_作品分類マスタ_1 ON T100_宝物台帳.作品分類1ID = T803_作品分類マスタ_1.作品分類ID) LEFT JOIN T803_作品分類マスタ AS T803_作品分類マスタ_2 ON T100_宝物台帳.作品分類2ID = T803_作品分類マスタ_2.作品分類ID) LEFT JOIN T805_国時代マスタ AS T805_国時代マスタ_1 ON T100_宝物台帳.製作国時代1ID = T805_国時代マスタ_1.国時代ID) LEFT JOIN T805_国時代マスタ AS T805_国時代マスタ_2 ON T100_宝物台帳.製作国時代2ID = T805_国時代マスタ_2.国時代ID) LEFT JOIN T802_文化財指定マスタ ON T100_宝物台帳.文化財指定ID = T802_文化財指定マスタ.文化財指定ID) LEFT JOIN T801_都道府県マスタ ON T100_宝物台帳.文化財指定行政都道府県ID = T801_都道府県マスタ.都道府県ID WHERE (((T100_宝物台帳.宝物台帳ID)=?))"
@@ -16,7 +17,7 @@ Partial Public Class f121_宝物参照
             ' OLE DB binds "?" placeholders by position, not by name, so parameters must be added
             ' in placeholder order.
             cm.Parameters.Add("宝物台帳ID", OleDbType.Integer).Value = RecordId
-            Dim dr As OleDbDataReader = cm.ExecuteReader
+            dr = cm.ExecuteReader
             ' When no ledger row matches, the fields keep their designed contents, but the author,
             ' file and loan sections below still run.
             If dr.Read = True Then
@@ -58,7 +59,7 @@ Partial Public Class f121_宝物参照
                         tAuthor = 作者名0
                         tRole = 作者役割0
                         tAuthor.Text = strTemp(i)
-                        tRole.Text = strTemp2(i)
+                        tRole.Text = If(i < strTemp2.Length, strTemp2(i), "")
                     Else
                         tAuthor = mCopyControl.CopyControl(作者名0)
                         tRole = mCopyControl.CopyControl(作者役割0)
@@ -71,7 +72,7 @@ Partial Public Class f121_宝物参照
                         flpRow1BA.Controls.Add(tAuthor)
                         flpRow1BA.Controls.Add(tRole)
                         tAuthor.Text = strTemp(i)
-                        tRole.Text = strTemp2(i)
+                        tRole.Text = If(i < strTemp2.Length, strTemp2(i), "")
                         '作者名クリックイベント
                         AddHandler tAuthor.MouseClick, AddressOf 作者名_MouseClick
                         Call SetShortcuts(GcShortcut1, tAuthor)
@@ -399,6 +400,8 @@ Partial Public Class f121_宝物参照
         Catch ex As Exception
             ' Any failure shows a message and leaves the form as far as it got.
             ShowErrorMessage(ex)
+        Finally
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
         End Try
 
     End Sub
