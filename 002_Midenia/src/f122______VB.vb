@@ -44,7 +44,7 @@ Partial Public Class f122_宝物編集
 
                 ' Compared down to the second, so fractions of a second in the stored value are
                 ' not treated as another user's change.
-                If RowUpdate.ToString("yyyyMMddhhmmss") <> Col更新日時.ToString("yyyyMMddhhmmss") Then
+                If RowUpdate.ToString("yyyyMMddHHmmss") <> Col更新日時.ToString("yyyyMMddHHmmss") Then
                     MessageBox.Show("この宝物情報は他のユーザーによって変更が加えられたため保存できません。編集画面を閉じた後に改めて編集を行なってください。", "保存不可の確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return
                 End If

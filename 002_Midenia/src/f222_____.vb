@@ -316,9 +316,9 @@ Public Class f222_作者編集
                 ' The hidden 更新日時 box still holds the timestamp read at load, because UpdateRecord
                 ' never writes it back. It is the concurrency token for this check.
                 Dim uz As Date = 更新日時.Text
-                ' Both timestamps are compared as "yyyyMMddhhmmss" strings, so any difference
+                ' Both timestamps are compared as "yyyyMMddHHmmss" strings, so any difference
                 ' below a second never blocks the save.
-                If dt.ToString("yyyyMMddhhmmss") <> uz.ToString("yyyyMMddhhmmss") Then
+                If dt.ToString("yyyyMMddHHmmss") <> uz.ToString("yyyyMMddHHmmss") Then
                     MessageBox.Show("この作者情報は他のユーザーによって変更が加えられたため保存できません。編集画面を閉じた後に改めて編集を行なってください。", _
                                     "保存不可の確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub

@@ -378,7 +378,7 @@ Public Class f322_貸出編集
                 ' The hidden 更新日時 box still holds the timestamp read at load. It is the
                 ' concurrency token for this check.
                 Dim uz As Date = 更新日時.Text
-                If dt.ToString("yyyyMMddhhmmss") <> uz.ToString("yyyyMMddhhmmss") Then
+                If dt.ToString("yyyyMMddHHmmss") <> uz.ToString("yyyyMMddHHmmss") Then
                     MessageBox.Show("この貸出情報は他のユーザーによって変更が加えられたため保存できません。編集画面を閉じた後に改めて編集を行なってください。", _
                                     "保存不可の確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub

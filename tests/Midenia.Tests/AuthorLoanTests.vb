@@ -205,11 +205,11 @@ Public Class AuthorLoanTests
         Assert.Equal(0, CInt(Query("SELECT COUNT(*) FROM T300_貸出台帳")))
         Answer(Sub() ed.Close(), Yes)
 
-        ' Another user saved the loan after this editor read it.
+        ' Another user saved the loan after this editor read it, at the same clock time twelve hours later.
         Query("INSERT INTO T300_貸出台帳 (貸出台帳ID, 貸出件名, 貸出日, 更新日時) VALUES (5, '大阪展', ?, ?)", #1/10/2024#, #1/10/2024 10:00:00 AM#)
         ed = New f322_貸出編集 With {.MdiParent = mMain.fMain, .RecordId = 5}
         ed.Show()
-        Query("UPDATE T300_貸出台帳 SET 更新日時=?", #2/1/2024 9:00:00 AM#)
+        Query("UPDATE T300_貸出台帳 SET 更新日時=?", #1/10/2024 10:00:00 PM#)
         ed.貸出件名.Text = "大阪展２"
         Assert.Contains("他のユーザー", first(Sub() ed.btn保存H.PerformClick())(0))
         Assert.Equal("大阪展", Query("SELECT 貸出件名 FROM T300_貸出台帳"))
