@@ -129,11 +129,11 @@ Public Class f161_宝物台帳印刷設定
 
             da.Update(ds)
 
-            '前画面の一覧を表示
-            Me.Owner.Visible = True
-
         Catch ex As Exception
             ShowErrorMessage(ex)
+        Finally
+            '前画面の一覧を表示
+            Me.Owner.Visible = True
         End Try
     End Sub
     ''' <summary>
