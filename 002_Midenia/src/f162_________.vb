@@ -206,6 +206,7 @@ Public Class f162_宝物目録印刷設定
             Me.Owner.Visible = True
         Catch ex As Exception
             ShowErrorMessage(ex)
+            Me.Owner.Visible = True
         End Try
     End Sub
 
