@@ -108,10 +108,11 @@ Public Class f163_図版目録印刷設定
 
             Da.Update(Ds)
 
-            Me.Owner.Visible = True
         Catch ex As Exception
             mSystem.ShowErrorMessage(ex)
         End Try
+
+        Me.Owner.Visible = True
     End Sub
 
     ''' <summary>
@@ -150,6 +151,7 @@ Public Class f163_図版目録印刷設定
                         Viewer.Text = "図版目録（A4）"
                         Viewer.ActiveReport = Rpt
                         Viewer.ShowDialog()
+                        Viewer.Dispose()
 
                     Case "A3横長縦書（袋とじ）"
                         Dim Rpt As New r124_図版目録A3袋とじ
@@ -164,9 +166,11 @@ Public Class f163_図版目録印刷設定
                         Viewer.Text = "図版目録（A3袋とじ）"
                         Viewer.ActiveReport = Rpt
                         Viewer.ShowDialog()
+                        Viewer.Dispose()
                 End Select
 
             End If
+            f.Dispose()
         Catch ex As Exception
             mSystem.ShowErrorMessage(ex)
         End Try
