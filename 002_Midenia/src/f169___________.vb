@@ -95,7 +95,7 @@ Public Class f169_宝物テキスト出力設定
             Dim ctl As Control
             For Each ctl In grpPrintTarget.Controls
                 ' Every control in grpPrintTarget must be a GcRadioButton. Any other type throws
-                ' here, and then neither the settings nor the owner's visibility are restored.
+                ' here, and then the settings are not saved.
                 If CType(ctl, GrapeCity.Win.Buttons.GcRadioButton).Checked Then
                     dr("Op1") = ctl.Name
                     Exit For
@@ -115,11 +115,11 @@ Public Class f169_宝物テキスト出力設定
             dr("Op2") = strOp2
             da.Update(ds)
 
-            '親フォーム操作
-            Owner.Visible = True
-
         Catch ex As Exception
             mSystem.ShowErrorMessage(ex)
+        Finally
+            '親フォーム操作
+            Owner.Visible = True
         End Try
     End Sub
 
@@ -165,6 +165,7 @@ Public Class f169_宝物テキスト出力設定
                 ' All rows are read in 整理番号 order, and the search-result filter is applied per row
                 ' below.
                 Dim drRc As OleDbDataReader = cmdRc.ExecuteReader
+                Try
                 '内容を設定
                 Dim Item As GrapeCity.Win.Editors.ListItem
                 For Each Item In lstPrintItem.Items
@@ -369,7 +370,9 @@ Public Class f169_宝物テキスト出力設定
                         dt.Rows.Add(drData)
                     End If
                 End While
-                drRc.Close()
+                Finally
+                    drRc.Close()
+                End Try
                 'ファイル出力
                 Dim bolResult As Boolean
                 ' Only a name matching "*.xls" is written as Excel; every other name is written as
