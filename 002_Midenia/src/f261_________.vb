@@ -88,6 +88,7 @@ Public Class f261_作者台帳印刷設定
             Owner.Visible = True
             Exit Sub
         Catch ex As Exception
+            Owner.Visible = True
             mSystem.ShowErrorMessage(ex)
         End Try
     End Sub
