@@ -82,10 +82,10 @@ Public Class f269_作者テキスト出力設定
             Next
             adpData.Update(dstData)
 
-            Me.Owner.Visible = True
-
         Catch ex As Exception
             mSystem.ShowErrorMessage(ex)
+        Finally
+            Me.Owner.Visible = True
         End Try
     End Sub
 
