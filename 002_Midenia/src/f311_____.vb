@@ -370,7 +370,7 @@ Public Class f311_貸出一覧
                 ControlItem = Me.貸出件名
                 NewControl = CopyControl(Me.貸出件名)
                 NewControl.Name = ControlItem.Name & CStr(IC)
-                NewControl.TabIndex = 5 * IC + 1
+                NewControl.TabIndex = 6 * IC + 1
 
                 SetShortcuts(Me.GcShortcut1, NewControl)
 
@@ -384,35 +384,35 @@ Public Class f311_貸出一覧
                 ControlItem = Me.貸出日
                 NewControl = CopyControl(Me.貸出日)
                 NewControl.Name = ControlItem.Name & CStr(IC)
-                NewControl.TabIndex = 5 * IC + 2
+                NewControl.TabIndex = 6 * IC + 2
                 SetShortcuts(Me.GcShortcut1, NewControl)
                 Me.flpItems.Controls.Add(NewControl)
 
                 ControlItem = Me.返却日
                 NewControl = CopyControl(Me.返却日)
                 NewControl.Name = ControlItem.Name & CStr(IC)
-                NewControl.TabIndex = 5 * IC + 3
+                NewControl.TabIndex = 6 * IC + 3
                 SetShortcuts(Me.GcShortcut1, NewControl)
                 Me.flpItems.Controls.Add(NewControl)
 
                 ControlItem = Me.返却済
                 NewControl = CopyControl(Me.返却済)
                 NewControl.Name = ControlItem.Name & CStr(IC)
-                NewControl.TabIndex = 5 * IC + 4
+                NewControl.TabIndex = 6 * IC + 4
                 SetShortcuts(Me.GcShortcut1, NewControl)
                 Me.flpItems.Controls.Add(NewControl)
 
                 ControlItem = Me.貸出点数
                 NewControl = CopyControl(Me.貸出点数)
                 NewControl.Name = ControlItem.Name & CStr(IC)
-                NewControl.TabIndex = 5 * IC + 5
+                NewControl.TabIndex = 6 * IC + 5
                 SetShortcuts(Me.GcShortcut1, NewControl)
                 Me.flpItems.Controls.Add(NewControl)
 
                 ControlItem = Me.貸出金額
                 NewControl = CopyControl(Me.貸出金額)
                 NewControl.Name = ControlItem.Name & CStr(IC)
-                NewControl.TabIndex = 5 * IC + 6
+                NewControl.TabIndex = 6 * IC + 6
                 SetShortcuts(Me.GcShortcut1, NewControl)
                 Me.flpItems.Controls.Add(NewControl)
 
