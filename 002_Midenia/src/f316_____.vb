@@ -8,11 +8,13 @@ Public Class f316_貸出印刷
         Dim f As New f361_貸出台帳印刷設定
         ' Modal, so this menu waits until the settings window closes.
         f.ShowDialog(Me)
+        f.Dispose()
     End Sub
 
     Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
         Dim f As New f369_貸出テキスト出力設定
         f.ShowDialog(Me)
+        f.Dispose()
     End Sub
 
     Private Sub btn閉じる_Click(sender As Object, e As EventArgs) Handles btn閉じる.Click
