@@ -110,10 +110,10 @@ Public Class f361_貸出台帳印刷設定
 
             Da.Update(Ds)
 
-            Me.Owner.Visible = True
-
         Catch ex As Exception
             mSystem.ShowErrorMessage(ex)
+        Finally
+            Me.Owner.Visible = True
         End Try
 
     End Sub
@@ -146,16 +146,18 @@ Public Class f361_貸出台帳印刷設定
             End With
 
             ' PrintViewerのインスタンスを取得
-            Dim Pv As New f090_PrintViewer()
+            Using Pv As New f090_PrintViewer()
 
-            ' タイトルの設定
-            Pv.Text = "貸出一覧情報"
+                ' タイトルの設定
+                Pv.Text = "貸出一覧情報"
 
-            ' レポートの設定
-            Pv.ActiveReport = rpt
+                ' レポートの設定
+                Pv.ActiveReport = rpt
 
-            ' レポートを表示する
-            Pv.ShowDialog()
+                ' レポートを表示する
+                Pv.ShowDialog()
+            End Using
+            rpt.Dispose()
 
         Catch ex As Exception
             mSystem.ShowErrorMessage(ex)
