@@ -80,9 +80,10 @@ Public Class f369_貸出テキスト出力設定
 
             adp.Update(ds)
 
-            Me.Owner.Visible = True
         Catch ex As Exception
             Call mSystem.ShowErrorMessage(ex)
+        Finally
+            Me.Owner.Visible = True
         End Try
     End Sub
 
