@@ -161,7 +161,9 @@ Public Class f812_所蔵者マスタ
             If clm.Visible Then
                 ' Widths are laid out for 96 dpi, e.g. 210 at 144 dpi becomes 315. The hidden ID
                 ' column is skipped.
-                clm.Width = CInt(clm.Width / 96 * Me.CreateGraphics().DpiX)
+                Using g As System.Drawing.Graphics = Me.CreateGraphics()
+                    clm.Width = CInt(clm.Width / 96 * g.DpiX)
+                End Using
             End If
         Next
         '=================================

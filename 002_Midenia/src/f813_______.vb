@@ -97,7 +97,7 @@ Public Class f813_委託先マスタ
             Next
             '----------------------------------------------------------------------------------------------------
         Catch ex As Exception
-            ShowErrorMessage(ex)
+            Throw
         End Try
 
     End Sub
@@ -120,12 +120,14 @@ Public Class f813_委託先マスタ
 
     Private Sub f813_委託先マスタ_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Midenia_Icon
-        For Each Column As DataGridViewColumn In Me.DataGridView1.Columns
-            If Column.Visible Then
-                ' Widths are designed at 96 dpi. For example, 210 at 144 dpi becomes 315.
-                Column.Width = CInt(Column.Width / 96 * Me.CreateGraphics.DpiX)     '---2016/12/26 追加
-            End If
-        Next
+        Using g As System.Drawing.Graphics = Me.CreateGraphics
+            For Each Column As DataGridViewColumn In Me.DataGridView1.Columns
+                If Column.Visible Then
+                    ' Widths are designed at 96 dpi. For example, 210 at 144 dpi becomes 315.
+                    Column.Width = CInt(Column.Width / 96 * g.DpiX)     '---2016/12/26 追加
+                End If
+            Next
+        End Using
         Try
             ' New IDs are assigned on this side, counting up from the largest stored ID, or from 0
             ' when the table is empty. For example, with a max of 7, the next new rows get 8 and
