@@ -80,7 +80,7 @@ Public Class f812_所蔵者マスタ
                 ' Only the last row is checked: a row with no ID never passed RowValidated, and
                 ' saving it would insert a row without a key.
                 dtsRow = dtsTable.Rows(dtsTable.Rows.Count - 1)
-                If IsDBNull(dtsRow(0)) Then
+                If dtsRow.RowState <> DataRowState.Deleted AndAlso IsDBNull(dtsRow(0)) Then
                     dtsRow.Delete()
                 End If
             End If
@@ -130,9 +130,7 @@ Public Class f812_所蔵者マスタ
                 End If
             Next
         Catch ex As Exception
-            ' Errors are only shown and not rethrown, so later steps are skipped and the caller is
-            ' not told.
-            ShowErrorMessage(ex)
+            Throw
         End Try
     End Sub
 

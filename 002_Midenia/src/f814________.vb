@@ -59,7 +59,7 @@ Public Class f814_作者役割マスタ
             Dim dbt As DataTable = ads.Tables("Table1")
             If dbt.Rows.Count > 0 Then
                 Dim dbr As DataRow = dbt.Rows(dbt.Rows.Count - 1)
-                If IsDBNull(dbr(0)) Then
+                If dbr.RowState <> DataRowState.Deleted AndAlso IsDBNull(dbr(0)) Then
                     dbr.Delete()
                 End If
             End If
@@ -102,7 +102,7 @@ Public Class f814_作者役割マスタ
             adp.Update(dst)
 
         Catch Ex As Exception
-            ShowErrorMessage(Ex)
+            Throw
         End Try
     End Sub
 
@@ -138,7 +138,9 @@ Public Class f814_作者役割マスタ
         For Each col In DataGridView1.Columns
             If col.Visible = True Then
                 ' Widths are set for 96 DPI. At 144 DPI, 210 becomes 315.
-                col.Width = CInt(col.Width / 96 * CreateGraphics().DpiX)
+                Using g As System.Drawing.Graphics = CreateGraphics()
+                    col.Width = CInt(col.Width / 96 * g.DpiX)
+                End Using
             End If
         Next
 

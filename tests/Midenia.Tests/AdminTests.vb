@@ -73,6 +73,14 @@ Public Class AdminTests
         End Using
         Assert.Equal("筆:1,画:2", Query("SELECT group_concat(x) FROM (SELECT 作者役割名 || ':' || 表示順 AS x FROM T804_作者役割マスタ ORDER BY 表示順)"))
         Assert.Equal(3L, Query("SELECT 作者役割ID FROM T804_作者役割マスタ WHERE 作者役割名 = '画'"))
+        ' The last row deleted, then saved.
+        Using f As New f814_作者役割マスタ
+            f.Show()
+            Dim t As DataTable = f.DataGridView1.DataSource
+            t.Rows(t.Rows.Count - 1).Delete()
+            Assert.Empty(Answer(Sub() f.btn保存.PerformClick(), Yes).Skip(1))
+        End Using
+        Assert.Equal("筆", Query("SELECT group_concat(作者役割名) FROM T804_作者役割マスタ"))
     End Sub
 
     <Fact>
