@@ -21,6 +21,10 @@ Module mFileIcon
     Private Function SHGetFileInfo(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef pszPath As String, dwFileAttributes As Integer, ByRef psfi As SHFILEINFO, cbFileInfo As Integer, uFlags As Integer) As IntPtr
     End Function
 
+    <DllImport("user32.dll", SetLastError:=True)>
+    Private Function DestroyIcon(hIcon As IntPtr) As Boolean
+    End Function
+
     Const SHGFI_ICON As Integer = &H100
     Const SHGFI_SMALLICON As Integer = &H1
     Const SHGFI_LARGEICON As Integer = &H0
@@ -37,7 +41,12 @@ Module mFileIcon
             If SHGetFileInfo(file, 0, finfo, Marshal.SizeOf(finfo), SHGFI_ICON).Equals(IntPtr.Zero) = False Then
                 Dim icn As Icon
                 icn = Icon.FromHandle(finfo.hIcon)
-                Return icn.ToBitmap()
+                Try
+                    Return icn.ToBitmap()
+                Finally
+                    icn.Dispose()
+                    DestroyIcon(finfo.hIcon)
+                End Try
             Else
                 ' A failed lookup gives a blank 32x32 bitmap, so callers only get Nothing when an
                 ' exception is thrown.
