@@ -1,6 +1,6 @@
 Imports Midenia
 
-' Issue 10: masters, the administrator password, backup and restore, the about box and the background.
+' Masters, the administrator password, backup and restore, the about box and the background.
 Public Class AdminTests
     ' Types into a grid cell as a user does (the new-row line too) and then moves to another row.
     Private Shared Sub Type(ByVal g As DataGridView, ByVal row As Integer, ByVal col As Integer, ByVal text As String)

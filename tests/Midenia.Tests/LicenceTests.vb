@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Midenia
 
-' Issue 10: licence registration (f023 with f022, f025, f024 and r023) and mMain.CheckLicense.
+' Licence registration (f023 with f022, f025, f024 and r023) and mMain.CheckLicense.
 Public Class LicenceTests
     ' A CD key in the designer's format whose last character is not its check character: it passes no check.
     Private Const CdKey As String = "123-45678-90123"
