@@ -1,6 +1,6 @@
 Imports Midenia
 
-' Issue 10: masters, the administrator password, backup and restore, the about box and the background.
+' Masters, the administrator password, backup and restore, the about box and the background.
 Public Class AdminTests
     ' Types into a grid cell as a user does (the new-row line too) and then moves to another row.
     Private Shared Sub Type(ByVal g As DataGridView, ByVal row As Integer, ByVal col As Integer, ByVal text As String)
@@ -73,6 +73,14 @@ Public Class AdminTests
         End Using
         Assert.Equal("筆:1,画:2", Query("SELECT group_concat(x) FROM (SELECT 作者役割名 || ':' || 表示順 AS x FROM T804_作者役割マスタ ORDER BY 表示順)"))
         Assert.Equal(3L, Query("SELECT 作者役割ID FROM T804_作者役割マスタ WHERE 作者役割名 = '画'"))
+        ' The last row deleted, then saved.
+        Using f As New f814_作者役割マスタ
+            f.Show()
+            Dim t As DataTable = f.DataGridView1.DataSource
+            t.Rows(t.Rows.Count - 1).Delete()
+            Assert.Empty(Answer(Sub() f.btn保存.PerformClick(), Yes).Skip(1))
+        End Using
+        Assert.Equal("筆", Query("SELECT group_concat(作者役割名) FROM T804_作者役割マスタ"))
     End Sub
 
     <Fact>
@@ -138,6 +146,23 @@ Public Class AdminTests
         Assert.Equal(Color.FromArgb(255, 0, 0).ToArgb(), pb.BackColor.ToArgb())
         Assert.Equal(ImageLayout.Stretch, pb.BackgroundImageLayout)
         Assert.Equal(mMain.fMainImage.Size, pb.Size)
+
+        ' A file left in .Restore by an earlier restore makes the copy differ from the backup: the restore fails and
+        ' the current data stays in place.
+        Directory.CreateDirectory(mMain.DataFileDir & ".Restore")
+        File.WriteAllText(Path.Combine(mMain.DataFileDir & ".Restore", "stale.txt"), "x")
+        Using f As New f014_バックアップ復元
+            f.指定フォルダ.Text = Path.Combine(dest, "JKBACKUP")
+            msgs = Answer(Sub() f.ShowDialog(main), Yes,
+                Sub(x As f014_バックアップ復元)
+                    x.btnOK.PerformClick()
+                    x.btnCancel.PerformClick()
+                End Sub)
+        End Using
+        Assert.Equal("バックアップファイルの復元に失敗しました。処理を中止します。", Firsts(msgs).Last())
+        Assert.Equal(1L, Query("SELECT count(*) FROM T811_所蔵者マスタ"))
+        Assert.False(Directory.Exists(mMain.DataFileDir & ".Delete"))
+        Directory.Delete(mMain.DataFileDir & ".Restore", True)
 
         Using f As New f014_バックアップ復元
             f.指定フォルダ.Text = Path.Combine(dest, "JKBACKUP")
