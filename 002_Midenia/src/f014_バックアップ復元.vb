@@ -60,8 +60,8 @@ Public Class f014_バックアップ復元
                 ' 比較結果が一致したか
                 If Result Then
                     ' The copy goes into .Restore first, so the current data is moved aside only after
-                    ' the copy succeeds. Directory.Move throws if the target exists, so a leftover
-                    ' .Delete or .Restore folder stops the restore.
+                    ' the copy matches the backup. A file left in .Restore by an earlier run fails the
+                    ' comparison, and Directory.Move throws over a leftover .Delete folder.
                     System.IO.Directory.Move(Midenia.DataFileDir, Midenia.DataFileDir & ".Delete")
                     Try
                         System.IO.Directory.Move(Midenia.DataFileDir & ".Restore", Midenia.DataFileDir)
