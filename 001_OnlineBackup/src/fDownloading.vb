@@ -253,9 +253,18 @@ Public Class fDownloading
 
         Next
 
+        ' Nothing was extracted (no list, or every entry skipped): the data folder is kept and the
+        ' restore is cancelled.
+        If Not System.IO.Directory.Exists(BkTempDirectory & "\DATA") Then
+            SftpCon.Disconnect()
+            Me.DialogResult = DialogResult.Cancel
+            Me.Close()
+            Exit Sub
+        End If
+
         ' The data folder is replaced only after every listed file has been extracted. The old
-        ' copy goes to the Recycle Bin.
-        My.Computer.FileSystem.DeleteDirectory(BkLocalDirectory, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        ' copy goes to the Recycle Bin; a data folder that does not exist yet is simply created.
+        If System.IO.Directory.Exists(BkLocalDirectory) Then My.Computer.FileSystem.DeleteDirectory(BkLocalDirectory, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
         My.Computer.FileSystem.CopyDirectory(BkTempDirectory & "\DATA", BkLocalDirectory)
 
         Try

@@ -287,6 +287,8 @@ Public Class fUploading
                 BkRemoteFileSize += bkfile.Length
                 Application.DoEvents()
             End If
+            ' Cancel, clicked during DoEvents, has disconnected and closed the form.
+            If Me.DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
         Next i
 
         If SftpCon.FileExists(BkRemoteDirectory & "/info/manual-00") Then SftpCon.DeleteFile(BkRemoteDirectory & "/info/manual-00")

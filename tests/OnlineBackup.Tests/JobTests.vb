@@ -91,6 +91,14 @@ Public Class JobTests
         ' the newest is manual-01 (manual-00 is written, then every backup shifts up by one); five are kept
         Assert.Equal({"manual-01", "manual-02", "manual-03", "manual-04", "manual-05"}, Directory.GetFiles(Remote & "/info").Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n).ToArray())
         Assert.Equal(5, Directory.GetFiles(Remote & "/list").Length)
+        ' Cancel while an unchanged file is skipped stops the backup
+        Using f As fUploading = Behind(New fUploading())
+            Dim h = f.Handle
+            AddHandler f.Label3.TextChanged, Sub() If f.DialogResult = DialogResult.None Then Run(f, "btnCancel_Click")
+            Run(f, "fUpLoading_Shown")
+            Assert.Equal(DialogResult.Cancel, f.DialogResult)
+            Assert.NotEqual("オンラインバックアップを完了しました。", f.Label2.Text)
+        End Using
     End Sub
 
     <Fact>
@@ -116,6 +124,19 @@ Public Class JobTests
         Assert.Equal(File.GetLastWriteTime(RemoteFile("b.txt")), File.GetLastWriteTime(b))
         Assert.False(File.Exists(Path.Combine(Path.GetTempPath(), "..", "evil.txt")))
         Assert.False(Directory.Exists(Path.Combine(Path.GetTempPath(), "..", "out")))
+        ' a backup with no list on the server restores nothing and keeps the data folder
+        Using f As fDownloading = Behind(New fDownloading("manual-05"))
+            Run(f, "fDownLoading_Shown")
+            Assert.Equal(DialogResult.Cancel, f.DialogResult)
+        End Using
+        Assert.Equal(aBytes, File.ReadAllBytes(a))
+        ' a data folder that does not exist yet is created by the restore
+        Directory.Delete(data, True)
+        Using f As fDownloading = Behind(New fDownloading("manual-01"))
+            Run(f, "fDownLoading_Shown")
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal("before", File.ReadAllText(b))
     End Sub
 
     <Fact>
