@@ -113,21 +113,26 @@ Public Class f812_所蔵者マスタ
             adp.Update(dts)
 
             '宝物台帳の「所蔵者名」の更新-----------------------------------------
-            For Each drB As DataRow In bds.Tables(0).Rows
-                ' Owners deleted in the grid are not found, so their ledger rows are left as they
-                ' are.
-                Dim drsA() As DataRow = Me.ads.Tables(0).Select("所蔵者ID = " & drB(0))
-                If drsA.Length > 0 Then
-                    If drsA(0)(1) <> drB(1) Then            '値の変更がある場合（名称の変更があった場合）
-                        strSQL = "UPDATE T100_宝物台帳 Set " _
-                                    & "T100_宝物台帳.所蔵者名 = ?" _
-                                    & " WHERE T100_宝物台帳.所蔵者名 = ?"
-                        Cmd = New OleDb.OleDbCommand(strSQL, CnData)
-                        Cmd.Parameters.Add("所蔵者名New", OleDb.OleDbType.VarChar, 200).Value = drsA(0)(1).ToString
-                        Cmd.Parameters.Add("所蔵者名Old", OleDb.OleDbType.VarChar, 200).Value = drB(1).ToString
-                        Cmd.ExecuteNonQuery()
+            ' Two passes: a changed name first goes to a tab and the owner's ID, which no typed name
+            ' holds, and then to the new name. So an owner renamed to another owner's former name
+            ' does not take that owner's ledger rows.
+            For pass As Integer = 1 To 2
+                For Each drB As DataRow In bds.Tables(0).Rows
+                    ' Owners deleted in the grid are not found, so their ledger rows are left as they
+                    ' are.
+                    Dim drsA() As DataRow = Me.ads.Tables(0).Select("所蔵者ID = " & drB(0))
+                    If drsA.Length > 0 Then
+                        If drsA(0)(1) <> drB(1) Then            '値の変更がある場合（名称の変更があった場合）
+                            strSQL = "UPDATE T100_宝物台帳 Set " _
+                                        & "T100_宝物台帳.所蔵者名 = ?" _
+                                        & " WHERE T100_宝物台帳.所蔵者名 = ?"
+                            Cmd = New OleDb.OleDbCommand(strSQL, CnData)
+                            Cmd.Parameters.Add("所蔵者名New", OleDb.OleDbType.VarChar, 200).Value = If(pass = 1, vbTab & drB(0).ToString, drsA(0)(1).ToString)
+                            Cmd.Parameters.Add("所蔵者名Old", OleDb.OleDbType.VarChar, 200).Value = If(pass = 1, drB(1).ToString, vbTab & drB(0).ToString)
+                            Cmd.ExecuteNonQuery()
+                        End If
                     End If
-                End If
+                Next
             Next
         Catch ex As Exception
             Throw

@@ -81,19 +81,24 @@ Public Class f813_委託先マスタ
             Next
             mtblAdp.Update(mtblDs)
             '委託先名変更対応
-            For Each BRow As DataRow In bds.Tables(0).Rows
-                Dim ARows() As DataRow = ads.Tables(0).Select("委託先ID = " & BRow(0))
-                If ARows.Length > 0 Then
-                    If ARows(0).RowState <> DataRowState.Deleted AndAlso ARows(0)(1) <> BRow(1) Then
-                        ' The ledger holds the consignee by name, not by ID, so every ledger row
-                        ' with the old name is moved to the new name.
-                        mstrCmd = "UPDATE T100_宝物台帳 SET T100_宝物台帳.委託先名 = ? WHERE T100_宝物台帳.委託先名 = ?"
-                        mtblCmd = New System.Data.OleDb.OleDbCommand(mstrCmd, CnData)
-                        mtblCmd.Parameters.Add("委託先名New", OleDbType.VarChar, 200).Value = ARows(0)(1).ToString
-                        mtblCmd.Parameters.Add("委託先名Old", OleDbType.VarChar, 200).Value = BRow(1).ToString
-                        mtblCmd.ExecuteNonQuery()
+            ' Two passes: a changed name first goes to a tab and the consignee's ID, which no typed
+            ' name holds, and then to the new name. So a consignee renamed to another one's former
+            ' name does not take that one's ledger rows.
+            For pass As Integer = 1 To 2
+                For Each BRow As DataRow In bds.Tables(0).Rows
+                    Dim ARows() As DataRow = ads.Tables(0).Select("委託先ID = " & BRow(0))
+                    If ARows.Length > 0 Then
+                        If ARows(0).RowState <> DataRowState.Deleted AndAlso ARows(0)(1) <> BRow(1) Then
+                            ' The ledger holds the consignee by name, not by ID, so every ledger row
+                            ' with the old name is moved to the new name.
+                            mstrCmd = "UPDATE T100_宝物台帳 SET T100_宝物台帳.委託先名 = ? WHERE T100_宝物台帳.委託先名 = ?"
+                            mtblCmd = New System.Data.OleDb.OleDbCommand(mstrCmd, CnData)
+                            mtblCmd.Parameters.Add("委託先名New", OleDbType.VarChar, 200).Value = If(pass = 1, vbTab & BRow(0).ToString, ARows(0)(1).ToString)
+                            mtblCmd.Parameters.Add("委託先名Old", OleDbType.VarChar, 200).Value = If(pass = 1, BRow(1).ToString, vbTab & BRow(0).ToString)
+                            mtblCmd.ExecuteNonQuery()
+                        End If
                     End If
-                End If
+                Next
             Next
             '----------------------------------------------------------------------------------------------------
         Catch ex As Exception

@@ -14,7 +14,7 @@ Public Class AdminTests
     Public Sub OwnerMasterSavesAddRenameOrderAndDeleteAndCarriesTheRenameIntoTheLedger()
         MideniaApp.StartMain()
         Query("INSERT INTO T811_所蔵者マスタ VALUES (1,'本堂',1,1),(2,'宝物殿',0,2),(3,'庫裏',0,3)")
-        Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 所蔵者名) VALUES (1,'本堂')")
+        Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 所蔵者名) VALUES (1,'本堂'),(2,'宝物殿')")
         mMain.EditMode = True : mMain.fMain.SetEditModeEnabled()
         Dim msgs = Answer(Sub() mMain.fMainMenu.btnマスタ管理.PerformClick(), Yes,
             Sub(f As f811_マスタ設定)
@@ -23,24 +23,25 @@ Public Class AdminTests
             End Sub,
             Sub(f As f812_所蔵者マスタ)
                 Dim g As DataGridView = f.DataGridView1
-                Type(g, 0, 1, "本堂（旧）")
+                Type(g, 1, 1, "宝物殿（旧）")
+                Type(g, 0, 1, "宝物殿") ' the second owner's former name
                 Type(g, 1, 3, "0")
                 CType(g.DataSource, DataTable).Rows(2).Delete()
                 Type(g, g.NewRowIndex, 1, "収蔵庫")
                 f.btn保存.PerformClick()
             End Sub)
         Assert.Equal({"変更を保存しますか？"}, Firsts(msgs))
-        Assert.Equal("宝物殿,本堂（旧）,収蔵庫", Query("SELECT group_concat(所蔵者名) FROM (SELECT 所蔵者名 FROM T811_所蔵者マスタ ORDER BY 表示順)"))
+        Assert.Equal("宝物殿（旧）,宝物殿,収蔵庫", Query("SELECT group_concat(所蔵者名) FROM (SELECT 所蔵者名 FROM T811_所蔵者マスタ ORDER BY 表示順)"))
         Assert.Equal("1,2,3", Query("SELECT group_concat(表示順) FROM (SELECT 表示順 FROM T811_所蔵者マスタ ORDER BY 表示順)"))
         Assert.Equal(4L, Query("SELECT 所蔵者ID FROM T811_所蔵者マスタ WHERE 所蔵者名 = '収蔵庫'"))
-        Assert.Equal("本堂（旧）", Query("SELECT 所蔵者名 FROM T100_宝物台帳"))
+        Assert.Equal("宝物殿,宝物殿（旧）", Query("SELECT group_concat(所蔵者名) FROM (SELECT 所蔵者名 FROM T100_宝物台帳 ORDER BY 宝物台帳ID)"))
     End Sub
 
     <Fact>
     Public Sub MastersRefuseEmptyOrRepeatedNamesAndAskBeforeDroppingChanges()
         MideniaApp.StartMain()
         Query("INSERT INTO T812_委託先マスタ VALUES (1,'博物館',0,1),(2,'美術館',0,2)")
-        Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 委託先名) VALUES (1,'博物館')")
+        Query("INSERT INTO T100_宝物台帳 (宝物台帳ID, 委託先名) VALUES (1,'博物館'),(2,'美術館')")
         Query("INSERT INTO T804_作者役割マスタ VALUES (1,'作',1),(2,'筆',2)")
         Using f As New f813_委託先マスタ
             f.Show()
@@ -49,14 +50,14 @@ Public Class AdminTests
             msgs.AddRange(Answer(Sub() Type(g, 1, 1, "博物館"), Yes))
             Assert.Equal(1, g.CurrentCell.RowIndex)
             Assert.Equal({"委託先名に値を入力してください。", "この委託先名は既に登録されています。入力内容を確認してください。"}, Firsts(msgs))
-            Type(g, 1, 1, "美術館")
-            Type(g, 0, 1, "歴史博物館")
+            Type(g, 1, 1, "新美術館")
+            Type(g, 0, 1, "美術館") ' the second consignee's former name
             Assert.Equal({"変更は保存されません。よろしいですか？"}, Firsts(Answer(Sub() f.btn閉じる.PerformClick(), {DialogResult.No})))
             Assert.True(f.Visible)
             Answer(Sub() f.btn保存.PerformClick(), Yes)
             Assert.True(f.IsDisposed)
         End Using
-        Assert.Equal("歴史博物館", Query("SELECT 委託先名 FROM T100_宝物台帳"))
+        Assert.Equal("美術館,新美術館", Query("SELECT group_concat(委託先名) FROM (SELECT 委託先名 FROM T100_宝物台帳 ORDER BY 宝物台帳ID)"))
         Using f As New f814_作者役割マスタ
             f.Show()
             Dim t As DataTable = f.DataGridView1.DataSource
