@@ -317,7 +317,7 @@ Partial Public Class f122_宝物編集
             Next
 
         Catch ex As Exception
-            ShowErrorMessage(ex)
+            Throw
         End Try
     End Sub
 

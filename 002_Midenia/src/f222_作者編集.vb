@@ -161,7 +161,7 @@ Public Class f222_作者編集
             End If
 
         Catch ex As Exception
-            ShowErrorMessage(ex)
+            Throw
         End Try
     End Sub
 

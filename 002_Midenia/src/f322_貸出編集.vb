@@ -205,7 +205,7 @@ Public Class f322_貸出編集
             Next
 
         Catch ex As Exception
-            ShowErrorMessage(ex)
+            Throw
         End Try
     End Sub
 

@@ -142,8 +142,15 @@ Public Class TreasureTests
         Assert.False(f.pnlファイル0.Visible)
         Assert.Equal(f.pnlFooter.Bottom, f.pnlOuter.Height)
 
-        ' Unsaved change: answering No keeps the editor open, Yes drops the changes.
+        ' A save that the database refuses is reported and leaves the editor open.
+        f.整理番号.Text = "1"
         f.作品名.Text = "x"
+        Query("CREATE TRIGGER refuse BEFORE INSERT ON T100_宝物台帳 BEGIN SELECT RAISE(ABORT, 'refused'); END")
+        Assert.Contains("refused", Answer(Sub() f.btn保存F.PerformClick(), Yes)(1))
+        Query("DROP TRIGGER refuse")
+        Assert.False(f.IsDisposed)
+
+        ' Unsaved change: answering No keeps the editor open, Yes drops the changes.
         msgs = Answer(Sub() f.Close(), {DialogResult.No})
         Assert.Contains("変更は保存されません。よろしいですか？", msgs(0))
         Assert.False(f.IsDisposed)
