@@ -256,9 +256,7 @@ Public Class fDownloading
         ' Nothing was extracted (no list, or every entry skipped): the data folder is kept and the
         ' restore is cancelled.
         If Not System.IO.Directory.Exists(BkTempDirectory & "\DATA") Then
-            SftpCon.Disconnect()
-            Me.DialogResult = DialogResult.Cancel
-            Me.Close()
+            btnCancel_Click(Nothing, Nothing)
             Exit Sub
         End If
 
