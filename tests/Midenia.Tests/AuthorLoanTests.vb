@@ -133,9 +133,7 @@ Public Class AuthorLoanTests
         Assert.Equal({"必須項目に値を入力してください。"}, Firsts(Answer(Sub() ed.btn保存H.PerformClick(), Yes)))
         ed.作者名.Text = "光琳"
         ' A save that the database refuses is reported and leaves the editor open.
-        Query("CREATE TRIGGER refuse BEFORE INSERT ON T200_作者台帳 BEGIN SELECT RAISE(ABORT, 'refused'); END")
-        Assert.Contains("refused", Answer(Sub() ed.btn保存H.PerformClick(), Yes)(1))
-        Query("DROP TRIGGER refuse")
+        Assert.Contains("refused", Refused("T200_作者台帳", Sub() ed.btn保存H.PerformClick())(1))
         Assert.False(ed.IsDisposed)
         Assert.Single(Answer(Sub() ed.Close(), {DialogResult.No}))
         Assert.False(ed.IsDisposed)
@@ -208,9 +206,7 @@ Public Class AuthorLoanTests
         Assert.Equal({"日付を正しく入力してください。"}, first(Sub() ed.btn保存H.PerformClick()))
         Assert.Equal({"貸し出す作品を選択してください。"}, first(Sub() ed.btn明細追加.PerformClick()))
         ed.貸出日.Text = "2024/01/10"
-        Query("CREATE TRIGGER refuse BEFORE INSERT ON T300_貸出台帳 BEGIN SELECT RAISE(ABORT, 'refused'); END")
-        Assert.Contains("refused", Answer(Sub() ed.btn保存H.PerformClick(), Yes)(1))
-        Query("DROP TRIGGER refuse")
+        Assert.Contains("refused", Refused("T300_貸出台帳", Sub() ed.btn保存H.PerformClick())(1))
         Assert.False(ed.IsDisposed)
         Assert.Equal(0, CInt(Query("SELECT COUNT(*) FROM T300_貸出台帳")))
         Answer(Sub() ed.Close(), Yes)

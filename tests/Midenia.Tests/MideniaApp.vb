@@ -45,4 +45,14 @@ Public Module MideniaApp
         Query = If(r.Read(), r(0), Nothing)
         r.Close()
     End Function
+
+    ' Runs action, answering Yes, while the database refuses every insert into table; returns the messages.
+    Public Function Refused(ByVal table As String, ByVal action As Action) As List(Of String)
+        Query("CREATE TRIGGER refuse BEFORE INSERT ON " & table & " BEGIN SELECT RAISE(ABORT, 'refused'); END")
+        Try
+            Return Answer(action, Yes)
+        Finally
+            Query("DROP TRIGGER refuse")
+        End Try
+    End Function
 End Module

@@ -145,9 +145,7 @@ Public Class TreasureTests
         ' A save that the database refuses is reported and leaves the editor open.
         f.整理番号.Text = "1"
         f.作品名.Text = "x"
-        Query("CREATE TRIGGER refuse BEFORE INSERT ON T100_宝物台帳 BEGIN SELECT RAISE(ABORT, 'refused'); END")
-        Assert.Contains("refused", Answer(Sub() f.btn保存F.PerformClick(), Yes)(1))
-        Query("DROP TRIGGER refuse")
+        Assert.Contains("refused", Refused("T100_宝物台帳", Sub() f.btn保存F.PerformClick())(1))
         Assert.False(f.IsDisposed)
 
         ' Unsaved change: answering No keeps the editor open, Yes drops the changes.
